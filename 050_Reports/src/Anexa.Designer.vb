@@ -1,0 +1,825 @@
+Partial Public Class Anexa
+    Inherits Stimulsoft.Report.StiReport
+
+#Region " StiReport Designer generated code - do not modify"
+    Private Sub InitializeComponent()
+        Me.wDE = New wDEDataSource()
+        Me.wBC = New wBCDataSource()
+        Me.Dictionary.Variables.Add(New Stimulsoft.Report.Dictionary.StiVariable("", "var_lunaRO", "var_lunaRO", "", GetType(String), "", False, False, False))
+        Me.Dictionary.Variables.Add(New Stimulsoft.Report.Dictionary.StiVariable("", "var_an", "var_an", "", GetType(String), "", False, False, False))
+        Me.Dictionary.Variables.Add(New Stimulsoft.Report.Dictionary.StiVariable("", "var_densoc", "var_densoc", "", GetType(String), "", False, False, False))
+        Me.Dictionary.Variables.Add(New Stimulsoft.Report.Dictionary.StiVariable("", "var_perioada", "var_perioada", "", GetType(String), "", False, False, False))
+        Me.Dictionary.Variables.Add(New Stimulsoft.Report.Dictionary.StiVariable("", "var_titlu", "var_titlu", "", GetType(String), "", False, False, False))
+        Me.Dictionary.Variables.Add(New Stimulsoft.Report.Dictionary.StiVariable("", "var_DenGest", "var_DenGest", "", GetType(String), "", False, False, False))
+        Me.Dictionary.Variables.Add(New Stimulsoft.Report.Dictionary.StiVariable("", "var_codfiscal", "var_codfiscal", "", GetType(String), "", False, False, False))
+        Me.Dictionary.Variables.Add(New Stimulsoft.Report.Dictionary.StiVariable("", "var_registru", "var_registru", "", GetType(String), "", False, False, False))
+        Me.Dictionary.Variables.Add(New Stimulsoft.Report.Dictionary.StiVariable("", "var_adresa", "var_adresa", "", GetType(String), "", False, False, False))
+        Me.Dictionary.Variables.Add(New Stimulsoft.Report.Dictionary.StiVariable("", "wCotaTVA", "wCotaTVA", "", GetType(Decimal), "", False, False, False))
+        Me.Dictionary.Variables.Add(New Stimulsoft.Report.Dictionary.StiVariable("", "var_LocJud", "var_LocJud", "", GetType(String), "", False, False, False))
+        Me.Dictionary.Variables.Add(New Stimulsoft.Report.Dictionary.StiVariable("", "varExpSoftSubsol", "varExpSoftSubsol", "", GetType(String), "", False, False, False))
+        Me.Dictionary.Variables.Add(New Stimulsoft.Report.Dictionary.StiVariable("", "wCont1", "wCont1", "", GetType(String), "", False, False, False))
+        Me.Dictionary.Variables.Add(New Stimulsoft.Report.Dictionary.StiVariable("", "wBanca1", "wBanca1", "", GetType(String), "", False, False, False))
+        Me.Dictionary.Variables.Add(New Stimulsoft.Report.Dictionary.StiVariable("", "w_AdrEmail", "w_AdrEmail", "", GetType(String), "", False, False, False))
+        Me.NeedsCompiling = False
+        Me.var_lunaRO = ""
+        Me.var_an = ""
+        Me.var_densoc = ""
+        Me.var_perioada = ""
+        Me.var_titlu = ""
+        Me.var_DenGest = ""
+        Me.var_codfiscal = ""
+        Me.var_registru = ""
+        Me.var_adresa = ""
+        Me.wCotaTVA = 0D
+        Me.var_LocJud = ""
+        Me.varExpSoftSubsol = ""
+        Me.wCont1 = ""
+        Me.wBanca1 = ""
+        Me.w_AdrEmail = ""
+        Me.EngineVersion = Stimulsoft.Report.Engine.StiEngineVersion.EngineV2
+        Me.PreviewSettings = 30281823
+        Me.ReferencedAssemblies = New String() {"System.Dll", "System.Drawing.Dll", "System.Windows.Forms.Dll", "System.Data.Dll", "System.Xml.Dll", "Stimulsoft.Controls.Dll", "Stimulsoft.Base.Dll", "Stimulsoft.Report.Dll"}
+        Me.ReportAlias = "Anexa"
+        Me.ReportChanged = New Date(2019, 6, 6, 9, 42, 28, 8)
+        Me.ReportCreated = New Date(2009, 1, 31, 9, 28, 50, 0)
+        Me.ReportFile = "D:\quarivo\gestiune_app\reports\deviz1.mrt"
+        Me.ReportGuid = "03aaa64f8e6f4f03ba01c6cc475cdcd1"
+        Me.ReportName = "Anexa"
+        Me.ReportUnit = Stimulsoft.Report.StiReportUnitType.Inches
+        Me.ReportVersion = "2011.1.904"
+        Me.ScriptLanguage = Stimulsoft.Report.StiReportLanguageType.VB
+        Me.Page1 = New Stimulsoft.Report.Components.StiPage()
+        Me.Page1.Guid = "f88faf43fbe04996a8f84dafa3105971"
+        Me.Page1.Name = "Page1"
+        Me.Page1.PageHeight = 11.69
+        Me.Page1.PageWidth = 8.27
+        Me.Page1.TitleBeforeHeader = True
+        Me.Page1.Border = New Stimulsoft.Base.Drawing.StiBorder(Stimulsoft.Base.Drawing.StiBorderSides.None, System.Drawing.Color.Black, 2.0!, Stimulsoft.Base.Drawing.StiPenStyle.Solid, False, 4, New Stimulsoft.Base.Drawing.StiSolidBrush(System.Drawing.Color.Black))
+        Me.Page1.Brush = New Stimulsoft.Base.Drawing.StiSolidBrush(System.Drawing.Color.Transparent)
+        Me.ReportTitle1 = New Stimulsoft.Report.Components.StiReportTitleBand()
+        Me.ReportTitle1.CanShrink = True
+        Me.ReportTitle1.ClientRectangle = New Stimulsoft.Base.Drawing.RectangleD(0.0!, 0.15, 7.79, 4.33)
+        Me.ReportTitle1.Name = "ReportTitle1"
+        Me.ReportTitle1.Border = New Stimulsoft.Base.Drawing.StiBorder(Stimulsoft.Base.Drawing.StiBorderSides.None, System.Drawing.Color.Black, 1.0!, Stimulsoft.Base.Drawing.StiPenStyle.Solid, False, 4, New Stimulsoft.Base.Drawing.StiSolidBrush(System.Drawing.Color.Black))
+        Me.ReportTitle1.Brush = New Stimulsoft.Base.Drawing.StiSolidBrush(System.Drawing.Color.Transparent)
+        Me.Text46 = New Stimulsoft.Report.Components.StiText()
+        Me.Text46.ClientRectangle = New Stimulsoft.Base.Drawing.RectangleD(0.53, 0.03, 4.14, 0.21)
+        Me.Text46.Guid = "777d5afbdfff4a18a783ee803cc8e950"
+        Me.Text46.Name = "Text46"
+        AddHandler Me.Text46.GetValue, New Stimulsoft.Report.Events.StiGetValueEventHandler(AddressOf Me.Text46__GetValue)
+        Me.Text46.Type = Stimulsoft.Report.Components.StiSystemTextType.DataColumn
+        Me.Text46.Border = New Stimulsoft.Base.Drawing.StiBorder(Stimulsoft.Base.Drawing.StiBorderSides.None, System.Drawing.Color.Black, 1.0!, Stimulsoft.Base.Drawing.StiPenStyle.Solid, False, 4, New Stimulsoft.Base.Drawing.StiSolidBrush(System.Drawing.Color.Black))
+        Me.Text46.Brush = New Stimulsoft.Base.Drawing.StiSolidBrush(System.Drawing.Color.Transparent)
+        Me.Text46.Font = New System.Drawing.Font("Arial", 9.75!, System.Drawing.FontStyle.Bold, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
+        Me.Text46.Interaction = Nothing
+        Me.Text46.Margins = New Stimulsoft.Report.Components.StiMargins(0.0!, 0.0!, 0.0!, 0.0!)
+        Me.Text46.TextBrush = New Stimulsoft.Base.Drawing.StiSolidBrush(System.Drawing.Color.Black)
+        Me.Text46.TextOptions = New Stimulsoft.Base.Drawing.StiTextOptions(False, False, False, 0.0!, System.Drawing.Text.HotkeyPrefix.None, System.Drawing.StringTrimming.None)
+        Me.Text10 = New Stimulsoft.Report.Components.StiText()
+        Me.Text10.ClientRectangle = New Stimulsoft.Base.Drawing.RectangleD(0.56, 0.24, 2.92, 0.21)
+        Me.Text10.Guid = "506954b6562d4c52a52e4f958493a359"
+        Me.Text10.Name = "Text10"
+        AddHandler Me.Text10.GetValue, New Stimulsoft.Report.Events.StiGetValueEventHandler(AddressOf Me.Text10__GetValue)
+        Me.Text10.Type = Stimulsoft.Report.Components.StiSystemTextType.DataColumn
+        Me.Text10.Border = New Stimulsoft.Base.Drawing.StiBorder(Stimulsoft.Base.Drawing.StiBorderSides.None, System.Drawing.Color.Black, 1.0!, Stimulsoft.Base.Drawing.StiPenStyle.Solid, False, 4, New Stimulsoft.Base.Drawing.StiSolidBrush(System.Drawing.Color.Black))
+        Me.Text10.Brush = New Stimulsoft.Base.Drawing.StiSolidBrush(System.Drawing.Color.Transparent)
+        Me.Text10.Font = New System.Drawing.Font("Arial", 9.0!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
+        Me.Text10.Interaction = Nothing
+        Me.Text10.Margins = New Stimulsoft.Report.Components.StiMargins(0.0!, 0.0!, 0.0!, 0.0!)
+        Me.Text10.TextBrush = New Stimulsoft.Base.Drawing.StiSolidBrush(System.Drawing.Color.Black)
+        Me.Text10.TextOptions = New Stimulsoft.Base.Drawing.StiTextOptions(False, False, False, 0.0!, System.Drawing.Text.HotkeyPrefix.None, System.Drawing.StringTrimming.None)
+        Me.Text19 = New Stimulsoft.Report.Components.StiText()
+        Me.Text19.ClientRectangle = New Stimulsoft.Base.Drawing.RectangleD(0.57, 0.69, 2.9, 0.19)
+        Me.Text19.Guid = "fc2eec898a5b4d5f8855a413ff60eb6f"
+        Me.Text19.Name = "Text19"
+        AddHandler Me.Text19.GetValue, New Stimulsoft.Report.Events.StiGetValueEventHandler(AddressOf Me.Text19__GetValue)
+        Me.Text19.Type = Stimulsoft.Report.Components.StiSystemTextType.DataColumn
+        Me.Text19.Border = New Stimulsoft.Base.Drawing.StiBorder(Stimulsoft.Base.Drawing.StiBorderSides.None, System.Drawing.Color.Black, 1.0!, Stimulsoft.Base.Drawing.StiPenStyle.Solid, False, 4, New Stimulsoft.Base.Drawing.StiSolidBrush(System.Drawing.Color.Black))
+        Me.Text19.Brush = New Stimulsoft.Base.Drawing.StiSolidBrush(System.Drawing.Color.Transparent)
+        Me.Text19.Font = New System.Drawing.Font("Arial", 9.0!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
+        Me.Text19.Interaction = Nothing
+        Me.Text19.Margins = New Stimulsoft.Report.Components.StiMargins(0.0!, 0.0!, 0.0!, 0.0!)
+        Me.Text19.TextBrush = New Stimulsoft.Base.Drawing.StiSolidBrush(System.Drawing.Color.Black)
+        Me.Text19.TextOptions = New Stimulsoft.Base.Drawing.StiTextOptions(False, False, False, 0.0!, System.Drawing.Text.HotkeyPrefix.None, System.Drawing.StringTrimming.None)
+        Me.Text14 = New Stimulsoft.Report.Components.StiText()
+        Me.Text14.ClientRectangle = New Stimulsoft.Base.Drawing.RectangleD(0.55, 0.46, 2.92, 0.21)
+        Me.Text14.Guid = "83af8b881fcd47a48c7d5267283b5686"
+        Me.Text14.Name = "Text14"
+        AddHandler Me.Text14.GetValue, New Stimulsoft.Report.Events.StiGetValueEventHandler(AddressOf Me.Text14__GetValue)
+        Me.Text14.Type = Stimulsoft.Report.Components.StiSystemTextType.DataColumn
+        Me.Text14.Border = New Stimulsoft.Base.Drawing.StiBorder(Stimulsoft.Base.Drawing.StiBorderSides.None, System.Drawing.Color.Black, 1.0!, Stimulsoft.Base.Drawing.StiPenStyle.Solid, False, 4, New Stimulsoft.Base.Drawing.StiSolidBrush(System.Drawing.Color.Black))
+        Me.Text14.Brush = New Stimulsoft.Base.Drawing.StiSolidBrush(System.Drawing.Color.Transparent)
+        Me.Text14.Font = New System.Drawing.Font("Arial", 9.0!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
+        Me.Text14.Interaction = Nothing
+        Me.Text14.Margins = New Stimulsoft.Report.Components.StiMargins(0.0!, 0.0!, 0.0!, 0.0!)
+        Me.Text14.TextBrush = New Stimulsoft.Base.Drawing.StiSolidBrush(System.Drawing.Color.Black)
+        Me.Text14.TextOptions = New Stimulsoft.Base.Drawing.StiTextOptions(False, False, False, 0.0!, System.Drawing.Text.HotkeyPrefix.None, System.Drawing.StringTrimming.None)
+        Me.Text5 = New Stimulsoft.Report.Components.StiText()
+        Me.Text5.ClientRectangle = New Stimulsoft.Base.Drawing.RectangleD(4.71, 0.3, 0.49, 0.2)
+        Me.Text5.Name = "Text5"
+        AddHandler Me.Text5.GetValue, New Stimulsoft.Report.Events.StiGetValueEventHandler(AddressOf Me.Text5__GetValue)
+        Me.Text5.Type = Stimulsoft.Report.Components.StiSystemTextType.DataColumn
+        Me.Text5.Border = New Stimulsoft.Base.Drawing.StiBorder(Stimulsoft.Base.Drawing.StiBorderSides.None, System.Drawing.Color.Black, 1.0!, Stimulsoft.Base.Drawing.StiPenStyle.Solid, False, 4, New Stimulsoft.Base.Drawing.StiSolidBrush(System.Drawing.Color.Black))
+        Me.Text5.Brush = New Stimulsoft.Base.Drawing.StiSolidBrush(System.Drawing.Color.Transparent)
+        Me.Text5.Font = New System.Drawing.Font("Arial", 8.25!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
+        Me.Text5.Guid = Nothing
+        Me.Text5.Interaction = Nothing
+        Me.Text5.Margins = New Stimulsoft.Report.Components.StiMargins(0.0!, 0.0!, 0.0!, 0.0!)
+        Me.Text5.TextBrush = New Stimulsoft.Base.Drawing.StiSolidBrush(System.Drawing.Color.Black)
+        Me.Text5.TextOptions = New Stimulsoft.Base.Drawing.StiTextOptions(False, False, False, 0.0!, System.Drawing.Text.HotkeyPrefix.None, System.Drawing.StringTrimming.None)
+        Me.Text7 = New Stimulsoft.Report.Components.StiText()
+        Me.Text7.ClientRectangle = New Stimulsoft.Base.Drawing.RectangleD(4.71, 0.02, 0.5, 0.2)
+        Me.Text7.Guid = "bc0871c52c8249df81b0b809d9f0262b"
+        Me.Text7.Name = "Text7"
+        AddHandler Me.Text7.GetValue, New Stimulsoft.Report.Events.StiGetValueEventHandler(AddressOf Me.Text7__GetValue)
+        Me.Text7.Type = Stimulsoft.Report.Components.StiSystemTextType.DataColumn
+        Me.Text7.Border = New Stimulsoft.Base.Drawing.StiBorder(Stimulsoft.Base.Drawing.StiBorderSides.None, System.Drawing.Color.Black, 1.0!, Stimulsoft.Base.Drawing.StiPenStyle.Solid, False, 4, New Stimulsoft.Base.Drawing.StiSolidBrush(System.Drawing.Color.Black))
+        Me.Text7.Brush = New Stimulsoft.Base.Drawing.StiSolidBrush(System.Drawing.Color.Transparent)
+        Me.Text7.Font = New System.Drawing.Font("Arial", 8.25!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
+        Me.Text7.Interaction = Nothing
+        Me.Text7.Margins = New Stimulsoft.Report.Components.StiMargins(0.0!, 0.0!, 0.0!, 0.0!)
+        Me.Text7.TextBrush = New Stimulsoft.Base.Drawing.StiSolidBrush(System.Drawing.Color.Black)
+        Me.Text7.TextOptions = New Stimulsoft.Base.Drawing.StiTextOptions(False, False, False, 0.0!, System.Drawing.Text.HotkeyPrefix.None, System.Drawing.StringTrimming.None)
+        Me.Text8 = New Stimulsoft.Report.Components.StiText()
+        Me.Text8.ClientRectangle = New Stimulsoft.Base.Drawing.RectangleD(4.71, 0.71, 0.52, 0.17)
+        Me.Text8.Guid = "ab6007dc03254298b363e0d18e15b685"
+        Me.Text8.Name = "Text8"
+        AddHandler Me.Text8.GetValue, New Stimulsoft.Report.Events.StiGetValueEventHandler(AddressOf Me.Text8__GetValue)
+        Me.Text8.Type = Stimulsoft.Report.Components.StiSystemTextType.DataColumn
+        Me.Text8.Border = New Stimulsoft.Base.Drawing.StiBorder(Stimulsoft.Base.Drawing.StiBorderSides.None, System.Drawing.Color.Black, 1.0!, Stimulsoft.Base.Drawing.StiPenStyle.Solid, False, 4, New Stimulsoft.Base.Drawing.StiSolidBrush(System.Drawing.Color.Black))
+        Me.Text8.Brush = New Stimulsoft.Base.Drawing.StiSolidBrush(System.Drawing.Color.Transparent)
+        Me.Text8.Font = New System.Drawing.Font("Arial", 8.25!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
+        Me.Text8.Interaction = Nothing
+        Me.Text8.Margins = New Stimulsoft.Report.Components.StiMargins(0.0!, 0.0!, 0.0!, 0.0!)
+        Me.Text8.TextBrush = New Stimulsoft.Base.Drawing.StiSolidBrush(System.Drawing.Color.Black)
+        Me.Text8.TextOptions = New Stimulsoft.Base.Drawing.StiTextOptions(False, False, False, 0.0!, System.Drawing.Text.HotkeyPrefix.None, System.Drawing.StringTrimming.None)
+        Me.Text9 = New Stimulsoft.Report.Components.StiText()
+        Me.Text9.ClientRectangle = New Stimulsoft.Base.Drawing.RectangleD(4.71, 1.27, 0.51, 0.2)
+        Me.Text9.Guid = "6caa479a32ce47aab38f0a69fdc6559a"
+        Me.Text9.Name = "Text9"
+        AddHandler Me.Text9.GetValue, New Stimulsoft.Report.Events.StiGetValueEventHandler(AddressOf Me.Text9__GetValue)
+        Me.Text9.Type = Stimulsoft.Report.Components.StiSystemTextType.DataColumn
+        Me.Text9.Border = New Stimulsoft.Base.Drawing.StiBorder(Stimulsoft.Base.Drawing.StiBorderSides.None, System.Drawing.Color.Black, 1.0!, Stimulsoft.Base.Drawing.StiPenStyle.Solid, False, 4, New Stimulsoft.Base.Drawing.StiSolidBrush(System.Drawing.Color.Black))
+        Me.Text9.Brush = New Stimulsoft.Base.Drawing.StiSolidBrush(System.Drawing.Color.Transparent)
+        Me.Text9.Font = New System.Drawing.Font("Arial", 8.25!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
+        Me.Text9.Interaction = Nothing
+        Me.Text9.Margins = New Stimulsoft.Report.Components.StiMargins(0.0!, 0.0!, 0.0!, 0.0!)
+        Me.Text9.TextBrush = New Stimulsoft.Base.Drawing.StiSolidBrush(System.Drawing.Color.Black)
+        Me.Text9.TextOptions = New Stimulsoft.Base.Drawing.StiTextOptions(False, False, False, 0.0!, System.Drawing.Text.HotkeyPrefix.None, System.Drawing.StringTrimming.None)
+        Me.Text21 = New Stimulsoft.Report.Components.StiText()
+        Me.Text21.ClientRectangle = New Stimulsoft.Base.Drawing.RectangleD(4.71, 1.47, 0.53, 0.16)
+        Me.Text21.Guid = "055fa58bbb9645e3ad090da9f6629c8c"
+        Me.Text21.Name = "Text21"
+        AddHandler Me.Text21.GetValue, New Stimulsoft.Report.Events.StiGetValueEventHandler(AddressOf Me.Text21__GetValue)
+        Me.Text21.Type = Stimulsoft.Report.Components.StiSystemTextType.DataColumn
+        Me.Text21.Border = New Stimulsoft.Base.Drawing.StiBorder(Stimulsoft.Base.Drawing.StiBorderSides.None, System.Drawing.Color.Black, 1.0!, Stimulsoft.Base.Drawing.StiPenStyle.Solid, False, 4, New Stimulsoft.Base.Drawing.StiSolidBrush(System.Drawing.Color.Black))
+        Me.Text21.Brush = New Stimulsoft.Base.Drawing.StiSolidBrush(System.Drawing.Color.Transparent)
+        Me.Text21.Font = New System.Drawing.Font("Arial", 8.25!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
+        Me.Text21.Interaction = Nothing
+        Me.Text21.Margins = New Stimulsoft.Report.Components.StiMargins(0.0!, 0.0!, 0.0!, 0.0!)
+        Me.Text21.TextBrush = New Stimulsoft.Base.Drawing.StiSolidBrush(System.Drawing.Color.Black)
+        Me.Text21.TextOptions = New Stimulsoft.Base.Drawing.StiTextOptions(False, False, False, 0.0!, System.Drawing.Text.HotkeyPrefix.None, System.Drawing.StringTrimming.None)
+        Me.Text22 = New Stimulsoft.Report.Components.StiText()
+        Me.Text22.ClientRectangle = New Stimulsoft.Base.Drawing.RectangleD(0.66, 1.83, 2.31, 0.16)
+        Me.Text22.Guid = "7179404516c749dabde95a2806660fe2"
+        Me.Text22.Name = "Text22"
+        AddHandler Me.Text22.GetValue, New Stimulsoft.Report.Events.StiGetValueEventHandler(AddressOf Me.Text22__GetValue)
+        Me.Text22.Type = Stimulsoft.Report.Components.StiSystemTextType.DataColumn
+        Me.Text22.VertAlignment = Stimulsoft.Base.Drawing.StiVertAlignment.Center
+        Me.Text22.Border = New Stimulsoft.Base.Drawing.StiBorder(Stimulsoft.Base.Drawing.StiBorderSides.None, System.Drawing.Color.Black, 1.0!, Stimulsoft.Base.Drawing.StiPenStyle.Solid, False, 4, New Stimulsoft.Base.Drawing.StiSolidBrush(System.Drawing.Color.Black))
+        Me.Text22.Brush = New Stimulsoft.Base.Drawing.StiSolidBrush(System.Drawing.Color.Transparent)
+        Me.Text22.Font = New System.Drawing.Font("Arial", 12.0!, System.Drawing.FontStyle.Bold, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
+        Me.Text22.Interaction = Nothing
+        Me.Text22.Margins = New Stimulsoft.Report.Components.StiMargins(0.0!, 0.0!, 0.0!, 0.0!)
+        Me.Text22.TextBrush = New Stimulsoft.Base.Drawing.StiSolidBrush(System.Drawing.Color.Black)
+        Me.Text22.TextOptions = New Stimulsoft.Base.Drawing.StiTextOptions(False, False, False, 0.0!, System.Drawing.Text.HotkeyPrefix.None, System.Drawing.StringTrimming.None)
+        Me.Text70 = New Stimulsoft.Report.Components.StiText()
+        Me.Text70.ClientRectangle = New Stimulsoft.Base.Drawing.RectangleD(5.23, 0.02, 2.54, 0.27)
+        Me.Text70.Guid = "abf75ebfdd6c42278a8ca36e3048b505"
+        Me.Text70.Name = "Text70"
+        AddHandler Me.Text70.GetValue, New Stimulsoft.Report.Events.StiGetValueEventHandler(AddressOf Me.Text70__GetValue)
+        Me.Text70.Type = Stimulsoft.Report.Components.StiSystemTextType.DataColumn
+        Me.Text70.Border = New Stimulsoft.Base.Drawing.StiBorder(Stimulsoft.Base.Drawing.StiBorderSides.None, System.Drawing.Color.Black, 1.0!, Stimulsoft.Base.Drawing.StiPenStyle.Solid, False, 4, New Stimulsoft.Base.Drawing.StiSolidBrush(System.Drawing.Color.Black))
+        Me.Text70.Brush = New Stimulsoft.Base.Drawing.StiSolidBrush(System.Drawing.Color.Transparent)
+        Me.Text70.Font = New System.Drawing.Font("Arial", 9.0!, System.Drawing.FontStyle.Bold)
+        Me.Text70.Interaction = Nothing
+        Me.Text70.Margins = New Stimulsoft.Report.Components.StiMargins(0.0!, 0.0!, 0.0!, 0.0!)
+        Me.Text70.TextBrush = New Stimulsoft.Base.Drawing.StiSolidBrush(System.Drawing.Color.Black)
+        Me.Text70.TextOptions = New Stimulsoft.Base.Drawing.StiTextOptions(False, False, True, 0.0!, System.Drawing.Text.HotkeyPrefix.None, System.Drawing.StringTrimming.None)
+        Me.Text89 = New Stimulsoft.Report.Components.StiText()
+        Me.Text89.ClientRectangle = New Stimulsoft.Base.Drawing.RectangleD(5.23, 0.31, 2.05, 0.16)
+        Me.Text89.Guid = "0ec5def0bc9440cb8b01fc118e85eaac"
+        Me.Text89.Name = "Text89"
+        AddHandler Me.Text89.GetValue, New Stimulsoft.Report.Events.StiGetValueEventHandler(AddressOf Me.Text89__GetValue)
+        Me.Text89.Type = Stimulsoft.Report.Components.StiSystemTextType.DataColumn
+        Me.Text89.Border = New Stimulsoft.Base.Drawing.StiBorder(Stimulsoft.Base.Drawing.StiBorderSides.None, System.Drawing.Color.Black, 1.0!, Stimulsoft.Base.Drawing.StiPenStyle.Solid, False, 4, New Stimulsoft.Base.Drawing.StiSolidBrush(System.Drawing.Color.Black))
+        Me.Text89.Brush = New Stimulsoft.Base.Drawing.StiSolidBrush(System.Drawing.Color.Transparent)
+        Me.Text89.Font = New System.Drawing.Font("Microsoft Sans Serif", 8.25!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
+        Me.Text89.Interaction = Nothing
+        Me.Text89.Margins = New Stimulsoft.Report.Components.StiMargins(0.0!, 0.0!, 0.0!, 0.0!)
+        Me.Text89.TextBrush = New Stimulsoft.Base.Drawing.StiSolidBrush(System.Drawing.Color.Black)
+        Me.Text89.TextOptions = New Stimulsoft.Base.Drawing.StiTextOptions(False, False, False, 0.0!, System.Drawing.Text.HotkeyPrefix.None, System.Drawing.StringTrimming.None)
+        Me.Text4 = New Stimulsoft.Report.Components.StiText()
+        Me.Text4.ClientRectangle = New Stimulsoft.Base.Drawing.RectangleD(0.58, 0.89, 2.9, 0.19)
+        Me.Text4.Guid = "932586a0636d49cc86d0b9dad0454aea"
+        Me.Text4.Name = "Text4"
+        AddHandler Me.Text4.GetValue, New Stimulsoft.Report.Events.StiGetValueEventHandler(AddressOf Me.Text4__GetValue)
+        Me.Text4.Type = Stimulsoft.Report.Components.StiSystemTextType.DataColumn
+        Me.Text4.Border = New Stimulsoft.Base.Drawing.StiBorder(Stimulsoft.Base.Drawing.StiBorderSides.None, System.Drawing.Color.Black, 1.0!, Stimulsoft.Base.Drawing.StiPenStyle.Solid, False, 4, New Stimulsoft.Base.Drawing.StiSolidBrush(System.Drawing.Color.Black))
+        Me.Text4.Brush = New Stimulsoft.Base.Drawing.StiSolidBrush(System.Drawing.Color.Transparent)
+        Me.Text4.Font = New System.Drawing.Font("Arial", 9.0!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
+        Me.Text4.Interaction = Nothing
+        Me.Text4.Margins = New Stimulsoft.Report.Components.StiMargins(0.0!, 0.0!, 0.0!, 0.0!)
+        Me.Text4.TextBrush = New Stimulsoft.Base.Drawing.StiSolidBrush(System.Drawing.Color.Black)
+        Me.Text4.TextOptions = New Stimulsoft.Base.Drawing.StiTextOptions(False, False, False, 0.0!, System.Drawing.Text.HotkeyPrefix.None, System.Drawing.StringTrimming.None)
+        Me.Text77 = New Stimulsoft.Report.Components.StiText()
+        Me.Text77.ClientRectangle = New Stimulsoft.Base.Drawing.RectangleD(5.23, 0.7, 2.55, 0.17)
+        Me.Text77.Guid = "2d87801fb19847b88e0888a75f33772e"
+        Me.Text77.Name = "Text77"
+        AddHandler Me.Text77.GetValue, New Stimulsoft.Report.Events.StiGetValueEventHandler(AddressOf Me.Text77__GetValue)
+        Me.Text77.Type = Stimulsoft.Report.Components.StiSystemTextType.SystemVariables
+        Me.Text77.Border = New Stimulsoft.Base.Drawing.StiBorder(Stimulsoft.Base.Drawing.StiBorderSides.None, System.Drawing.Color.Black, 1.0!, Stimulsoft.Base.Drawing.StiPenStyle.Solid, False, 4, New Stimulsoft.Base.Drawing.StiSolidBrush(System.Drawing.Color.Black))
+        Me.Text77.Brush = New Stimulsoft.Base.Drawing.StiSolidBrush(System.Drawing.Color.Transparent)
+        Me.Text77.Font = New System.Drawing.Font("Microsoft Sans Serif", 8.25!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
+        Me.Text77.Interaction = Nothing
+        Me.Text77.Margins = New Stimulsoft.Report.Components.StiMargins(0.0!, 0.0!, 0.0!, 0.0!)
+        Me.Text77.TextBrush = New Stimulsoft.Base.Drawing.StiSolidBrush(System.Drawing.Color.Black)
+        Me.Text77.TextOptions = New Stimulsoft.Base.Drawing.StiTextOptions(False, False, True, 0.0!, System.Drawing.Text.HotkeyPrefix.None, System.Drawing.StringTrimming.None)
+        Me.Text78 = New Stimulsoft.Report.Components.StiText()
+        Me.Text78.ClientRectangle = New Stimulsoft.Base.Drawing.RectangleD(5.23, 1.3, 2.55, 0.16)
+        Me.Text78.Guid = "b7ee52456fdf4caebf027e99d5078708"
+        Me.Text78.Name = "Text78"
+        AddHandler Me.Text78.GetValue, New Stimulsoft.Report.Events.StiGetValueEventHandler(AddressOf Me.Text78__GetValue)
+        Me.Text78.Type = Stimulsoft.Report.Components.StiSystemTextType.SystemVariables
+        Me.Text78.Border = New Stimulsoft.Base.Drawing.StiBorder(Stimulsoft.Base.Drawing.StiBorderSides.None, System.Drawing.Color.Black, 1.0!, Stimulsoft.Base.Drawing.StiPenStyle.Solid, False, 4, New Stimulsoft.Base.Drawing.StiSolidBrush(System.Drawing.Color.Black))
+        Me.Text78.Brush = New Stimulsoft.Base.Drawing.StiSolidBrush(System.Drawing.Color.Transparent)
+        Me.Text78.Font = New System.Drawing.Font("Microsoft Sans Serif", 8.25!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
+        Me.Text78.Interaction = Nothing
+        Me.Text78.Margins = New Stimulsoft.Report.Components.StiMargins(0.0!, 0.0!, 0.0!, 0.0!)
+        Me.Text78.TextBrush = New Stimulsoft.Base.Drawing.StiSolidBrush(System.Drawing.Color.Black)
+        Me.Text78.TextOptions = New Stimulsoft.Base.Drawing.StiTextOptions(False, False, False, 0.0!, System.Drawing.Text.HotkeyPrefix.None, System.Drawing.StringTrimming.None)
+        Me.Text79 = New Stimulsoft.Report.Components.StiText()
+        Me.Text79.ClientRectangle = New Stimulsoft.Base.Drawing.RectangleD(5.23, 1.47, 2.55, 0.16)
+        Me.Text79.Guid = "f2d4bdbb77a441afa078208de136b7fc"
+        Me.Text79.Name = "Text79"
+        AddHandler Me.Text79.GetValue, New Stimulsoft.Report.Events.StiGetValueEventHandler(AddressOf Me.Text79__GetValue)
+        Me.Text79.Type = Stimulsoft.Report.Components.StiSystemTextType.SystemVariables
+        Me.Text79.Border = New Stimulsoft.Base.Drawing.StiBorder(Stimulsoft.Base.Drawing.StiBorderSides.None, System.Drawing.Color.Black, 1.0!, Stimulsoft.Base.Drawing.StiPenStyle.Solid, False, 4, New Stimulsoft.Base.Drawing.StiSolidBrush(System.Drawing.Color.Black))
+        Me.Text79.Brush = New Stimulsoft.Base.Drawing.StiSolidBrush(System.Drawing.Color.Transparent)
+        Me.Text79.Font = New System.Drawing.Font("Microsoft Sans Serif", 8.25!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
+        Me.Text79.Interaction = Nothing
+        Me.Text79.Margins = New Stimulsoft.Report.Components.StiMargins(0.0!, 0.0!, 0.0!, 0.0!)
+        Me.Text79.TextBrush = New Stimulsoft.Base.Drawing.StiSolidBrush(System.Drawing.Color.Black)
+        Me.Text79.TextOptions = New Stimulsoft.Base.Drawing.StiTextOptions(False, False, False, 0.0!, System.Drawing.Text.HotkeyPrefix.None, System.Drawing.StringTrimming.None)
+        Me.Text27 = New Stimulsoft.Report.Components.StiText()
+        Me.Text27.ClientRectangle = New Stimulsoft.Base.Drawing.RectangleD(3.04, 1.8, 0.84, 0.2)
+        Me.Text27.Guid = "4de0a1214acc457bb383a39e46336ef3"
+        Me.Text27.Name = "Text27"
+        AddHandler Me.Text27.GetValue, New Stimulsoft.Report.Events.StiGetValueEventHandler(AddressOf Me.Text27__GetValue)
+        Me.Text27.Type = Stimulsoft.Report.Components.StiSystemTextType.DataColumn
+        Me.Text27.Border = New Stimulsoft.Base.Drawing.StiBorder(Stimulsoft.Base.Drawing.StiBorderSides.None, System.Drawing.Color.Black, 1.0!, Stimulsoft.Base.Drawing.StiPenStyle.Solid, False, 4, New Stimulsoft.Base.Drawing.StiSolidBrush(System.Drawing.Color.Black))
+        Me.Text27.Brush = New Stimulsoft.Base.Drawing.StiSolidBrush(System.Drawing.Color.Transparent)
+        Me.Text27.Font = New System.Drawing.Font("Arial", 12.0!, System.Drawing.FontStyle.Bold, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
+        Me.Text27.Interaction = Nothing
+        Me.Text27.Margins = New Stimulsoft.Report.Components.StiMargins(0.0!, 0.0!, 0.0!, 0.0!)
+        Me.Text27.TextBrush = New Stimulsoft.Base.Drawing.StiSolidBrush(System.Drawing.Color.Black)
+        Me.Text27.TextOptions = New Stimulsoft.Base.Drawing.StiTextOptions(False, False, False, 0.0!, System.Drawing.Text.HotkeyPrefix.None, System.Drawing.StringTrimming.None)
+        Me.Text29 = New Stimulsoft.Report.Components.StiText()
+        Me.Text29.ClientRectangle = New Stimulsoft.Base.Drawing.RectangleD(3.88, 1.83, 0.31, 0.16)
+        Me.Text29.Guid = "03a3971e7df8459d81507f30d8c2c371"
+        Me.Text29.Name = "Text29"
+        AddHandler Me.Text29.GetValue, New Stimulsoft.Report.Events.StiGetValueEventHandler(AddressOf Me.Text29__GetValue)
+        Me.Text29.Type = Stimulsoft.Report.Components.StiSystemTextType.DataColumn
+        Me.Text29.VertAlignment = Stimulsoft.Base.Drawing.StiVertAlignment.Center
+        Me.Text29.Border = New Stimulsoft.Base.Drawing.StiBorder(Stimulsoft.Base.Drawing.StiBorderSides.None, System.Drawing.Color.Black, 1.0!, Stimulsoft.Base.Drawing.StiPenStyle.Solid, False, 4, New Stimulsoft.Base.Drawing.StiSolidBrush(System.Drawing.Color.Black))
+        Me.Text29.Brush = New Stimulsoft.Base.Drawing.StiSolidBrush(System.Drawing.Color.Transparent)
+        Me.Text29.Font = New System.Drawing.Font("Arial", 12.0!, System.Drawing.FontStyle.Bold, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
+        Me.Text29.Interaction = Nothing
+        Me.Text29.Margins = New Stimulsoft.Report.Components.StiMargins(0.0!, 0.0!, 0.0!, 0.0!)
+        Me.Text29.TextBrush = New Stimulsoft.Base.Drawing.StiSolidBrush(System.Drawing.Color.Black)
+        Me.Text29.TextOptions = New Stimulsoft.Base.Drawing.StiTextOptions(False, False, False, 0.0!, System.Drawing.Text.HotkeyPrefix.None, System.Drawing.StringTrimming.None)
+        Me.Text30 = New Stimulsoft.Report.Components.StiText()
+        Me.Text30.ClientRectangle = New Stimulsoft.Base.Drawing.RectangleD(4.23, 1.8, 0.86, 0.2)
+        Me.Text30.Guid = "e15508436e094459939ccf3382ce6eb1"
+        Me.Text30.Name = "Text30"
+        AddHandler Me.Text30.GetValue, New Stimulsoft.Report.Events.StiGetValueEventHandler(AddressOf Me.Text30__GetValue)
+        Me.Text30.Type = Stimulsoft.Report.Components.StiSystemTextType.SystemVariables
+        Me.Text30.Border = New Stimulsoft.Base.Drawing.StiBorder(Stimulsoft.Base.Drawing.StiBorderSides.None, System.Drawing.Color.Black, 1.0!, Stimulsoft.Base.Drawing.StiPenStyle.Solid, False, 4, New Stimulsoft.Base.Drawing.StiSolidBrush(System.Drawing.Color.Black))
+        Me.Text30.Brush = New Stimulsoft.Base.Drawing.StiSolidBrush(System.Drawing.Color.Transparent)
+        Me.Text30.Font = New System.Drawing.Font("Arial", 12.0!, System.Drawing.FontStyle.Bold, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
+        Me.Text30.Interaction = Nothing
+        Me.Text30.Margins = New Stimulsoft.Report.Components.StiMargins(0.0!, 0.0!, 0.0!, 0.0!)
+        Me.Text30.TextBrush = New Stimulsoft.Base.Drawing.StiSolidBrush(System.Drawing.Color.Black)
+        Me.Text30.TextFormat = New Stimulsoft.Report.Components.TextFormats.StiDateFormatService("dd/MM/yyyy", " ")
+        Me.Text30.TextOptions = New Stimulsoft.Base.Drawing.StiTextOptions(False, False, False, 0.0!, System.Drawing.Text.HotkeyPrefix.None, System.Drawing.StringTrimming.None)
+        Me.Text23 = New Stimulsoft.Report.Components.StiText()
+        Me.Text23.ClientRectangle = New Stimulsoft.Base.Drawing.RectangleD(4.71, 0.49, 0.5, 0.2)
+        Me.Text23.Guid = "5d896189fbba407ea58d8e02cf1e189f"
+        Me.Text23.Name = "Text23"
+        AddHandler Me.Text23.GetValue, New Stimulsoft.Report.Events.StiGetValueEventHandler(AddressOf Me.Text23__GetValue)
+        Me.Text23.Type = Stimulsoft.Report.Components.StiSystemTextType.DataColumn
+        Me.Text23.Border = New Stimulsoft.Base.Drawing.StiBorder(Stimulsoft.Base.Drawing.StiBorderSides.None, System.Drawing.Color.Black, 1.0!, Stimulsoft.Base.Drawing.StiPenStyle.Solid, False, 4, New Stimulsoft.Base.Drawing.StiSolidBrush(System.Drawing.Color.Black))
+        Me.Text23.Brush = New Stimulsoft.Base.Drawing.StiSolidBrush(System.Drawing.Color.Transparent)
+        Me.Text23.Font = New System.Drawing.Font("Arial", 8.25!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
+        Me.Text23.Interaction = Nothing
+        Me.Text23.Margins = New Stimulsoft.Report.Components.StiMargins(0.0!, 0.0!, 0.0!, 0.0!)
+        Me.Text23.TextBrush = New Stimulsoft.Base.Drawing.StiSolidBrush(System.Drawing.Color.Black)
+        Me.Text23.TextOptions = New Stimulsoft.Base.Drawing.StiTextOptions(False, False, False, 0.0!, System.Drawing.Text.HotkeyPrefix.None, System.Drawing.StringTrimming.None)
+        Me.Text90 = New Stimulsoft.Report.Components.StiText()
+        Me.Text90.ClientRectangle = New Stimulsoft.Base.Drawing.RectangleD(5.23, 0.49, 1.47, 0.2)
+        Me.Text90.Guid = "0e41607963554c67b10cb833fdc9cb99"
+        Me.Text90.Name = "Text90"
+        AddHandler Me.Text90.GetValue, New Stimulsoft.Report.Events.StiGetValueEventHandler(AddressOf Me.Text90__GetValue)
+        Me.Text90.Type = Stimulsoft.Report.Components.StiSystemTextType.DataColumn
+        Me.Text90.Border = New Stimulsoft.Base.Drawing.StiBorder(Stimulsoft.Base.Drawing.StiBorderSides.None, System.Drawing.Color.Black, 1.0!, Stimulsoft.Base.Drawing.StiPenStyle.Solid, False, 4, New Stimulsoft.Base.Drawing.StiSolidBrush(System.Drawing.Color.Black))
+        Me.Text90.Brush = New Stimulsoft.Base.Drawing.StiSolidBrush(System.Drawing.Color.Transparent)
+        Me.Text90.Font = New System.Drawing.Font("Microsoft Sans Serif", 8.25!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
+        Me.Text90.Interaction = Nothing
+        Me.Text90.Margins = New Stimulsoft.Report.Components.StiMargins(0.0!, 0.0!, 0.0!, 0.0!)
+        Me.Text90.TextBrush = New Stimulsoft.Base.Drawing.StiSolidBrush(System.Drawing.Color.Black)
+        Me.Text90.TextOptions = New Stimulsoft.Base.Drawing.StiTextOptions(False, False, False, 0.0!, System.Drawing.Text.HotkeyPrefix.None, System.Drawing.StringTrimming.None)
+        Me.Text31 = New Stimulsoft.Report.Components.StiText()
+        Me.Text31.ClientRectangle = New Stimulsoft.Base.Drawing.RectangleD(4.71, 0.9, 0.54, 0.16)
+        Me.Text31.Guid = "aa54dd0e14cc4a23bd869f05ee7b5615"
+        Me.Text31.Name = "Text31"
+        AddHandler Me.Text31.GetValue, New Stimulsoft.Report.Events.StiGetValueEventHandler(AddressOf Me.Text31__GetValue)
+        Me.Text31.Type = Stimulsoft.Report.Components.StiSystemTextType.DataColumn
+        Me.Text31.Border = New Stimulsoft.Base.Drawing.StiBorder(Stimulsoft.Base.Drawing.StiBorderSides.None, System.Drawing.Color.Black, 1.0!, Stimulsoft.Base.Drawing.StiPenStyle.Solid, False, 4, New Stimulsoft.Base.Drawing.StiSolidBrush(System.Drawing.Color.Black))
+        Me.Text31.Brush = New Stimulsoft.Base.Drawing.StiSolidBrush(System.Drawing.Color.Transparent)
+        Me.Text31.Font = New System.Drawing.Font("Arial", 8.25!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
+        Me.Text31.Interaction = Nothing
+        Me.Text31.Margins = New Stimulsoft.Report.Components.StiMargins(0.0!, 0.0!, 0.0!, 0.0!)
+        Me.Text31.TextBrush = New Stimulsoft.Base.Drawing.StiSolidBrush(System.Drawing.Color.Black)
+        Me.Text31.TextOptions = New Stimulsoft.Base.Drawing.StiTextOptions(False, False, False, 0.0!, System.Drawing.Text.HotkeyPrefix.None, System.Drawing.StringTrimming.None)
+        Me.Text32 = New Stimulsoft.Report.Components.StiText()
+        Me.Text32.ClientRectangle = New Stimulsoft.Base.Drawing.RectangleD(5.23, 0.89, 2.55, 0.17)
+        Me.Text32.Guid = "1d21656ed807427d9536580d5a14b14b"
+        Me.Text32.Name = "Text32"
+        AddHandler Me.Text32.GetValue, New Stimulsoft.Report.Events.StiGetValueEventHandler(AddressOf Me.Text32__GetValue)
+        Me.Text32.Type = Stimulsoft.Report.Components.StiSystemTextType.SystemVariables
+        Me.Text32.Border = New Stimulsoft.Base.Drawing.StiBorder(Stimulsoft.Base.Drawing.StiBorderSides.None, System.Drawing.Color.Black, 1.0!, Stimulsoft.Base.Drawing.StiPenStyle.Solid, False, 4, New Stimulsoft.Base.Drawing.StiSolidBrush(System.Drawing.Color.Black))
+        Me.Text32.Brush = New Stimulsoft.Base.Drawing.StiSolidBrush(System.Drawing.Color.Transparent)
+        Me.Text32.Font = New System.Drawing.Font("Microsoft Sans Serif", 8.25!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
+        Me.Text32.Interaction = Nothing
+        Me.Text32.Margins = New Stimulsoft.Report.Components.StiMargins(0.0!, 0.0!, 0.0!, 0.0!)
+        Me.Text32.TextBrush = New Stimulsoft.Base.Drawing.StiSolidBrush(System.Drawing.Color.Black)
+        Me.Text32.TextOptions = New Stimulsoft.Base.Drawing.StiTextOptions(False, False, True, 0.0!, System.Drawing.Text.HotkeyPrefix.None, System.Drawing.StringTrimming.None)
+        Me.Text33 = New Stimulsoft.Report.Components.StiText()
+        Me.Text33.ClientRectangle = New Stimulsoft.Base.Drawing.RectangleD(4.71, 1.09, 0.54, 0.17)
+        Me.Text33.Guid = "7e47ad9faaef45cc8b821e7d9a12720b"
+        Me.Text33.Name = "Text33"
+        AddHandler Me.Text33.GetValue, New Stimulsoft.Report.Events.StiGetValueEventHandler(AddressOf Me.Text33__GetValue)
+        Me.Text33.Type = Stimulsoft.Report.Components.StiSystemTextType.DataColumn
+        Me.Text33.Border = New Stimulsoft.Base.Drawing.StiBorder(Stimulsoft.Base.Drawing.StiBorderSides.None, System.Drawing.Color.Black, 1.0!, Stimulsoft.Base.Drawing.StiPenStyle.Solid, False, 4, New Stimulsoft.Base.Drawing.StiSolidBrush(System.Drawing.Color.Black))
+        Me.Text33.Brush = New Stimulsoft.Base.Drawing.StiSolidBrush(System.Drawing.Color.Transparent)
+        Me.Text33.Font = New System.Drawing.Font("Arial", 8.25!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
+        Me.Text33.Interaction = Nothing
+        Me.Text33.Margins = New Stimulsoft.Report.Components.StiMargins(0.0!, 0.0!, 0.0!, 0.0!)
+        Me.Text33.TextBrush = New Stimulsoft.Base.Drawing.StiSolidBrush(System.Drawing.Color.Black)
+        Me.Text33.TextOptions = New Stimulsoft.Base.Drawing.StiTextOptions(False, False, False, 0.0!, System.Drawing.Text.HotkeyPrefix.None, System.Drawing.StringTrimming.None)
+        Me.Text34 = New Stimulsoft.Report.Components.StiText()
+        Me.Text34.ClientRectangle = New Stimulsoft.Base.Drawing.RectangleD(5.23, 1.09, 2.55, 0.17)
+        Me.Text34.Guid = "f0f5142a939442a6819c879aba01cef2"
+        Me.Text34.Name = "Text34"
+        AddHandler Me.Text34.GetValue, New Stimulsoft.Report.Events.StiGetValueEventHandler(AddressOf Me.Text34__GetValue)
+        Me.Text34.Type = Stimulsoft.Report.Components.StiSystemTextType.SystemVariables
+        Me.Text34.Border = New Stimulsoft.Base.Drawing.StiBorder(Stimulsoft.Base.Drawing.StiBorderSides.None, System.Drawing.Color.Black, 1.0!, Stimulsoft.Base.Drawing.StiPenStyle.Solid, False, 4, New Stimulsoft.Base.Drawing.StiSolidBrush(System.Drawing.Color.Black))
+        Me.Text34.Brush = New Stimulsoft.Base.Drawing.StiSolidBrush(System.Drawing.Color.Transparent)
+        Me.Text34.Font = New System.Drawing.Font("Microsoft Sans Serif", 8.25!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
+        Me.Text34.Interaction = Nothing
+        Me.Text34.Margins = New Stimulsoft.Report.Components.StiMargins(0.0!, 0.0!, 0.0!, 0.0!)
+        Me.Text34.TextBrush = New Stimulsoft.Base.Drawing.StiSolidBrush(System.Drawing.Color.Black)
+        Me.Text34.TextOptions = New Stimulsoft.Base.Drawing.StiTextOptions(False, False, True, 0.0!, System.Drawing.Text.HotkeyPrefix.None, System.Drawing.StringTrimming.None)
+        Me.Text28 = New Stimulsoft.Report.Components.StiText()
+        Me.Text28.ClientRectangle = New Stimulsoft.Base.Drawing.RectangleD(0.03, 0.04, 0.5, 0.2)
+        Me.Text28.Guid = "03ace642b57c48fe803fd7d49ddb3a04"
+        Me.Text28.Name = "Text28"
+        AddHandler Me.Text28.GetValue, New Stimulsoft.Report.Events.StiGetValueEventHandler(AddressOf Me.Text28__GetValue)
+        Me.Text28.Type = Stimulsoft.Report.Components.StiSystemTextType.DataColumn
+        Me.Text28.Border = New Stimulsoft.Base.Drawing.StiBorder(Stimulsoft.Base.Drawing.StiBorderSides.None, System.Drawing.Color.Black, 1.0!, Stimulsoft.Base.Drawing.StiPenStyle.Solid, False, 4, New Stimulsoft.Base.Drawing.StiSolidBrush(System.Drawing.Color.Black))
+        Me.Text28.Brush = New Stimulsoft.Base.Drawing.StiSolidBrush(System.Drawing.Color.Transparent)
+        Me.Text28.Font = New System.Drawing.Font("Arial", 8.25!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
+        Me.Text28.Interaction = Nothing
+        Me.Text28.Margins = New Stimulsoft.Report.Components.StiMargins(0.0!, 0.0!, 0.0!, 0.0!)
+        Me.Text28.TextBrush = New Stimulsoft.Base.Drawing.StiSolidBrush(System.Drawing.Color.Black)
+        Me.Text28.TextOptions = New Stimulsoft.Base.Drawing.StiTextOptions(False, False, False, 0.0!, System.Drawing.Text.HotkeyPrefix.None, System.Drawing.StringTrimming.None)
+        Me.Text35 = New Stimulsoft.Report.Components.StiText()
+        Me.Text35.ClientRectangle = New Stimulsoft.Base.Drawing.RectangleD(0.05, 0.46, 0.5, 0.2)
+        Me.Text35.Guid = "5274babe9d8645a587af77fdf0978521"
+        Me.Text35.Name = "Text35"
+        AddHandler Me.Text35.GetValue, New Stimulsoft.Report.Events.StiGetValueEventHandler(AddressOf Me.Text35__GetValue)
+        Me.Text35.Type = Stimulsoft.Report.Components.StiSystemTextType.DataColumn
+        Me.Text35.Border = New Stimulsoft.Base.Drawing.StiBorder(Stimulsoft.Base.Drawing.StiBorderSides.None, System.Drawing.Color.Black, 1.0!, Stimulsoft.Base.Drawing.StiPenStyle.Solid, False, 4, New Stimulsoft.Base.Drawing.StiSolidBrush(System.Drawing.Color.Black))
+        Me.Text35.Brush = New Stimulsoft.Base.Drawing.StiSolidBrush(System.Drawing.Color.Transparent)
+        Me.Text35.Font = New System.Drawing.Font("Arial", 8.25!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
+        Me.Text35.Interaction = Nothing
+        Me.Text35.Margins = New Stimulsoft.Report.Components.StiMargins(0.0!, 0.0!, 0.0!, 0.0!)
+        Me.Text35.TextBrush = New Stimulsoft.Base.Drawing.StiSolidBrush(System.Drawing.Color.Black)
+        Me.Text35.TextOptions = New Stimulsoft.Base.Drawing.StiTextOptions(False, False, False, 0.0!, System.Drawing.Text.HotkeyPrefix.None, System.Drawing.StringTrimming.None)
+        Me.Text36 = New Stimulsoft.Report.Components.StiText()
+        Me.Text36.ClientRectangle = New Stimulsoft.Base.Drawing.RectangleD(0.04, 0.26, 0.49, 0.2)
+        Me.Text36.Guid = "a6b6663fe9de4cedad8e0d4ac44f885a"
+        Me.Text36.Name = "Text36"
+        AddHandler Me.Text36.GetValue, New Stimulsoft.Report.Events.StiGetValueEventHandler(AddressOf Me.Text36__GetValue)
+        Me.Text36.Type = Stimulsoft.Report.Components.StiSystemTextType.DataColumn
+        Me.Text36.Border = New Stimulsoft.Base.Drawing.StiBorder(Stimulsoft.Base.Drawing.StiBorderSides.None, System.Drawing.Color.Black, 1.0!, Stimulsoft.Base.Drawing.StiPenStyle.Solid, False, 4, New Stimulsoft.Base.Drawing.StiSolidBrush(System.Drawing.Color.Black))
+        Me.Text36.Brush = New Stimulsoft.Base.Drawing.StiSolidBrush(System.Drawing.Color.Transparent)
+        Me.Text36.Font = New System.Drawing.Font("Arial", 8.25!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
+        Me.Text36.Interaction = Nothing
+        Me.Text36.Margins = New Stimulsoft.Report.Components.StiMargins(0.0!, 0.0!, 0.0!, 0.0!)
+        Me.Text36.TextBrush = New Stimulsoft.Base.Drawing.StiSolidBrush(System.Drawing.Color.Black)
+        Me.Text36.TextOptions = New Stimulsoft.Base.Drawing.StiTextOptions(False, False, False, 0.0!, System.Drawing.Text.HotkeyPrefix.None, System.Drawing.StringTrimming.None)
+        Me.Text37 = New Stimulsoft.Report.Components.StiText()
+        Me.Text37.ClientRectangle = New Stimulsoft.Base.Drawing.RectangleD(0.04, 0.68, 0.52, 0.17)
+        Me.Text37.Guid = "c5961485725f4dc3b7c966024ce134ac"
+        Me.Text37.Name = "Text37"
+        AddHandler Me.Text37.GetValue, New Stimulsoft.Report.Events.StiGetValueEventHandler(AddressOf Me.Text37__GetValue)
+        Me.Text37.Type = Stimulsoft.Report.Components.StiSystemTextType.DataColumn
+        Me.Text37.Border = New Stimulsoft.Base.Drawing.StiBorder(Stimulsoft.Base.Drawing.StiBorderSides.None, System.Drawing.Color.Black, 1.0!, Stimulsoft.Base.Drawing.StiPenStyle.Solid, False, 4, New Stimulsoft.Base.Drawing.StiSolidBrush(System.Drawing.Color.Black))
+        Me.Text37.Brush = New Stimulsoft.Base.Drawing.StiSolidBrush(System.Drawing.Color.Transparent)
+        Me.Text37.Font = New System.Drawing.Font("Arial", 8.25!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
+        Me.Text37.Interaction = Nothing
+        Me.Text37.Margins = New Stimulsoft.Report.Components.StiMargins(0.0!, 0.0!, 0.0!, 0.0!)
+        Me.Text37.TextBrush = New Stimulsoft.Base.Drawing.StiSolidBrush(System.Drawing.Color.Black)
+        Me.Text37.TextOptions = New Stimulsoft.Base.Drawing.StiTextOptions(False, False, False, 0.0!, System.Drawing.Text.HotkeyPrefix.None, System.Drawing.StringTrimming.None)
+        Me.Text39 = New Stimulsoft.Report.Components.StiText()
+        Me.Text39.ClientRectangle = New Stimulsoft.Base.Drawing.RectangleD(0.03, 0.89, 0.54, 0.17)
+        Me.Text39.Guid = "0956392f34384d3ebfe6878e6f3309ca"
+        Me.Text39.Name = "Text39"
+        AddHandler Me.Text39.GetValue, New Stimulsoft.Report.Events.StiGetValueEventHandler(AddressOf Me.Text39__GetValue)
+        Me.Text39.Type = Stimulsoft.Report.Components.StiSystemTextType.DataColumn
+        Me.Text39.Border = New Stimulsoft.Base.Drawing.StiBorder(Stimulsoft.Base.Drawing.StiBorderSides.None, System.Drawing.Color.Black, 1.0!, Stimulsoft.Base.Drawing.StiPenStyle.Solid, False, 4, New Stimulsoft.Base.Drawing.StiSolidBrush(System.Drawing.Color.Black))
+        Me.Text39.Brush = New Stimulsoft.Base.Drawing.StiSolidBrush(System.Drawing.Color.Transparent)
+        Me.Text39.Font = New System.Drawing.Font("Arial", 8.25!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
+        Me.Text39.Interaction = Nothing
+        Me.Text39.Margins = New Stimulsoft.Report.Components.StiMargins(0.0!, 0.0!, 0.0!, 0.0!)
+        Me.Text39.TextBrush = New Stimulsoft.Base.Drawing.StiSolidBrush(System.Drawing.Color.Black)
+        Me.Text39.TextOptions = New Stimulsoft.Base.Drawing.StiTextOptions(False, False, False, 0.0!, System.Drawing.Text.HotkeyPrefix.None, System.Drawing.StringTrimming.None)
+        Me.Text41 = New Stimulsoft.Report.Components.StiText()
+        Me.Text41.ClientRectangle = New Stimulsoft.Base.Drawing.RectangleD(0.03, 1.09, 0.51, 0.2)
+        Me.Text41.Guid = "a757eda9630e4bbebaabc03dbe79553c"
+        Me.Text41.Name = "Text41"
+        AddHandler Me.Text41.GetValue, New Stimulsoft.Report.Events.StiGetValueEventHandler(AddressOf Me.Text41__GetValue)
+        Me.Text41.Type = Stimulsoft.Report.Components.StiSystemTextType.DataColumn
+        Me.Text41.Border = New Stimulsoft.Base.Drawing.StiBorder(Stimulsoft.Base.Drawing.StiBorderSides.None, System.Drawing.Color.Black, 1.0!, Stimulsoft.Base.Drawing.StiPenStyle.Solid, False, 4, New Stimulsoft.Base.Drawing.StiSolidBrush(System.Drawing.Color.Black))
+        Me.Text41.Brush = New Stimulsoft.Base.Drawing.StiSolidBrush(System.Drawing.Color.Transparent)
+        Me.Text41.Font = New System.Drawing.Font("Arial", 8.25!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
+        Me.Text41.Interaction = Nothing
+        Me.Text41.Margins = New Stimulsoft.Report.Components.StiMargins(0.0!, 0.0!, 0.0!, 0.0!)
+        Me.Text41.TextBrush = New Stimulsoft.Base.Drawing.StiSolidBrush(System.Drawing.Color.Black)
+        Me.Text41.TextOptions = New Stimulsoft.Base.Drawing.StiTextOptions(False, False, False, 0.0!, System.Drawing.Text.HotkeyPrefix.None, System.Drawing.StringTrimming.None)
+        Me.Text42 = New Stimulsoft.Report.Components.StiText()
+        Me.Text42.ClientRectangle = New Stimulsoft.Base.Drawing.RectangleD(0.03, 1.27, 0.53, 0.16)
+        Me.Text42.Guid = "79a55ef473d74da3b6d61af6f07c0a1c"
+        Me.Text42.Name = "Text42"
+        AddHandler Me.Text42.GetValue, New Stimulsoft.Report.Events.StiGetValueEventHandler(AddressOf Me.Text42__GetValue)
+        Me.Text42.Type = Stimulsoft.Report.Components.StiSystemTextType.DataColumn
+        Me.Text42.Border = New Stimulsoft.Base.Drawing.StiBorder(Stimulsoft.Base.Drawing.StiBorderSides.None, System.Drawing.Color.Black, 1.0!, Stimulsoft.Base.Drawing.StiPenStyle.Solid, False, 4, New Stimulsoft.Base.Drawing.StiSolidBrush(System.Drawing.Color.Black))
+        Me.Text42.Brush = New Stimulsoft.Base.Drawing.StiSolidBrush(System.Drawing.Color.Transparent)
+        Me.Text42.Font = New System.Drawing.Font("Arial", 8.25!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
+        Me.Text42.Interaction = Nothing
+        Me.Text42.Margins = New Stimulsoft.Report.Components.StiMargins(0.0!, 0.0!, 0.0!, 0.0!)
+        Me.Text42.TextBrush = New Stimulsoft.Base.Drawing.StiSolidBrush(System.Drawing.Color.Black)
+        Me.Text42.TextOptions = New Stimulsoft.Base.Drawing.StiTextOptions(False, False, False, 0.0!, System.Drawing.Text.HotkeyPrefix.None, System.Drawing.StringTrimming.None)
+        Me.Text43 = New Stimulsoft.Report.Components.StiText()
+        Me.Text43.ClientRectangle = New Stimulsoft.Base.Drawing.RectangleD(0.58, 1.08, 2.9, 0.19)
+        Me.Text43.Guid = "ead7010f240b4633b5f88155f4d6ba0f"
+        Me.Text43.Name = "Text43"
+        AddHandler Me.Text43.GetValue, New Stimulsoft.Report.Events.StiGetValueEventHandler(AddressOf Me.Text43__GetValue)
+        Me.Text43.Type = Stimulsoft.Report.Components.StiSystemTextType.DataColumn
+        Me.Text43.Border = New Stimulsoft.Base.Drawing.StiBorder(Stimulsoft.Base.Drawing.StiBorderSides.None, System.Drawing.Color.Black, 1.0!, Stimulsoft.Base.Drawing.StiPenStyle.Solid, False, 4, New Stimulsoft.Base.Drawing.StiSolidBrush(System.Drawing.Color.Black))
+        Me.Text43.Brush = New Stimulsoft.Base.Drawing.StiSolidBrush(System.Drawing.Color.Transparent)
+        Me.Text43.Font = New System.Drawing.Font("Arial", 9.0!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
+        Me.Text43.Interaction = Nothing
+        Me.Text43.Margins = New Stimulsoft.Report.Components.StiMargins(0.0!, 0.0!, 0.0!, 0.0!)
+        Me.Text43.TextBrush = New Stimulsoft.Base.Drawing.StiSolidBrush(System.Drawing.Color.Black)
+        Me.Text43.TextOptions = New Stimulsoft.Base.Drawing.StiTextOptions(False, False, False, 0.0!, System.Drawing.Text.HotkeyPrefix.None, System.Drawing.StringTrimming.None)
+        Me.Text44 = New Stimulsoft.Report.Components.StiText()
+        Me.Text44.ClientRectangle = New Stimulsoft.Base.Drawing.RectangleD(0.57, 1.25, 2.92, 0.19)
+        Me.Text44.Guid = "6c0876ca1fd9430287350434bf432223"
+        Me.Text44.Name = "Text44"
+        AddHandler Me.Text44.GetValue, New Stimulsoft.Report.Events.StiGetValueEventHandler(AddressOf Me.Text44__GetValue)
+        Me.Text44.Type = Stimulsoft.Report.Components.StiSystemTextType.DataColumn
+        Me.Text44.Border = New Stimulsoft.Base.Drawing.StiBorder(Stimulsoft.Base.Drawing.StiBorderSides.None, System.Drawing.Color.Black, 1.0!, Stimulsoft.Base.Drawing.StiPenStyle.Solid, False, 4, New Stimulsoft.Base.Drawing.StiSolidBrush(System.Drawing.Color.Black))
+        Me.Text44.Brush = New Stimulsoft.Base.Drawing.StiSolidBrush(System.Drawing.Color.Transparent)
+        Me.Text44.Font = New System.Drawing.Font("Arial", 9.0!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
+        Me.Text44.Interaction = Nothing
+        Me.Text44.Margins = New Stimulsoft.Report.Components.StiMargins(0.0!, 0.0!, 0.0!, 0.0!)
+        Me.Text44.TextBrush = New Stimulsoft.Base.Drawing.StiSolidBrush(System.Drawing.Color.Black)
+        Me.Text44.TextOptions = New Stimulsoft.Base.Drawing.StiTextOptions(False, False, False, 0.0!, System.Drawing.Text.HotkeyPrefix.None, System.Drawing.StringTrimming.None)
+        Me.Text45 = New Stimulsoft.Report.Components.StiText()
+        Me.Text45.ClientRectangle = New Stimulsoft.Base.Drawing.RectangleD(0.58, 1.45, 2.9, 0.17)
+        Me.Text45.Guid = "c5b1b36c01c345dd93778c9a56972b33"
+        Me.Text45.Name = "Text45"
+        AddHandler Me.Text45.GetValue, New Stimulsoft.Report.Events.StiGetValueEventHandler(AddressOf Me.Text45__GetValue)
+        Me.Text45.Type = Stimulsoft.Report.Components.StiSystemTextType.DataColumn
+        Me.Text45.Border = New Stimulsoft.Base.Drawing.StiBorder(Stimulsoft.Base.Drawing.StiBorderSides.None, System.Drawing.Color.Black, 1.0!, Stimulsoft.Base.Drawing.StiPenStyle.Solid, False, 4, New Stimulsoft.Base.Drawing.StiSolidBrush(System.Drawing.Color.Black))
+        Me.Text45.Brush = New Stimulsoft.Base.Drawing.StiSolidBrush(System.Drawing.Color.Transparent)
+        Me.Text45.Font = New System.Drawing.Font("Arial", 9.0!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
+        Me.Text45.Interaction = Nothing
+        Me.Text45.Margins = New Stimulsoft.Report.Components.StiMargins(0.0!, 0.0!, 0.0!, 0.0!)
+        Me.Text45.TextBrush = New Stimulsoft.Base.Drawing.StiSolidBrush(System.Drawing.Color.Black)
+        Me.Text45.TextOptions = New Stimulsoft.Base.Drawing.StiTextOptions(False, False, False, 0.0!, System.Drawing.Text.HotkeyPrefix.None, System.Drawing.StringTrimming.None)
+        Me.Text1 = New Stimulsoft.Report.Components.StiText()
+        Me.Text1.ClientRectangle = New Stimulsoft.Base.Drawing.RectangleD(0.72, 2.1, 0.8, 0.2)
+        Me.Text1.Guid = "c6c663ae107247189df5c7f911258018"
+        Me.Text1.Name = "Text1"
+        AddHandler Me.Text1.GetValue, New Stimulsoft.Report.Events.StiGetValueEventHandler(AddressOf Me.Text1__GetValue)
+        Me.Text1.Type = Stimulsoft.Report.Components.StiSystemTextType.DataColumn
+        Me.Text1.Border = New Stimulsoft.Base.Drawing.StiBorder(Stimulsoft.Base.Drawing.StiBorderSides.None, System.Drawing.Color.Black, 1.0!, Stimulsoft.Base.Drawing.StiPenStyle.Solid, False, 4, New Stimulsoft.Base.Drawing.StiSolidBrush(System.Drawing.Color.Black))
+        Me.Text1.Brush = New Stimulsoft.Base.Drawing.StiSolidBrush(System.Drawing.Color.Transparent)
+        Me.Text1.Font = New System.Drawing.Font("Arial", 8.25!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
+        Me.Text1.Interaction = Nothing
+        Me.Text1.Margins = New Stimulsoft.Report.Components.StiMargins(0.0!, 0.0!, 0.0!, 0.0!)
+        Me.Text1.TextBrush = New Stimulsoft.Base.Drawing.StiSolidBrush(System.Drawing.Color.Black)
+        Me.Text1.TextOptions = New Stimulsoft.Base.Drawing.StiTextOptions(False, False, False, 0.0!, System.Drawing.Text.HotkeyPrefix.None, System.Drawing.StringTrimming.None)
+        Me.Text47 = New Stimulsoft.Report.Components.StiText()
+        Me.Text47.ClientRectangle = New Stimulsoft.Base.Drawing.RectangleD(0.72, 2.29, 0.75, 0.2)
+        Me.Text47.Guid = "01f45af76562451a887a30cfc2bbccd8"
+        Me.Text47.Name = "Text47"
+        AddHandler Me.Text47.GetValue, New Stimulsoft.Report.Events.StiGetValueEventHandler(AddressOf Me.Text47__GetValue)
+        Me.Text47.Type = Stimulsoft.Report.Components.StiSystemTextType.DataColumn
+        Me.Text47.Border = New Stimulsoft.Base.Drawing.StiBorder(Stimulsoft.Base.Drawing.StiBorderSides.None, System.Drawing.Color.Black, 1.0!, Stimulsoft.Base.Drawing.StiPenStyle.Solid, False, 4, New Stimulsoft.Base.Drawing.StiSolidBrush(System.Drawing.Color.Black))
+        Me.Text47.Brush = New Stimulsoft.Base.Drawing.StiSolidBrush(System.Drawing.Color.Transparent)
+        Me.Text47.Font = New System.Drawing.Font("Arial", 8.25!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
+        Me.Text47.Interaction = Nothing
+        Me.Text47.Margins = New Stimulsoft.Report.Components.StiMargins(0.0!, 0.0!, 0.0!, 0.0!)
+        Me.Text47.TextBrush = New Stimulsoft.Base.Drawing.StiSolidBrush(System.Drawing.Color.Black)
+        Me.Text47.TextOptions = New Stimulsoft.Base.Drawing.StiTextOptions(False, False, False, 0.0!, System.Drawing.Text.HotkeyPrefix.None, System.Drawing.StringTrimming.None)
+        Me.Text25 = New Stimulsoft.Report.Components.StiText()
+        Me.Text25.ClientRectangle = New Stimulsoft.Base.Drawing.RectangleD(0.71, 2.47, 0.75, 0.2)
+        Me.Text25.Guid = "402eb0fe2054486a87bffe8dad048805"
+        Me.Text25.Name = "Text25"
+        AddHandler Me.Text25.GetValue, New Stimulsoft.Report.Events.StiGetValueEventHandler(AddressOf Me.Text25__GetValue)
+        Me.Text25.Type = Stimulsoft.Report.Components.StiSystemTextType.DataColumn
+        Me.Text25.Border = New Stimulsoft.Base.Drawing.StiBorder(Stimulsoft.Base.Drawing.StiBorderSides.None, System.Drawing.Color.Black, 1.0!, Stimulsoft.Base.Drawing.StiPenStyle.Solid, False, 4, New Stimulsoft.Base.Drawing.StiSolidBrush(System.Drawing.Color.Black))
+        Me.Text25.Brush = New Stimulsoft.Base.Drawing.StiSolidBrush(System.Drawing.Color.Transparent)
+        Me.Text25.Font = New System.Drawing.Font("Arial", 8.25!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
+        Me.Text25.Interaction = Nothing
+        Me.Text25.Margins = New Stimulsoft.Report.Components.StiMargins(0.0!, 0.0!, 0.0!, 0.0!)
+        Me.Text25.TextBrush = New Stimulsoft.Base.Drawing.StiSolidBrush(System.Drawing.Color.Black)
+        Me.Text25.TextOptions = New Stimulsoft.Base.Drawing.StiTextOptions(False, False, False, 0.0!, System.Drawing.Text.HotkeyPrefix.None, System.Drawing.StringTrimming.None)
+        Me.Text58 = New Stimulsoft.Report.Components.StiText()
+        Me.Text58.ClientRectangle = New Stimulsoft.Base.Drawing.RectangleD(0.7, 2.66, 1.92, 0.2)
+        Me.Text58.Guid = "e416247c93ba48678255426d66c99e6b"
+        Me.Text58.Name = "Text58"
+        AddHandler Me.Text58.GetValue, New Stimulsoft.Report.Events.StiGetValueEventHandler(AddressOf Me.Text58__GetValue)
+        Me.Text58.Type = Stimulsoft.Report.Components.StiSystemTextType.DataColumn
+        Me.Text58.Border = New Stimulsoft.Base.Drawing.StiBorder(Stimulsoft.Base.Drawing.StiBorderSides.None, System.Drawing.Color.Black, 1.0!, Stimulsoft.Base.Drawing.StiPenStyle.Solid, False, 4, New Stimulsoft.Base.Drawing.StiSolidBrush(System.Drawing.Color.Black))
+        Me.Text58.Brush = New Stimulsoft.Base.Drawing.StiSolidBrush(System.Drawing.Color.Transparent)
+        Me.Text58.Font = New System.Drawing.Font("Arial", 8.25!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
+        Me.Text58.Interaction = Nothing
+        Me.Text58.Margins = New Stimulsoft.Report.Components.StiMargins(0.0!, 0.0!, 0.0!, 0.0!)
+        Me.Text58.TextBrush = New Stimulsoft.Base.Drawing.StiSolidBrush(System.Drawing.Color.Black)
+        Me.Text58.TextOptions = New Stimulsoft.Base.Drawing.StiTextOptions(False, False, False, 0.0!, System.Drawing.Text.HotkeyPrefix.None, System.Drawing.StringTrimming.None)
+        Me.Text59 = New Stimulsoft.Report.Components.StiText()
+        Me.Text59.ClientRectangle = New Stimulsoft.Base.Drawing.RectangleD(0.73, 2.85, 1.92, 0.2)
+        Me.Text59.Guid = "489089ea5edd42e7a72eb1d1ee0e4bb2"
+        Me.Text59.Name = "Text59"
+        AddHandler Me.Text59.GetValue, New Stimulsoft.Report.Events.StiGetValueEventHandler(AddressOf Me.Text59__GetValue)
+        Me.Text59.Type = Stimulsoft.Report.Components.StiSystemTextType.DataColumn
+        Me.Text59.Border = New Stimulsoft.Base.Drawing.StiBorder(Stimulsoft.Base.Drawing.StiBorderSides.None, System.Drawing.Color.Black, 1.0!, Stimulsoft.Base.Drawing.StiPenStyle.Solid, False, 4, New Stimulsoft.Base.Drawing.StiSolidBrush(System.Drawing.Color.Black))
+        Me.Text59.Brush = New Stimulsoft.Base.Drawing.StiSolidBrush(System.Drawing.Color.Transparent)
+        Me.Text59.Font = New System.Drawing.Font("Arial", 8.25!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
+        Me.Text59.Interaction = Nothing
+        Me.Text59.Margins = New Stimulsoft.Report.Components.StiMargins(0.0!, 0.0!, 0.0!, 0.0!)
+        Me.Text59.TextBrush = New Stimulsoft.Base.Drawing.StiSolidBrush(System.Drawing.Color.Black)
+        Me.Text59.TextOptions = New Stimulsoft.Base.Drawing.StiTextOptions(False, False, False, 0.0!, System.Drawing.Text.HotkeyPrefix.None, System.Drawing.StringTrimming.None)
+        Me.Text60 = New Stimulsoft.Report.Components.StiText()
+        Me.Text60.ClientRectangle = New Stimulsoft.Base.Drawing.RectangleD(0.73, 3.04, 1.92, 0.2)
+        Me.Text60.Guid = "04b06d45294347548b6dcace565b8532"
+        Me.Text60.Name = "Text60"
+        AddHandler Me.Text60.GetValue, New Stimulsoft.Report.Events.StiGetValueEventHandler(AddressOf Me.Text60__GetValue)
+        Me.Text60.Type = Stimulsoft.Report.Components.StiSystemTextType.DataColumn
+        Me.Text60.Border = New Stimulsoft.Base.Drawing.StiBorder(Stimulsoft.Base.Drawing.StiBorderSides.None, System.Drawing.Color.Black, 1.0!, Stimulsoft.Base.Drawing.StiPenStyle.Solid, False, 4, New Stimulsoft.Base.Drawing.StiSolidBrush(System.Drawing.Color.Black))
+        Me.Text60.Brush = New Stimulsoft.Base.Drawing.StiSolidBrush(System.Drawing.Color.Transparent)
+        Me.Text60.Font = New System.Drawing.Font("Arial", 8.25!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
+        Me.Text60.Interaction = Nothing
+        Me.Text60.Margins = New Stimulsoft.Report.Components.StiMargins(0.0!, 0.0!, 0.0!, 0.0!)
+        Me.Text60.TextBrush = New Stimulsoft.Base.Drawing.StiSolidBrush(System.Drawing.Color.Black)
+        Me.Text60.TextOptions = New Stimulsoft.Base.Drawing.StiTextOptions(False, False, False, 0.0!, System.Drawing.Text.HotkeyPrefix.None, System.Drawing.StringTrimming.None)
+        Me.Text62 = New Stimulsoft.Report.Components.StiText()
+        Me.Text62.ClientRectangle = New Stimulsoft.Base.Drawing.RectangleD(0.71, 3.24, 1.92, 0.2)
+        Me.Text62.Guid = "66ed596c78d64b06a8c99d67719bf7b9"
+        Me.Text62.Name = "Text62"
+        AddHandler Me.Text62.GetValue, New Stimulsoft.Report.Events.StiGetValueEventHandler(AddressOf Me.Text62__GetValue)
+        Me.Text62.Type = Stimulsoft.Report.Components.StiSystemTextType.DataColumn
+        Me.Text62.Border = New Stimulsoft.Base.Drawing.StiBorder(Stimulsoft.Base.Drawing.StiBorderSides.None, System.Drawing.Color.Black, 1.0!, Stimulsoft.Base.Drawing.StiPenStyle.Solid, False, 4, New Stimulsoft.Base.Drawing.StiSolidBrush(System.Drawing.Color.Black))
+        Me.Text62.Brush = New Stimulsoft.Base.Drawing.StiSolidBrush(System.Drawing.Color.Transparent)
+        Me.Text62.Font = New System.Drawing.Font("Arial", 8.25!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
+        Me.Text62.Interaction = Nothing
+        Me.Text62.Margins = New Stimulsoft.Report.Components.StiMargins(0.0!, 0.0!, 0.0!, 0.0!)
+        Me.Text62.TextBrush = New Stimulsoft.Base.Drawing.StiSolidBrush(System.Drawing.Color.Black)
+        Me.Text62.TextOptions = New Stimulsoft.Base.Drawing.StiTextOptions(False, False, False, 0.0!, System.Drawing.Text.HotkeyPrefix.None, System.Drawing.StringTrimming.None)
+        Me.Text63 = New Stimulsoft.Report.Components.StiText()
+        Me.Text63.ClientRectangle = New Stimulsoft.Base.Drawing.RectangleD(0.7, 3.47, 1.92, 0.2)
+        Me.Text63.Guid = "351e54cae4d94f10a0cc9529cfcf493e"
+        Me.Text63.Name = "Text63"
+        AddHandler Me.Text63.GetValue, New Stimulsoft.Report.Events.StiGetValueEventHandler(AddressOf Me.Text63__GetValue)
+        Me.Text63.Type = Stimulsoft.Report.Components.StiSystemTextType.DataColumn
+        Me.Text63.Border = New Stimulsoft.Base.Drawing.StiBorder(Stimulsoft.Base.Drawing.StiBorderSides.None, System.Drawing.Color.Black, 1.0!, Stimulsoft.Base.Drawing.StiPenStyle.Solid, False, 4, New Stimulsoft.Base.Drawing.StiSolidBrush(System.Drawing.Color.Black))
+        Me.Text63.Brush = New Stimulsoft.Base.Drawing.StiSolidBrush(System.Drawing.Color.Transparent)
+        Me.Text63.Font = New System.Drawing.Font("Arial", 8.25!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
+        Me.Text63.Interaction = Nothing
+        Me.Text63.Margins = New Stimulsoft.Report.Components.StiMargins(0.0!, 0.0!, 0.0!, 0.0!)
+        Me.Text63.TextBrush = New Stimulsoft.Base.Drawing.StiSolidBrush(System.Drawing.Color.Black)
+        Me.Text63.TextOptions = New Stimulsoft.Base.Drawing.StiTextOptions(False, False, False, 0.0!, System.Drawing.Text.HotkeyPrefix.None, System.Drawing.StringTrimming.None)
+        Me.Text64 = New Stimulsoft.Report.Components.StiText()
+        Me.Text64.ClientRectangle = New Stimulsoft.Base.Drawing.RectangleD(0.7, 3.68, 1.92, 0.2)
+        Me.Text64.Guid = "182b9bc2e5084c6abcdaac229849aa53"
+        Me.Text64.Name = "Text64"
+        AddHandler Me.Text64.GetValue, New Stimulsoft.Report.Events.StiGetValueEventHandler(AddressOf Me.Text64__GetValue)
+        Me.Text64.Type = Stimulsoft.Report.Components.StiSystemTextType.DataColumn
+        Me.Text64.Border = New Stimulsoft.Base.Drawing.StiBorder(Stimulsoft.Base.Drawing.StiBorderSides.None, System.Drawing.Color.Black, 1.0!, Stimulsoft.Base.Drawing.StiPenStyle.Solid, False, 4, New Stimulsoft.Base.Drawing.StiSolidBrush(System.Drawing.Color.Black))
+        Me.Text64.Brush = New Stimulsoft.Base.Drawing.StiSolidBrush(System.Drawing.Color.Transparent)
+        Me.Text64.Font = New System.Drawing.Font("Arial", 8.25!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
+        Me.Text64.Interaction = Nothing
+        Me.Text64.Margins = New Stimulsoft.Report.Components.StiMargins(0.0!, 0.0!, 0.0!, 0.0!)
+        Me.Text64.TextBrush = New Stimulsoft.Base.Drawing.StiSolidBrush(System.Drawing.Color.Black)
+        Me.Text64.TextOptions = New Stimulsoft.Base.Drawing.StiTextOptions(False, False, False, 0.0!, System.Drawing.Text.HotkeyPrefix.None, System.Drawing.StringTrimming.None)
+        Me.Text65 = New Stimulsoft.Report.Components.StiText()
+        Me.Text65.ClientRectangle = New Stimulsoft.Base.Drawing.RectangleD(1.09, 3.87, 1.51, 0.2)
+        Me.Text65.Guid = "3aece12efdfe4f2c83644ba3e7c658cd"
+        Me.Text65.Name = "Text65"
+        AddHandler Me.Text65.GetValue, New Stimulsoft.Report.Events.StiGetValueEventHandler(AddressOf Me.Text65__GetValue)
+        Me.Text65.Type = Stimulsoft.Report.Components.StiSystemTextType.DataColumn
+        Me.Text65.Border = New Stimulsoft.Base.Drawing.StiBorder(Stimulsoft.Base.Drawing.StiBorderSides.None, System.Drawing.Color.Black, 1.0!, Stimulsoft.Base.Drawing.StiPenStyle.Solid, False, 4, New Stimulsoft.Base.Drawing.StiSolidBrush(System.Drawing.Color.Black))
+        Me.Text65.Brush = New Stimulsoft.Base.Drawing.StiSolidBrush(System.Drawing.Color.Transparent)
+        Me.Text65.Font = New System.Drawing.Font("Arial", 8.25!, System.Drawing.FontStyle.Bold, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
+        Me.Text65.Interaction = Nothing
+        Me.Text65.Margins = New Stimulsoft.Report.Components.StiMargins(0.0!, 0.0!, 0.0!, 0.0!)
+        Me.Text65.TextBrush = New Stimulsoft.Base.Drawing.StiSolidBrush(System.Drawing.Color.Black)
+        Me.Text65.TextOptions = New Stimulsoft.Base.Drawing.StiTextOptions(False, False, False, 0.0!, System.Drawing.Text.HotkeyPrefix.None, System.Drawing.StringTrimming.None)
+        Me.Text13 = New Stimulsoft.Report.Components.StiText()
+        Me.Text13.ClientRectangle = New Stimulsoft.Base.Drawing.RectangleD(4.06, 2.09, 0.94, 0.2)
+        Me.Text13.Guid = "90ef220c5e734528937680c3c93136ad"
+        Me.Text13.HorAlignment = Stimulsoft.Base.Drawing.StiTextHorAlignment.Right
+        Me.Text13.Name = "Text13"
+        AddHandler Me.Text13.GetValue, New Stimulsoft.Report.Events.StiGetValueEventHandler(AddressOf Me.Text13__GetValue)
+        Me.Text13.Type = Stimulsoft.Report.Components.StiSystemTextType.SystemVariables
+        Me.Text13.Border = New Stimulsoft.Base.Drawing.StiBorder(Stimulsoft.Base.Drawing.StiBorderSides.None, System.Drawing.Color.Black, 1.0!, Stimulsoft.Base.Drawing.StiPenStyle.Solid, False, 4, New Stimulsoft.Base.Drawing.StiSolidBrush(System.Drawing.Color.Black))
+        Me.Text13.Brush = New Stimulsoft.Base.Drawing.StiSolidBrush(System.Drawing.Color.Transparent)
+        Me.Text13.Font = New System.Drawing.Font("Arial", 8.25!, System.Drawing.FontStyle.Bold, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
+        Me.Text13.Interaction = Nothing
+        Me.Text13.Margins = New Stimulsoft.Report.Components.StiMargins(0.0!, 0.0!, 0.0!, 0.0!)
+        Me.Text13.TextBrush = New Stimulsoft.Base.Drawing.StiSolidBrush(System.Drawing.Color.Black)
+        Me.Text13.TextFormat = New Stimulsoft.Report.Components.TextFormats.StiNumberFormatService(1, ".", 2, ",", 3, True, False, " ")
+        Me.Text13.TextOptions = New Stimulsoft.Base.Drawing.StiTextOptions(False, False, False, 0.0!, System.Drawing.Text.HotkeyPrefix.None, System.Drawing.StringTrimming.None)
+        Me.Text52 = New Stimulsoft.Report.Components.StiText()
+        Me.Text52.ClientRectangle = New Stimulsoft.Base.Drawing.RectangleD(4.06, 2.31, 0.94, 0.18)
+        Me.Text52.Guid = "96342b000e8248ef99988aa8bd8303cb"
+        Me.Text52.HorAlignment = Stimulsoft.Base.Drawing.StiTextHorAlignment.Right
+        Me.Text52.Name = "Text52"
+        AddHandler Me.Text52.GetValue, New Stimulsoft.Report.Events.StiGetValueEventHandler(AddressOf Me.Text52__GetValue)
+        Me.Text52.Type = Stimulsoft.Report.Components.StiSystemTextType.SystemVariables
+        Me.Text52.Border = New Stimulsoft.Base.Drawing.StiBorder(Stimulsoft.Base.Drawing.StiBorderSides.None, System.Drawing.Color.Black, 1.0!, Stimulsoft.Base.Drawing.StiPenStyle.Solid, False, 4, New Stimulsoft.Base.Drawing.StiSolidBrush(System.Drawing.Color.Black))
+        Me.Text52.Brush = New Stimulsoft.Base.Drawing.StiSolidBrush(System.Drawing.Color.Transparent)
+        Me.Text52.Font = New System.Drawing.Font("Arial", 8.25!, System.Drawing.FontStyle.Bold, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
+        Me.Text52.Interaction = Nothing
+        Me.Text52.Margins = New Stimulsoft.Report.Components.StiMargins(0.0!, 0.0!, 0.0!, 0.0!)
+        Me.Text52.TextBrush = New Stimulsoft.Base.Drawing.StiSolidBrush(System.Drawing.Color.Black)
+        Me.Text52.TextFormat = New Stimulsoft.Report.Components.TextFormats.StiNumberFormatService(1, ".", 2, ",", 3, True, False, " ")
+        Me.Text52.TextOptions = New Stimulsoft.Base.Drawing.StiTextOptions(False, False, False, 0.0!, System.Drawing.Text.HotkeyPrefix.None, System.Drawing.StringTrimming.None)
+        Me.Text53 = New Stimulsoft.Report.Components.StiText()
+        Me.Text53.ClientRectangle = New Stimulsoft.Base.Drawing.RectangleD(2.73, 3.03, 0.94, 0.2)
+        Me.Text53.Guid = "67f63937dd8646f3b4094e3ca56b7e3e"
+        Me.Text53.HorAlignment = Stimulsoft.Base.Drawing.StiTextHorAlignment.Right
+        Me.Text53.Name = "Text53"
+        AddHandler Me.Text53.GetValue, New Stimulsoft.Report.Events.StiGetValueEventHandler(AddressOf Me.Text53__GetValue)
+        Me.Text53.Type = Stimulsoft.Report.Components.StiSystemTextType.DataColumn
+        Me.Text53.Border = New Stimulsoft.Base.Drawing.StiBorder(Stimulsoft.Base.Drawing.StiBorderSides.None, System.Drawing.Color.Black, 1.0!, Stimulsoft.Base.Drawing.StiPenStyle.Solid, False, 4, New Stimulsoft.Base.Drawing.StiSolidBrush(System.Drawing.Color.Black))
+        Me.Text53.Brush = New Stimulsoft.Base.Drawing.StiSolidBrush(System.Drawing.Color.Transparent)
+        Me.Text53.Font = New System.Drawing.Font("Arial", 8.25!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
+        Me.Text53.Interaction = Nothing
+        Me.Text53.Margins = New Stimulsoft.Report.Components.StiMargins(0.0!, 0.0!, 0.0!, 0.0!)
+        Me.Text53.TextBrush = New Stimulsoft.Base.Drawing.StiSolidBrush(System.Drawing.Color.Black)
+        Me.Text53.TextFormat = New Stimulsoft.Report.Components.TextFormats.StiPercentageFormatService(0, 0, ".", 2, ",", 3, "%", False, False, " ")
+        Me.Text53.TextOptions = New Stimulsoft.Base.Drawing.StiTextOptions(False, False, False, 0.0!, System.Drawing.Text.HotkeyPrefix.None, System.Drawing.StringTrimming.None)
+        Me.Text54 = New Stimulsoft.Report.Components.StiText()
+        Me.Text54.ClientRectangle = New Stimulsoft.Base.Drawing.RectangleD(2.73, 3.26, 0.94, 0.2)
+        Me.Text54.Guid = "23e47d3673bd485287bd41c2e8fb966b"
+        Me.Text54.HorAlignment = Stimulsoft.Base.Drawing.StiTextHorAlignment.Right
+        Me.Text54.Name = "Text54"
+        AddHandler Me.Text54.GetValue, New Stimulsoft.Report.Events.StiGetValueEventHandler(AddressOf Me.Text54__GetValue)
+        Me.Text54.Type = Stimulsoft.Report.Components.StiSystemTextType.DataColumn
+        Me.Text54.Border = New Stimulsoft.Base.Drawing.StiBorder(Stimulsoft.Base.Drawing.StiBorderSides.None, System.Drawing.Color.Black, 1.0!, Stimulsoft.Base.Drawing.StiPenStyle.Solid, False, 4, New Stimulsoft.Base.Drawing.StiSolidBrush(System.Drawing.Color.Black))
+        Me.Text54.Brush = New Stimulsoft.Base.Drawing.StiSolidBrush(System.Drawing.Color.Transparent)
+        Me.Text54.Font = New System.Drawing.Font("Arial", 8.25!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
+        Me.Text54.Interaction = Nothing
+        Me.Text54.Margins = New Stimulsoft.Report.Components.StiMargins(0.0!, 0.0!, 0.0!, 0.0!)
+        Me.Text54.TextBrush = New Stimulsoft.Base.Drawing.StiSolidBrush(System.Drawing.Color.Black)
+        Me.Text54.TextFormat = New Stimulsoft.Report.Components.TextFormats.StiPercentageFormatService(0, 0, ".", 2, ",", 3, "%", False, False, " ")
+        Me.Text54.TextOptions = New Stimulsoft.Base.Drawing.StiTextOptions(False, False, False, 0.0!, System.Drawing.Text.HotkeyPrefix.None, System.Drawing.StringTrimming.None)
+        Me.Text56 = New Stimulsoft.Report.Components.StiText()
+        Me.Text56.ClientRectangle = New Stimulsoft.Base.Drawing.RectangleD(2.73, 2.65, 0.94, 0.2)
+        Me.Text56.Guid = "99a39b42ff714e70bd4857f5d9326ace"
+        Me.Text56.HorAlignment = Stimulsoft.Base.Drawing.StiTextHorAlignment.Right
+        Me.Text56.Name = "Text56"
+        AddHandler Me.Text56.GetValue, New Stimulsoft.Report.Events.StiGetValueEventHandler(AddressOf Me.Text56__GetValue)
+        Me.Text56.Type = Stimulsoft.Report.Components.StiSystemTextType.SystemVariables
+        Me.Text56.Border = New Stimulsoft.Base.Drawing.StiBorder(Stimulsoft.Base.Drawing.StiBorderSides.None, System.Drawing.Color.Black, 1.0!, Stimulsoft.Base.Drawing.StiPenStyle.Solid, False, 4, New Stimulsoft.Base.Drawing.StiSolidBrush(System.Drawing.Color.Black))
+        Me.Text56.Brush = New Stimulsoft.Base.Drawing.StiSolidBrush(System.Drawing.Color.Transparent)
+        Me.Text56.Font = New System.Drawing.Font("Arial", 8.25!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
+        Me.Text56.Interaction = Nothing
+        Me.Text56.Margins = New Stimulsoft.Report.Components.StiMargins(0.0!, 0.0!, 0.0!, 0.0!)
+        Me.Text56.TextBrush = New Stimulsoft.Base.Drawing.StiSolidBrush(System.Drawing.Color.Black)
+        Me.Text56.TextFormat = New Stimulsoft.Report.Components.TextFormats.StiPercentageFormatService(0, 0, ".", 2, ",", 3, "%", False, False, " ")
+        Me.Text56.TextOptions = New Stimulsoft.Base.Drawing.StiTextOptions(False, False, False, 0.0!, System.Drawing.Text.HotkeyPrefix.None, System.Drawing.StringTrimming.None)
+        Me.Text57 = New Stimulsoft.Report.Components.StiText()
+        Me.Text57.ClientRectangle = New Stimulsoft.Base.Drawing.RectangleD(2.73, 2.28, 0.94, 0.2)
+        Me.Text57.Guid = "71b28d603f21406e8f1e10f78f7da6ac"
+        Me.Text57.HorAlignment = Stimulsoft.Base.Drawing.StiTextHorAlignment.Right
+        Me.Text57.Name = "Text57"
+        AddHandler Me.Text57.GetValue, New Stimulsoft.Report.Events.StiGetValueEventHandler(AddressOf Me.Text57__GetValue)
+        Me.Text57.Type = Stimulsoft.Report.Components.StiSystemTextType.DataColumn
+        Me.Text57.Border = New Stimulsoft.Base.Drawing.StiBorder(Stimulsoft.Base.Drawing.StiBorderSides.None, System.Drawing.Color.Black, 1.0!, Stimulsoft.Base.Drawing.StiPenStyle.Solid, False, 4, New Stimulsoft.Base.Drawing.StiSolidBrush(System.Drawing.Color.Black))
+        Me.Text57.Brush = New Stimulsoft.Base.Drawing.StiSolidBrush(System.Drawing.Color.Transparent)
+        Me.Text57.Font = New System.Drawing.Font("Arial", 8.25!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
+        Me.Text57.Interaction = Nothing
+        Me.Text57.Margins = New Stimulsoft.Report.Components.StiMargins(0.0!, 0.0!, 0.0!, 0.0!)
+        Me.Text57.TextBrush = New Stimulsoft.Base.Drawing.StiSolidBrush(System.Drawing.Color.Black)
+        Me.Text57.TextFormat = New Stimulsoft.Report.Components.TextFormats.StiPercentageFormatService(0, 0, ".", 2, " ", 3, "%", False, False, " ")
+        Me.Text57.TextOptions = New Stimulsoft.Base.Drawing.StiTextOptions(False, False, False, 0.0!, System.Drawing.Text.HotkeyPrefix.None, System.Drawing.StringTrimming.None)
+        Me.Text67 = New Stimulsoft.Report.Components.StiText()
+        Me.Text67.ClientRectangle = New Stimulsoft.Base.Drawing.RectangleD(3.75, 3.88, 1.25, 0.18)
+        Me.Text67.Guid = "4a649e8146ca45e59c5176e7952c368c"
+        Me.Text67.HorAlignment = Stimulsoft.Base.Drawing.StiTextHorAlignment.Right
+        Me.Text67.Name = "Text67"
+        AddHandler Me.Text67.GetValue, New Stimulsoft.Report.Events.StiGetValueEventHandler(AddressOf Me.Text67__GetValue)
+        Me.Text67.Type = Stimulsoft.Report.Components.StiSystemTextType.SystemVariables
+        Me.Text67.Border = New Stimulsoft.Base.Drawing.StiBorder(Stimulsoft.Base.Drawing.StiBorderSides.None, System.Drawing.Color.Black, 1.0!, Stimulsoft.Base.Drawing.StiPenStyle.Solid, False, 4, New Stimulsoft.Base.Drawing.StiSolidBrush(System.Drawing.Color.Black))
+        Me.Text67.Brush = New Stimulsoft.Base.Drawing.StiSolidBrush(System.Drawing.Color.Transparent)
+        Me.Text67.Font = New System.Drawing.Font("Arial", 9.0!, System.Drawing.FontStyle.Bold, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
+        Me.Text67.Interaction = Nothing
+        Me.Text67.Margins = New Stimulsoft.Report.Components.StiMargins(0.0!, 0.0!, 0.0!, 0.0!)
+        Me.Text67.TextBrush = New Stimulsoft.Base.Drawing.StiSolidBrush(System.Drawing.Color.Black)
+        Me.Text67.TextFormat = New Stimulsoft.Report.Components.TextFormats.StiNumberFormatService(1, ".", 2, ",", 3, True, False, " ")
+        Me.Text67.TextOptions = New Stimulsoft.Base.Drawing.StiTextOptions(False, False, False, 0.0!, System.Drawing.Text.HotkeyPrefix.None, System.Drawing.StringTrimming.None)
+        Me.Text68 = New Stimulsoft.Report.Components.StiText()
+        Me.Text68.ClientRectangle = New Stimulsoft.Base.Drawing.RectangleD(3.77, 2.48, 1.23, 0.18)
+        Me.Text68.Guid = "9770b6f1f4f04cbe994d87fa1c764090"
+        Me.Text68.HorAlignment = Stimulsoft.Base.Drawing.StiTextHorAlignment.Right
+        Me.Text68.Name = "Text68"
+        AddHandler Me.Text68.GetValue, New Stimulsoft.Report.Events.StiGetValueEventHandler(AddressOf Me.Text68__GetValue)
+        Me.Text68.Type = Stimulsoft.Report.Components.StiSystemTextType.SystemVariables
+        Me.Text68.Border = New Stimulsoft.Base.Drawing.StiBorder(Stimulsoft.Base.Drawing.StiBorderSides.None, System.Drawing.Color.Black, 1.0!, Stimulsoft.Base.Drawing.StiPenStyle.Solid, False, 4, New Stimulsoft.Base.Drawing.StiSolidBrush(System.Drawing.Color.Black))
+        Me.Text68.Brush = New Stimulsoft.Base.Drawing.StiSolidBrush(System.Drawing.Color.Transparent)
+        Me.Text68.Font = New System.Drawing.Font("Arial", 8.25!, System.Drawing.FontStyle.Bold, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
+        Me.Text68.Interaction = Nothing
+        Me.Text68.Margins = New Stimulsoft.Report.Components.StiMargins(0.0!, 0.0!, 0.0!, 0.0!)
+        Me.Text68.TextBrush = New Stimulsoft.Base.Drawing.StiSolidBrush(System.Drawing.Color.Black)
+        Me.Text68.TextFormat = New Stimulsoft.Report.Components.TextFormats.StiNumberFormatService(1, ".", 2, ",", 3, True, False, " ")
+        Me.Text68.TextOptions = New Stimulsoft.Base.Drawing.StiTextOptions(False, False, False, 0.0!, System.Drawing.Text.HotkeyPrefix.None, System.Drawing.StringTrimming.None)
+        Me.Text69 = New Stimulsoft.Report.Components.StiText()
+        Me.Text69.ClientRectangle = New Stimulsoft.Base.Drawing.RectangleD(3.77, 2.65, 1.23, 0.18)
+        Me.Text69.Guid = "098242b2f9c949718d31ad540d053c1d"
+        Me.Text69.HorAlignment = Stimulsoft.Base.Drawing.StiTextHorAlignment.Right
+        Me.Text69.Name = "Text69"
+        AddHandler Me.Text69.GetValue, New Stimulsoft.Report.Events.StiGetValueEventHandler(AddressOf Me.Text69__GetValue)
+        Me.Text69.Type = Stimulsoft.Report.Components.StiSystemTextType.SystemVariables
+        Me.Text69.Border = New Stimulsoft.Base.Drawing.StiBorder(Stimulsoft.Base.Drawing.StiBorderSides.None, System.Drawing.Color.Black, 1.0!, Stimulsoft.Base.Drawing.StiPenStyle.Solid, False, 4, New Stimulsoft.Base.Drawing.StiSolidBrush(System.Drawing.Color.Black))
+        Me.Text69.Brush = New Stimulsoft.Base.Drawing.StiSolidBrush(System.Drawing.Color.Transparent)
+        Me.Text69.Font = New System.Drawing.Font("Arial", 8.25!, System.Drawing.FontStyle.Bold, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
+        Me.Text69.Interaction = Nothing
+        Me.Text69.Margins = New Stimulsoft.Report.Components.StiMargins(0.0!, 0.0!, 0.0!, 0.0!)
+        Me.Text69.TextBrush = New Stimulsoft.Base.Drawing.StiSolidBrush(System.Drawing.Color.Black)
+        Me.Text69.TextFormat = New Stimulsoft.Report.Components.TextFormats.StiNumberFormatService(1, ".", 2, ",", 3, True, False, " ")
+        Me.Text69.TextOptions = New Stimulsoft.Base.Drawing.StiTextOptions(False, False, False, 0.0!, System.Drawing.Text.HotkeyPrefix.None, System.Drawing.StringTrimming.None)
+        Me.Text71 = New Stimulsoft.Report.Components.StiText()
+        Me.Text71.ClientRectangle = New Stimulsoft.Base.Drawing.RectangleD(3.77, 2.87, 1.23, 0.18)
+        Me.Text71.Guid = "537c9246d90a4452b81eaea4726130d1"
+        Me.Text71.HorAlignment = Stimulsoft.Base.Drawing.StiTextHorAlignment.Right
+        Me.Text71.Name = "Text71"
+        AddHandler Me.Text71.GetValue, New Stimulsoft.Report.Events.StiGetValueEventHandler(AddressOf Me.Text71__GetValue)
+        Me.Text71.Type = Stimulsoft.Report.Components.StiSystemTextType.DataColumn
+        Me.Text71.Border = New Stimulsoft.Base.Drawing.StiBorder(Stimulsoft.Base.Drawing.StiBorderSides.None, System.Drawing.Color.Black, 1.0!, Stimulsoft.Base.Drawing.StiPenStyle.Solid, False, 4, New Stimulsoft.Base.Drawing.StiSolidBrush(System.Drawing.Color.Black))
+        Me.Text71.Brush = New Stimulsoft.Base.Drawing.StiSolidBrush(System.Drawing.Color.Transparent)
+        Me.Text71.Font = New System.Drawing.Font("Arial", 8.25!, System.Drawing.FontStyle.Bold, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
+        Me.Text71.Interaction = Nothing
+        Me.Text71.Margins = New Stimulsoft.Report.Components.StiMargins(0.0!, 0.0!, 0.0!, 0.0!)
+        Me.Text71.TextBrush = New Stimulsoft.Base.Drawing.StiSolidBrush(System.Drawing.Color.Black)
+        Me.Text71.TextFormat = New Stimulsoft.Report.Components.TextFormats.StiNumberFormatService(1, ".", 2, ",", 3, True, False, " ")
+        Me.Text71.TextOptions = New Stimulsoft.Base.Drawing.StiTextOptions(False, False, False, 0.0!, System.Drawing.Text.HotkeyPrefix.None, System.Drawing.StringTrimming.None)
+        Me.Text72 = New Stimulsoft.Report.Components.StiText()
+        Me.Text72.ClientRectangle = New Stimulsoft.Base.Drawing.RectangleD(3.77, 3.06, 1.23, 0.18)
+        Me.Text72.Guid = "bef4059157864b209a50ffba5defb6b8"
+        Me.Text72.HorAlignment = Stimulsoft.Base.Drawing.StiTextHorAlignment.Right
+        Me.Text72.Name = "Text72"
+        AddHandler Me.Text72.GetValue, New Stimulsoft.Report.Events.StiGetValueEventHandler(AddressOf Me.Text72__GetValue)
+        Me.Text72.Type = Stimulsoft.Report.Components.StiSystemTextType.SystemVariables
+        Me.Text72.Border = New Stimulsoft.Base.Drawing.StiBorder(Stimulsoft.Base.Drawing.StiBorderSides.None, System.Drawing.Color.Black, 1.0!, Stimulsoft.Base.Drawing.StiPenStyle.Solid, False, 4, New Stimulsoft.Base.Drawing.StiSolidBrush(System.Drawing.Color.Black))
+        Me.Text72.Brush = New Stimulsoft.Base.Drawing.StiSolidBrush(System.Drawing.Color.Transparent)
+        Me.Text72.Font = New System.Drawing.Font("Arial", 8.25!, System.Drawing.FontStyle.Bold, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
+        Me.Text72.Interaction = Nothing
+        Me.Text72.Margins = New Stimulsoft.Report.Components.StiMargins(0.0!, 0.0!, 0.0!, 0.0!)
+        Me.Text72.TextBrush = New Stimulsoft.Base.Drawing.StiSolidBrush(System.Drawing.Color.Black)
+        Me.Text72.TextFormat = New Stimulsoft.Report.Components.TextFormats.StiNumberFormatService(1, ".", 2, ",", 3, True, False, " ")
+        Me.Text72.TextOptions = New Stimulsoft.Base.Drawing.StiTextOptions(False, False, False, 0.0!, System.Drawing.Text.HotkeyPrefix.None, System.Drawing.StringTrimming.None)
+        Me.Text73 = New Stimulsoft.Report.Components.StiText()
+        Me.Text73.ClientRectangle = New Stimulsoft.Base.Drawing.RectangleD(3.77, 3.27, 1.23, 0.18)
+        Me.Text73.Guid = "4c44144c18e540b7bcf411e8bc1faa93"
+        InitializeComponent2()
+    End Sub
+#End Region
+
+End Class
