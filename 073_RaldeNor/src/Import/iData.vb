@@ -1,5 +1,5 @@
 Imports RaldeNor.DB
-Imports RaldeNor.Model
+Imports RaldeNor.Import.Model
 Imports System.Data.SqlClient
 Namespace Import
 
