@@ -151,7 +151,7 @@ Namespace Conventie
           InvokeAction(AddressOf onDecodarePornita, New CriptareArgs(m_FisierSursa, m_FisierDestinatie, _tip))
 
           .Priority = Threading.ThreadPriority.Lowest
-          .Start(m_Chunk)
+          .Start()
         End With
       End Sub
       Public Sub Oprire()
@@ -195,7 +195,7 @@ Namespace Conventie
             Return -16
           End If
 
-          If LOF(1) - i >= m_Chunk Then
+          If LOF(1) - i + 1 >= m_Chunk Then
             sStr = InputString(1, iLen)
             i = i + iLen
             Seek(1, i)
