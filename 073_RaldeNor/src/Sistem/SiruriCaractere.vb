@@ -15,10 +15,17 @@ Namespace Sistem
             l_bytAsciiByte = New Byte(0) {}
             l_bytAsciiByte(0) = CType(p_intByte, Byte)
 
-            ' The byte is decoded with the machine's default ANSI code page, so the character
-            ' returned depends on system settings.
-            Return System.Text.Encoding.GetEncoding( _
-                System.Text.Encoding.Default.WindowsCodePage).GetString(l_bytAsciiByte)
+            ' The byte is decoded with the ANSI code page of the VB file calls (CodPaginaAnsi), so
+            ' the character returned depends on system settings.
+            Return CodPaginaAnsi().GetString(l_bytAsciiByte)
+        End Function
+
+        ' The single-byte code page FileOpen/InputString/FilePut use: the machine's default ANSI
+        ' one, or, where that is not single-byte (Mono under a UTF-8 locale), the current
+        ' culture's ANSI code page, which is the one Mono's VB file calls use.
+        Private Shared Function CodPaginaAnsi() As System.Text.Encoding
+            If System.Text.Encoding.Default.IsSingleByte Then Return System.Text.Encoding.GetEncoding(System.Text.Encoding.Default.WindowsCodePage)
+            Return System.Text.Encoding.GetEncoding(Globalization.CultureInfo.CurrentCulture.TextInfo.ANSICodePage)
         End Function
 
         Overloads Shared Function Asc(ByVal p_strChar As String) As Integer
@@ -34,10 +41,9 @@ Namespace Sistem
             l_achrChars = New Char(0) {}
             l_achrChars(0) = System.Convert.ToChar(p_strChar)
 
-            l_bytAsciiByte = System.Text.Encoding.GetEncoding( _
-                System.Text.Encoding.Default.WindowsCodePage).GetBytes(l_achrChars)
+            l_bytAsciiByte = CodPaginaAnsi().GetBytes(l_achrChars)
 
-            ' Returns the first byte of the character as encoded in the default ANSI code page.
+            ' Returns the first byte of the character as encoded in that same ANSI code page.
             Return CType(l_bytAsciiByte(0), Integer)
         End Function
 
