@@ -14,12 +14,12 @@ Module Module1
             Else
                 If System.IO.File.Exists(Application.StartupPath & "\" & args(1)) = True Then
                     Call System.Threading.Thread.Sleep(3500)
-                    If fnProcessIsRun(args(1)) = True Then
+                    If fnProcessIsRun(System.IO.Path.GetFileNameWithoutExtension(args(1))) = True Then
                     Else
                         Try
                             Dim tProcess As New Process
                             With tProcess.StartInfo
-                                .FileName = args(1)
+                                .FileName = Application.StartupPath & "\" & args(1)
                                 .UseShellExecute = False
                                 .WindowStyle = ProcessWindowStyle.Hidden
                                 .Arguments = "/S"
@@ -44,7 +44,7 @@ Module Module1
             Else
                 Dim tProcess As New Process
                 With tProcess.StartInfo
-                    .FileName = args(2) & ".EXE"
+                    .FileName = Application.StartupPath & "\" & args(2) & ".EXE"
                     .UseShellExecute = False
                     .WindowStyle = ProcessWindowStyle.Normal
                     .WorkingDirectory = Application.StartupPath
@@ -64,10 +64,14 @@ Module Module1
             Dim tP As Process
             fnProcessIsRun = False
             For Each tP In System.Diagnostics.Process.GetProcesses()
-                If tP.ProcessName.ToLower = n.ToLower Then
-                    fnProcessIsRun = True
-                    Exit For
-                End If
+                Try
+                    If tP.ProcessName.ToLower = n.ToLower Then
+                        fnProcessIsRun = True
+                        Exit For
+                    End If
+                Catch ex As InvalidOperationException
+                    ' Under Mono the name is read only here, and a process that ended since the list was taken has none.
+                End Try
             Next
         End While
     End Function
