@@ -769,6 +769,7 @@ Public Class Lista_stoc
         Me.Data1.ClientRectangle = New Stimulsoft.Base.Drawing.RectangleD(0.0R, 3.55R, 7.79R, 0.2R)
         Me.Data1.DataSourceName = "stoc"
         Me.Data1.Name = "Data1"
+        AddHandler Me.Data1.GetFilter, New Stimulsoft.Report.Events.StiFilterEventHandler(AddressOf Me.Data1__GetFilter)
         Me.Data1.Sort = New String() {"ASC", "ID_GEST", "ASC", "CONT_PROD", "ASC", "DENUMIRE"}
         Me.Data1.Border = New Stimulsoft.Base.Drawing.StiBorder(Stimulsoft.Base.Drawing.StiBorderSides.None, System.Drawing.Color.Black, 1.0R, Stimulsoft.Base.Drawing.StiPenStyle.Solid, False, 4, New Stimulsoft.Base.Drawing.StiSolidBrush(System.Drawing.Color.Black))
         Me.Data1.Brush = New Stimulsoft.Base.Drawing.StiSolidBrush(System.Drawing.Color.Transparent)

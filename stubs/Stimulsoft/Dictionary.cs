@@ -25,13 +25,18 @@ namespace Stimulsoft.Report.Dictionary
 
     public partial class StiVariable
     {
-        public StiVariable(string category, string name, string alias, string description, Type type)
+        /// <summary>The three flags are stored as given (the first is True only on the entries that name a category).</summary>
+        public StiVariable(string category, string name, string alias, string description, Type type, string value, bool flag1, bool flag2, bool flag3)
         {
             Category = category;
             Name = name;
             Alias = alias;
             Description = description;
             Type = type;
+            Value = value;
+            Flag1 = flag1;
+            Flag2 = flag2;
+            Flag3 = flag3;
         }
 
         public string Category { get; set; }
@@ -39,6 +44,10 @@ namespace Stimulsoft.Report.Dictionary
         public string Alias { get; set; }
         public string Description { get; set; }
         public Type Type { get; set; }
+        public string Value { get; set; }
+        public bool Flag1 { get; set; }
+        public bool Flag2 { get; set; }
+        public bool Flag3 { get; set; }
     }
 
     public partial class StiVariablesCollection : CollectionBase
