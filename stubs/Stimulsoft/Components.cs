@@ -57,14 +57,14 @@ namespace Stimulsoft.Report.Components
     {
         private StiComponentsCollection components;
 
-        public StiContainer() { components = new StiComponentsCollection(this); }
+        public StiContainer() { components = new StiComponentsCollection(); }
 
         public StiComponentsCollection Components { get { return components; } }
 
         /// <summary>Every component inside, nested ones included.</summary>
         public StiComponentsCollection GetComponents()
         {
-            var all = new StiComponentsCollection(null);
+            var all = new StiComponentsCollection();
             Collect(this, all);
             return all;
         }
@@ -82,32 +82,15 @@ namespace Stimulsoft.Report.Components
         internal override StiComponent MakeCopy()
         {
             var copy = (StiContainer)base.MakeCopy();
-            copy.components = new StiComponentsCollection(copy);
+            copy.components = new StiComponentsCollection();
             return copy;
         }
     }
 
     public partial class StiComponentsCollection : CollectionBase
     {
-        private readonly StiContainer owner;
-
-        public StiComponentsCollection() { }
-        internal StiComponentsCollection(StiContainer owner) { this.owner = owner; }
-
-        public StiComponent this[int index] { get { return (StiComponent)List[index]; } }
-        public StiComponent this[string name]
-        {
-            get
-            {
-                foreach (StiComponent c in List) if (c.Name == name) return c;
-                return null;
-            }
-        }
         public int Add(StiComponent component) { return List.Add(component); }
         public void AddRange(StiComponent[] components) { foreach (var c in components) Add(c); }
-        public bool Contains(StiComponent component) { return List.Contains(component); }
-        public int IndexOf(StiComponent component) { return List.IndexOf(component); }
-        public void Remove(StiComponent component) { List.Remove(component); }
     }
 
     /// <summary>A page of the report; the rendered pages are StiPage copies too.</summary>
@@ -117,11 +100,6 @@ namespace Stimulsoft.Report.Components
 
     public partial class StiPagesCollection : CollectionBase
     {
-        private readonly StiReport report;
-
-        public StiPagesCollection() { }
-        public StiPagesCollection(StiReport report) { this.report = report; }
-
         public StiPage this[int index] { get { return (StiPage)List[index]; } }
         /// <summary>The pages, indexed as the reports read them (RenderedPages.Items(i)).</summary>
         public StiPagesCollection Items { get { return this; } }
@@ -184,15 +162,6 @@ namespace Stimulsoft.Report.Components
         public string[] Sort { get; set; }
         public bool FilterOn { get; set; }
         public event Stimulsoft.Report.Events.StiFilterEventHandler GetFilter;
-
-        public Stimulsoft.Report.Dictionary.StiDataSource DataSource
-        {
-            get
-            {
-                var report = Report;
-                return report == null || DataSourceName == null ? null : report.Dictionary.DataSources[DataSourceName];
-            }
-        }
 
         /// <summary>True when the row prints: no filter hooked, FilterOn off, or the filter says so.</summary>
         internal bool InvokeGetFilter()

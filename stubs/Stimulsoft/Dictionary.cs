@@ -9,15 +9,13 @@ namespace Stimulsoft.Report.Dictionary
     /// <summary>The report's variables, data sources and relations.</summary>
     public partial class StiDictionary
     {
-        public StiDictionary(StiReport report)
+        internal StiDictionary()
         {
-            Report = report;
             Variables = new StiVariablesCollection();
             DataSources = new StiDataSourcesCollection(this);
             Relations = new StiDataRelationsCollection();
         }
 
-        public StiReport Report { get; private set; }
         public StiVariablesCollection Variables { get; private set; }
         public StiDataSourcesCollection DataSources { get; private set; }
         public StiDataRelationsCollection Relations { get; private set; }
@@ -52,7 +50,6 @@ namespace Stimulsoft.Report.Dictionary
 
     public partial class StiVariablesCollection : CollectionBase
     {
-        public StiVariable this[int index] { get { return (StiVariable)List[index]; } }
         public int Add(StiVariable variable) { return List.Add(variable); }
     }
 
@@ -74,7 +71,6 @@ namespace Stimulsoft.Report.Dictionary
 
     public partial class StiDataColumnsCollection : CollectionBase
     {
-        public StiDataColumn this[int index] { get { return (StiDataColumn)List[index]; } }
         public StiDataColumn this[string name]
         {
             get
@@ -213,10 +209,8 @@ namespace Stimulsoft.Report.Dictionary
     {
         private readonly StiDictionary dictionary;
 
-        public StiDataSourcesCollection() { }
         internal StiDataSourcesCollection(StiDictionary dictionary) { this.dictionary = dictionary; }
 
-        public StiDataSource this[int index] { get { return (StiDataSource)List[index]; } }
         public StiDataSource this[string name]
         {
             get
@@ -270,7 +264,6 @@ namespace Stimulsoft.Report.Dictionary
 
     public partial class StiDataRelationsCollection : CollectionBase
     {
-        public StiDataRelation this[int index] { get { return (StiDataRelation)List[index]; } }
         public StiDataRelation this[string name]
         {
             get

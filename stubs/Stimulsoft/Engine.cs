@@ -12,14 +12,18 @@ namespace Stimulsoft.Report.Engine
 {
     /// <summary>
     /// Prints the report's pages into RenderedPages: each printed component is a copy of the designed one,
-    /// holding its own text. Pages break only where the report asks (NewPage, NewPageBefore/After).
+    /// holding its own text. Pages break only where the report asks: Engine.NewPage at once,
+    /// NewPageBefore when the page already holds bands, NewPageAfter before the next band printed.
+    /// Header bands repeat on each page their data band's rows continue on.
     /// </summary>
     public partial class StiEngine
     {
         private readonly StiReport report;
         private StiPage designedPage;
         private StiPage currentPage;
-        private bool pageHasBody;
+        private bool pageHasBody, breakPending, inPageFrame;
+        /// <summary>The page-level units whose rows are printing: their headers repeat on a new page.</summary>
+        private readonly List<Unit> running = new List<Unit>();
         private List<StiComponent> pageHeaders, pageFooters, pageLevel;
 
         public StiEngine(StiReport report) { this.report = report; }
@@ -49,6 +53,8 @@ namespace Stimulsoft.Report.Engine
             report.TotalPageCount = 0;
             report.Line = 0;
             report.LineThrough = 0;
+            running.Clear();
+            breakPending = false;
             foreach (StiPage page in report.Pages) ResetTexts(page);
             foreach (StiDataSource source in report.Dictionary.DataSources) source.Rewind();
 
@@ -105,6 +111,7 @@ namespace Stimulsoft.Report.Engine
             StartPage(titles);
             RenderBands(body, null);
             foreach (var s in summaries) Print(s, null);
+            breakPending = false;
             EndPage();
         }
 
@@ -114,20 +121,24 @@ namespace Stimulsoft.Report.Engine
             currentPage.RenderedPage = currentPage;
             report.RenderedPages.Add(currentPage);
             report.PageNumber = report.RenderedPages.Count;
-            pageHasBody = false;
             designedPage.InvokeBeforePrint(currentPage);
 
+            inPageFrame = true;
             bool titleFirst = titles != null && designedPage.TitleBeforeHeader;
             if (titleFirst) foreach (var t in titles) Print(t, null);
             foreach (var h in pageHeaders) Print(h, null);
             if (titles != null && !titleFirst) foreach (var t in titles) Print(t, null);
             foreach (var c in pageLevel) Print(c, null);
+            foreach (var u in running) foreach (var h in u.Headers) Print(h, null);
+            inPageFrame = false;
             pageHasBody = false;
         }
 
         private void EndPage()
         {
+            inPageFrame = true;
             foreach (var f in pageFooters) Print(f, null);
+            inPageFrame = false;
         }
 
         /// <summary>Prints a list of components in order: bands grouped around their data bands, detail bands under their masters.</summary>
@@ -230,6 +241,7 @@ namespace Stimulsoft.Report.Engine
             report.Line = 0;
             report.LineThrough = 0;
             if (sorted.Count > 0) foreach (var h in u.Headers) Print(h, target);
+            if (target == null) running.Add(u);
             object[] previous = null;
             for (int i = 0; i < sorted.Count; i++)
             {
@@ -263,8 +275,9 @@ namespace Stimulsoft.Report.Engine
             {
                 source.SetCurrent(sorted[sorted.Count - 1]);
                 CloseGroups(u, 0, target);
-                foreach (var f in u.Footers) Print(f, target);
             }
+            running.Remove(u);
+            if (sorted.Count > 0) foreach (var f in u.Footers) Print(f, target);
             band.InvokeEndRender();
             if (nested) { report.Line = line; report.LineThrough = lineThrough; }
         }
@@ -317,7 +330,11 @@ namespace Stimulsoft.Report.Engine
         private void Print(StiComponent component, StiContainer target)
         {
             var band = component as StiBand;
-            if (band != null && band.NewPageBefore && target == null && pageHasBody) NewPage();
+            if (target == null && !inPageFrame && (breakPending || (band != null && band.NewPageBefore && pageHasBody)))
+            {
+                breakPending = false;
+                NewPage();
+            }
 
             var copy = component.MakeCopy();
             copy.RenderedPage = currentPage;
@@ -325,7 +342,7 @@ namespace Stimulsoft.Report.Engine
             if (!copy.Enabled) return;
             (target ?? currentPage).Components.Add(copy);
             copy.Parent = target ?? currentPage;
-            if (target == null) pageHasBody = true;
+            if (target == null && !inPageFrame) pageHasBody = true;
 
             var text = copy as StiSimpleText;
             if (text != null)
@@ -346,7 +363,7 @@ namespace Stimulsoft.Report.Engine
             if (container != null) RenderBands(container.Components, (StiContainer)copy);
 
             component.InvokeAfterPrint(copy);
-            if (band != null && band.NewPageAfter && target == null) NewPage();
+            if (band != null && band.NewPageAfter && target == null) breakPending = true;
         }
 
         /// <summary>Each series' "argument: value" pairs over the rows of its source.</summary>
@@ -362,8 +379,8 @@ namespace Stimulsoft.Report.Engine
                 var current = source.CurrentRow;
                 foreach (var row in source.AllRows)
                 {
-                    var a = argument == null ? "" : report.ToString(chart, StiDataSource.ValueOf(row, argument[1]), true);
-                    parts.Add(a + ": " + report.ToString(chart, StiDataSource.ValueOf(row, value[1]), true));
+                    var a = argument == null ? "" : StiReport.ToString(chart, StiDataSource.ValueOf(row, argument[1]), true);
+                    parts.Add(a + ": " + StiReport.ToString(chart, StiDataSource.ValueOf(row, value[1]), true));
                 }
                 source.SetCurrent(current);
             }

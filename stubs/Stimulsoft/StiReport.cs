@@ -13,9 +13,9 @@ namespace Stimulsoft.Report
     {
         public StiReport()
         {
-            Dictionary = new StiDictionary(this);
-            Pages = new StiPagesCollection(this);
-            RenderedPages = new StiPagesCollection(this);
+            Dictionary = new StiDictionary();
+            Pages = new StiPagesCollection();
+            RenderedPages = new StiPagesCollection();
             Engine = new StiEngine(this);
         }
 
@@ -94,11 +94,17 @@ namespace Stimulsoft.Report
         }
 
         /// <summary>The text of a value as printed: "" for null, numbers and dates with the invariant culture.</summary>
-        public string ToString(object sender, object value, bool allowExcelCheck)
+        public static string ToString(object sender, object value, bool allowExcelCheck)
         {
             if (value == null || value == DBNull.Value) return "";
             if (value is DateTime) return ((DateTime)value).ToString(CultureInfo.InvariantCulture);
             return Convert.ToString(value, CultureInfo.InvariantCulture);
+        }
+
+        /// <summary>The same, called on the report object (this.ToString(sender, value, true) in the C# reports).</summary>
+        public string ToString(object sender, object value, bool? allowExcelCheck)
+        {
+            return ToString(sender, value, allowExcelCheck == true);
         }
 
         public object CheckExcelValue(object sender, object value)
