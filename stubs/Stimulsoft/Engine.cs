@@ -349,8 +349,8 @@ namespace Stimulsoft.Report.Engine
             {
                 var designed = (StiSimpleText)component;
                 var e = designed.InvokeGetValue(copy);
-                text.TextValue = e.Value;
-                if (e.StoreToPrinted) designed.Placeholders.Add(text);
+                if (e != null) text.TextValue = e.Value;
+                if (e != null && e.StoreToPrinted) designed.Placeholders.Add(text);
             }
             var image = component as StiImage;
             if (image != null) image.InvokeGetImageData(copy);

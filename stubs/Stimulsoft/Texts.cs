@@ -23,10 +23,12 @@ namespace Stimulsoft.Report.Components
 
         public event StiGetValueEventHandler GetValue;
 
+        /// <summary>The handler's answer, or null when no handler is hooked (the copy keeps its TextValue).</summary>
         internal StiGetValueEventArgs InvokeGetValue(object sender)
         {
+            if (GetValue == null) return null;
             var e = new StiGetValueEventArgs();
-            if (GetValue != null) GetValue(sender, e);
+            GetValue(sender, e);
             return e;
         }
 
