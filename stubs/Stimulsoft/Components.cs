@@ -40,10 +40,10 @@ namespace Stimulsoft.Report.Components
         /// <summary>The rendered page a printed copy landed on.</summary>
         internal StiPage RenderedPage;
 
-        /// <summary>A printed copy: same settings, its own Enabled and text.</summary>
         /// <summary>What the text export prints for a printed copy (null: nothing).</summary>
         internal virtual string PrintedText { get { return null; } }
 
+        /// <summary>A printed copy: same settings, its own Enabled and text.</summary>
         internal virtual StiComponent MakeCopy()
         {
             var copy = (StiComponent)MemberwiseClone();

@@ -189,7 +189,7 @@ namespace Stimulsoft.Report.Engine
             var rows = new List<DataRow>();
             if (source != null)
             {
-                StiDataRelation relation = master != null && band.DataRelationName != null ? report.Dictionary.Relations[band.DataRelationName] : null;
+                StiDataRelation relation = band.MasterComponent != null && band.DataRelationName != null ? report.Dictionary.Relations[band.DataRelationName] : null;
                 DataRow parent = relation != null && relation.ParentSource != null ? relation.ParentSource.CurrentRow : null;
                 foreach (var row in source.AllRows)
                 {

@@ -32,18 +32,23 @@ namespace Stimulsoft.Report.Components
             return e;
         }
 
-        /// <summary>Fills every printed copy still holding its placeholder with the getter's text.</summary>
+        /// <summary>
+        /// Fills every printed copy still holding its placeholder with the getter's text; the getter
+        /// sees PageNumber/TotalPageCount of the copy's page.
+        /// </summary>
         public void SetText(StiGetValue getValue)
         {
             var designed = (StiSimpleText)(Template ?? this);
             designed.LastGetter = getValue;
             var report = designed.Report;
+            int pageNumber = report == null ? 0 : report.PageNumber, totalPageCount = report == null ? 0 : report.TotalPageCount;
             foreach (var copy in designed.Placeholders.ToArray())
             {
                 if (report != null) report.SetPageNumberOf(copy);
                 copy.TextValue = getValue(copy);
             }
             designed.Placeholders.Clear();
+            if (report != null) { report.PageNumber = pageNumber; report.TotalPageCount = totalPageCount; }
         }
 
         internal override StiComponent MakeCopy()
