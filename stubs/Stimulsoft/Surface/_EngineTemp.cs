@@ -1,5 +1,5 @@
 // Stand-in for Stimulsoft Reports (not served by any registry here): written from what the report classes call; layout is stored, nothing is drawn.
-// Temporary copy of surface types the engine branch needs to build 002 before the merge; the lead drops whatever the surface branch has.
+// Temporary copy of the surface types (branch h/surface at its commit 48340f2) the engine branch needs to build 002 before the merge; the lead drops it.
 using Stimulsoft.Base.Drawing;
 using Stimulsoft.Report.Engine;
 using Stimulsoft.Report.Print;
@@ -16,10 +16,6 @@ namespace Stimulsoft.Report.Components
         public bool KeepGroupTogether { get; set; }
         public bool KeepGroupHeaderTogether { get; set; }
         public bool ResetPageNumber { get; set; }
-    }
-
-    public partial class StiFooterBand
-    {
     }
 
     public partial class StiDataBand
@@ -761,6 +757,90 @@ namespace Stimulsoft.Report.Components.ShapeTypes
     }
 }
 
+namespace Stimulsoft.Base.Context
+{
+    internal static class ImportedNamespace
+    {
+    }
+}
+
+namespace Stimulsoft.Base.Localization
+{
+    internal static class ImportedNamespace
+    {
+    }
+}
+
+namespace Stimulsoft.Controls.Win.DotNetBar
+{
+    internal static class ImportedNamespace
+    {
+    }
+}
+
+namespace Stimulsoft.Report.Components.Table
+{
+    internal static class ImportedNamespace
+    {
+    }
+}
+
+namespace Stimulsoft.Report.CrossTab
+{
+    internal static class ImportedNamespace
+    {
+    }
+}
+
+namespace Stimulsoft.Report.Design
+{
+    internal static class ImportedNamespace
+    {
+    }
+}
+
+namespace Stimulsoft.Report.Dialogs
+{
+    internal static class ImportedNamespace
+    {
+    }
+}
+
+namespace Stimulsoft.Report.Maps
+{
+    internal static class ImportedNamespace
+    {
+    }
+}
+
+namespace Stimulsoft.Report.Options
+{
+    internal static class ImportedNamespace
+    {
+    }
+}
+
+namespace Stimulsoft.Report.Styles
+{
+    internal static class ImportedNamespace
+    {
+    }
+}
+
+namespace Stimulsoft.Report.Table
+{
+    internal static class ImportedNamespace
+    {
+    }
+}
+
+namespace Stimulsoft.Report.Units
+{
+    internal static class ImportedNamespace
+    {
+    }
+}
+
 namespace Stimulsoft.Report
 {
     public enum StiReportUnitType
@@ -780,6 +860,8 @@ namespace Stimulsoft.Report
     {
         public string ReportName { get; set; }
         public string ReportAlias { get; set; }
+        public string ReportAuthor { get; set; }
+        public string ReportDescription { get; set; }
         public string ReportGuid { get; set; }
         public string ReportFile { get; set; }
         public string ReportVersion { get; set; }
