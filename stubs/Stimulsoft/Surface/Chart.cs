@@ -325,5 +325,7 @@ namespace Stimulsoft.Report.Chart
         public StiStyle01 Style { get; set; }
         public StiChartTitle Title { get; set; }
         public List<StiSeries> Series { get; } = new List<StiSeries>();
+        public string[] Sort { get; set; }
+        public Stimulsoft.Report.Components.StiComponent MasterComponent { get; set; }
     }
 }

@@ -18,5 +18,7 @@ namespace Stimulsoft.Report.Components
         public bool AutoWidth { get; set; }
         public bool ShrinkFontToFit { get; set; }
         public float ShrinkFontToFitMinimumSize { get; set; }
+        public string NullValue { get; set; }
+        public bool ProcessAtEnd { get; set; }
     }
 }
