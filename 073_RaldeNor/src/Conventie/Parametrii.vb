@@ -10,6 +10,7 @@ Namespace Conventie
         Private m_NumeSocietate As String
         Private m_MascaFisierF2Conv As String
         Private m_MascaOriceFisierF2Conv As String = "F2_*_??????_*.dat"
+        Public ReadOnly Validari As New Validari
 
         Public Property IdConventie() As String
             Get

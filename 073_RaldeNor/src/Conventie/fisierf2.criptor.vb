@@ -7,6 +7,9 @@ Namespace Conventie
       Public Enum Tip
         Criptare = 1
         Decriptare = 2
+        Encode = Criptare
+        Decode = Decriptare
+        Decodor = Decriptare
       End Enum
 
       Private m_Stare As Import.Procesare.Stare

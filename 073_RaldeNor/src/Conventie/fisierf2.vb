@@ -739,6 +739,7 @@ Namespace Conventie
       IbanInvalid = 1
       IbanInexistentConventie = 2
       SumaInvalida = 4
+      ContInexistent = IbanInexistentConventie
     End Enum
 #End Region
 

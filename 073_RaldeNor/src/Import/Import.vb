@@ -170,6 +170,14 @@ Namespace Import
 			Activ = 1
 			Inactiv = 2
 			Intrerupt = 4
+			' The names the program's forms use: running, started, finished and failed.
+			Procesare = Activ
+			Proces = Activ
+			InProcesare = Activ
+			EnProcesare = Activ
+			Initializat = Activ
+			Finalizat = Inactiv
+			Esuat = Intrerupt
 		End Enum
 	End Class
 
@@ -181,6 +189,15 @@ Namespace Import
 			FoxProDbf = 4
 			FisierRft = 5
 			FisierDAT = 6
+			' The names the program's import options use.
+			Plata = Autosalvare
+			TXT = FisierText
+			Salrom = FisierText
+			DBF = FoxProDbf
+			Bancar = FoxProDbf
+			MULTILINE = FisierDAT
+			Mecanizat = FisierDAT
+			XML = Edusal
 		End Enum
 	End Class
 

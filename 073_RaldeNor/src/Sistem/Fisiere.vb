@@ -55,7 +55,7 @@ Namespace Sistem
             End Try
         End Function
 
-        Public Shared Sub StergeFisiere(ByVal fisiere As String())
+        Public Shared Sub StergeFisiere(ByVal ParamArray fisiere As String())
             ' The first failed delete silently ends the loop and leaves the later files in place.
             Try
                 For Each fisier As String In fisiere
