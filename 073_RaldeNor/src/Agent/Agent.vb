@@ -231,6 +231,7 @@ Namespace Agent
                 ' Records with zero or negative amounts produce no line.
                 If inreg.Suma > 0 Then
                     Dim suma As Decimal = inreg.Suma + inreg.ValoareComisionRetragere
+                    suma = Math.Round(suma, 2, MidpointRounding.AwayFromZero)
 
                     ' The cents and the truncated whole part are joined and padded to 13 digits.
                     ' For 1234.5, "1234" and "50" give "0000000123450".
@@ -274,6 +275,7 @@ Namespace Agent
             Dim newFooter As New Footer
 
             Dim suma As Decimal = FisierF2Utilizat.Total + FisierF2Utilizat.TotalComisionRetragere
+            suma = Math.Round(suma, 2, MidpointRounding.AwayFromZero)
             Dim zecimale As String = Format(suma * 100 Mod 100, "0#")
             Dim rotunjit As String = Math.Truncate(suma)
             Dim lSuma As String = Format(CLng(rotunjit & zecimale), "000000000000#")
