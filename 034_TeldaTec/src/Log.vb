@@ -5,6 +5,10 @@ Public Class Log
     Dim WithEvents xProc As System.Diagnostics.Process
     Dim xFisier As String
 
+    Public Sub AddLog(ByVal Log As String, ByVal AddCrLf As Boolean)
+        AddLog(Log, AddCrLf, LogRichTextBox.ForeColor)
+    End Sub
+
     Public Sub AddLog(ByVal Log As String, ByVal AddCrLf As Boolean, ByVal CuloareText As Color)
         With LogRichTextBox
             .AppendText(Log & IIf(AddCrLf = True, vbCrLf, ""))

@@ -112,7 +112,7 @@ Partial Public Class MainForm
                 InLucruTextBox.Text = "Procedura de generare in desfasurare ..."
                 constructieFisierPictureBox.Image = constructieFisierInCursPictureBox.Image
                 If verificareDirectorIesire() = False Then : Inapoi() : End If
-                xAgent = New Agent.Agent(Conventie.IdConventie, FisierF2Curent.DirectorIesire, Me)
+                xAgent = New RaldeNor.Agent.Agent(Conventie.IdConventie, FisierF2Curent.DirectorIesire, Me)
                 Inainte()
                 'constructie header
                 With xAgent

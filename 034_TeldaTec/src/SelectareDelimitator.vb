@@ -22,7 +22,7 @@ Public Class SelectareDelimitator
     Private Sub SelectareButton_Click(ByVal sender As Object, ByVal e As System.EventArgs) Handles SelectareButton.Click
         ' The delimiter is the first character of the item text, e.g. "; (punct si virgula)" gives
         ' ";".
-        m_Delimitator = Left(Me.DelimitatorComboBox.Text, 1)
+        m_Delimitator = Microsoft.VisualBasic.Left(Me.DelimitatorComboBox.Text, 1)
         ' Setting DialogResult closes the modal dialog.
         Me.DialogResult = System.Windows.Forms.DialogResult.OK
     End Sub
