@@ -454,8 +454,9 @@ Partial Public Class MainForm
         NumeProgram = My.Resources.NumeProgram
         VersiuneProgram = My.Application.Info.Version.Major & "." & My.Application.Info.Version.MajorRevision & "." & My.Application.Info.Version.Build & "." & My.Application.Info.Version.MinorRevision
         MainTitleLabel.Text = NumeProgram & " - Automatizare Generare Fisier Salarii"
-        ' Descrieri must be filled by setProgramDescriptions before this runs, and PasCurent must
-        ' be one of its keys.
+        ' The descriptions name the program, so they are built once NumeProgram is set; PasCurent
+        ' must be one of their keys.
+        setProgramDescriptions()
         PasCurentLabel.Text = Descrieri.Item(PasCurent)
         Me.Text = NumeProgram & " v" & VersiuneProgram
     End Sub

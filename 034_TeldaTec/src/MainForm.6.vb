@@ -114,8 +114,6 @@ Partial Public Class MainForm
         ' Options are loaded first because later steps read My.Settings.
         incarcaOptiuni()
 
-        setProgramDescriptions()
-
         ' Crearea obiectului FisierF2 curent.
         FisierF2Curent = New FisierF2(Me)
 
@@ -127,7 +125,7 @@ Partial Public Class MainForm
         ' Afiseza setarile regionale curente.
         getRegionalSettings()
         'Daca in command-Line au fost specificate anumite setari acestea sunt preluate automat.
-        getCommandLine()
+        idLinieComandaValid = getCommandLine()
         ' setFileSystem runs before the history load, which may scan
         ' FisierF2Curent.DirectorIntrare.
         setFileSystem()
