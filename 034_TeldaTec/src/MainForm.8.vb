@@ -306,11 +306,11 @@ Partial Public Class MainForm
     End Sub
 
     Private Sub PrimaZiSaptViitoareLinkLabel_LinkClicked(ByVal sender As System.Object, ByVal e As System.Windows.Forms.LinkLabelLinkClickedEventArgs) Handles PrimaZiSaptViitoareLinkLabel.LinkClicked
-        ' Changing the month runs ActualizareSelectieLuna on the day list, so the day is set after
-        ' the month. The day index is Day minus 1 because the list starts at day 1.
+        ' Changing the year or the month runs ActualizareSelectieLuna on the day list, so the day is
+        ' set last. The day index is Day minus 1 because the list starts at day 1.
+        AnulComboBox.Text = Format(Sistem.Data.PrimaZiSaptamanaViitoare().Year, "####")
         LunaComboBox.SelectedIndex = Sistem.Data.PrimaZiSaptamanaViitoare().Month - 1
         ZiuaComboBox.SelectedIndex = Sistem.Data.PrimaZiSaptamanaViitoare().Day - 1
-        AnulComboBox.Text = Format(Sistem.Data.PrimaZiSaptamanaViitoare().Year, "####")
     End Sub
 
     Private Sub InLucruTextBox_GotFocus(ByVal sender As Object, ByVal e As System.EventArgs) Handles InLucruTextBox.GotFocus
