@@ -65,7 +65,7 @@ namespace Stimulsoft.Report
             TotalPageCount = RenderedPages.Count;
         }
 
-        /// <summary>Converts a value to the type: strings with the invariant culture; DBNull/Nothing to the type's default ("" for strings) when convertNulls.</summary>
+        /// <summary>Converts a value to the type (a Nullable type: to its underlying type): strings with the invariant culture; DBNull/Nothing to the type's default ("" for strings) when convertNulls.</summary>
         public static object ChangeType(object value, Type conversionType, bool convertNulls)
         {
             if (value == null || value == DBNull.Value)
@@ -75,6 +75,8 @@ namespace Stimulsoft.Report
                 return conversionType.IsValueType ? Activator.CreateInstance(conversionType) : null;
             }
             if (conversionType == typeof(object) || conversionType.IsInstanceOfType(value)) return value;
+            var underlying = Nullable.GetUnderlyingType(conversionType);
+            if (underlying != null) return ChangeType(value, underlying, convertNulls);
             var inv = CultureInfo.InvariantCulture;
             var text = value as string;
             if (text != null)
