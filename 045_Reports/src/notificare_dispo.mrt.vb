@@ -1087,6 +1087,7 @@ Public Class Report
         AddHandler GroupHeader1.BeginRender, New System.EventHandler(AddressOf Me.GroupHeader1__BeginRender)
         AddHandler GroupHeader1.EndRender, New System.EventHandler(AddressOf Me.GroupHeader1__EndRender)
         AddHandler DataBand1.Rendering, New System.EventHandler(AddressOf Me.DataBand1__Rendering)
+        AddHandler DataBand1.GetFilter, New Stimulsoft.Report.Events.StiFilterEventHandler(AddressOf Me.DataBand1__GetFilter)
         AddHandler EndRender, New System.EventHandler(AddressOf Me.ReportWordsToEnd__EndRender)
         Me.AggregateFunctions = New Object() {Me.Text19_Sum}
         Me.PageFooter1.Components.Clear()
