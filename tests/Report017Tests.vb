@@ -1,0 +1,19 @@
+''' <summary>
+''' 017 Lista_Cl_Fr (client list with expiry dates) through RunReport's entry, on tests/data/017:
+''' only Popescu has a SARB value; Georgescu's row has no SARB element at all.
+''' </summary>
+Public Class Report017Tests
+    Private Shared ReadOnly Data017 As String = System.IO.Path.Combine(AppContext.BaseDirectory, "..", "..", "..", "data", "017")
+
+    <Fact>
+    Public Sub ListsNumberedClientsWithExpiryDatesAndTheBirthdayLineOnlyWhereSarbIsSet()
+        Dim text As String = RunReport.Program.Run({"017", "Lista_Cl_Fr", System.IO.Path.Combine(Data017, "clienti.xml"), "varTit=Expirari ITP", "var_densoc=Contoso", "var_cf=RO123"})
+        Dim lines As String() = text.Split({vbCrLf, vbLf}, StringSplitOptions.RemoveEmptyEntries)
+        Assert.StartsWith("ReportTitle1 | Contoso | RO123 | Expirari ITP | ", lines(1))
+        Assert.Equal({
+            "Data1 | 1. | 12 | Popescu Ion | Sarbatorit in Sf. Ion ! | Brasov | 0722111222 | B-12-ABC Logan | 05/04/2013",
+            "Data1 | 2. | 1,250 | Ionescu Maria | Sacele | 0744333444 | BV-07-XYZ Golf | 20/05/2013",
+            "Data1 | 3. | 7 | Georgescu Dan | Codlea | 0755666777 | CV-01-DAN Octavia | 30/06/2013",
+            "PageFooter1 | pagina 1 din 1 | (c) Sample Company S.R.L.   www.sample-company.example"}, lines.Skip(3).ToArray())
+    End Sub
+End Class
