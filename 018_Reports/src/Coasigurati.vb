@@ -585,6 +585,7 @@ Public Sub Text44__GetValue(ByVal sender As Object, ByVal e As Stimulsoft.Report
     Me.Data1.DataSourceName = "wtbl"
     Me.Data1.Name = "Data1"
     Me.Data1.Sort = New String() {"ASC", "NUME"}
+    AddHandler Data1.GetFilter, AddressOf Me.Data1__GetFilter
     Me.Data1.Border = New Stimulsoft.Base.Drawing.StiBorder(Stimulsoft.Base.Drawing.StiBorderSides.None, System.Drawing.Color.Black, 1, Stimulsoft.Base.Drawing.StiPenStyle.Solid, false, 4, New Stimulsoft.Base.Drawing.StiSolidBrush(System.Drawing.Color.Black))
     Me.Data1.Brush = New Stimulsoft.Base.Drawing.StiSolidBrush(System.Drawing.Color.Transparent)
     Me.Data1.BusinessObjectGuid = Nothing
