@@ -41,7 +41,7 @@ Partial Public Class Report
 			Me.w_AdrLOC = ""
 			Me.w_AdrTelefon = ""
 			Me.w_AdrEmail = ""
-			Me.EngineVersion = Engine.StiEngineVersion.EngineV2
+			Me.EngineVersion = Stimulsoft.Report.Engine.StiEngineVersion.EngineV2
 			Me.PreviewSettings = 30281823
 			Me.ReferencedAssemblies = New String() {"System.Dll", "System.Drawing.Dll", "System.Windows.Forms.Dll", "System.Data.Dll", "System.Xml.Dll", "Stimulsoft.Controls.Dll", "Stimulsoft.Base.Dll", "Stimulsoft.Report.Dll"}
 			Me.ReportAlias = "Report"
