@@ -729,6 +729,7 @@ End Sub
         Me.Data1.ClientRectangle = New Stimulsoft.Base.Drawing.RectangleD(0.0!, 2.81, 8.07, 0.2)
         Me.Data1.DataSourceName = "wtbl"
         Me.Data1.Name = "Data1"
+        AddHandler Me.Data1.GetFilter, AddressOf Me.Data1__GetFilter
         Me.Data1.Sort = New String() {"ASC", "ID_SUBUNIT", "ASC", "NUME"}
         Me.Data1.Border = New Stimulsoft.Base.Drawing.StiBorder(Stimulsoft.Base.Drawing.StiBorderSides.None, System.Drawing.Color.Black, 1.0!, Stimulsoft.Base.Drawing.StiPenStyle.Solid, false, 4, New Stimulsoft.Base.Drawing.StiSolidBrush(System.Drawing.Color.Black))
         Me.Data1.Brush = New Stimulsoft.Base.Drawing.StiSolidBrush(System.Drawing.Color.Transparent)
