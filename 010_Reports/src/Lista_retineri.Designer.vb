@@ -1,4 +1,4 @@
-Public Class Lista_retineri
+Partial Public Class Lista_retineri
     Inherits Stimulsoft.Report.StiReport
 
     
