@@ -25,7 +25,7 @@ Partial Public Class Deviz
 		Me.Dictionary.Variables.Add(New Stimulsoft.Report.Dictionary.StiVariable("", "wTOTb", "wTOTb", "", GetType(Decimal), "", False, False, False))
 		Me.Dictionary.Variables.Add(New Stimulsoft.Report.Dictionary.StiVariable("", "wCotaTVA", "wCotaTVA", "", GetType(Decimal), "", False, False, False))
 		Me.Dictionary.Variables.Add(New Stimulsoft.Report.Dictionary.StiVariable("", "var_LocJud", "var_LocJud", "", GetType(String), "", False, False, False))
-		Me.Dictionary.Variables.Add(New Stimulsoft.Report.Dictionary.StiVariable("", "varExpSoftSubsol", "varExpSoftSubsol", "", GetType(String), "", False, False, False))
+		Me.Dictionary.Variables.Add(New Stimulsoft.Report.Dictionary.StiVariable("", "varBeldeDorSubsol", "varBeldeDorSubsol", "", GetType(String), "", False, False, False))
 		Me.Dictionary.Variables.Add(New Stimulsoft.Report.Dictionary.StiVariable("", "wVizMatC", "wVizMatC", "", GetType(Boolean), "", False, False, False))
 		Me.Dictionary.Variables.Add(New Stimulsoft.Report.Dictionary.StiVariable("", "verSefSEC", "verSefSEC", "", GetType(String), "", False, False, False))
 		Me.Dictionary.Variables.Add(New Stimulsoft.Report.Dictionary.StiVariable("", "varMec", "varMec", "", GetType(String), "", False, False, False))
@@ -52,7 +52,7 @@ Partial Public Class Deviz
 		Me.wTOTb = 0
 		Me.wCotaTVA = 0
 		Me.var_LocJud = ""
-		Me.varExpSoftSubsol = ""
+		Me.varBeldeDorSubsol = ""
 		Me.wVizMatC = False
 		Me.verSefSEC = ""
 		Me.varMec = ""
