@@ -217,6 +217,7 @@ Partial Public Class Report
         Me.DataBand1.ClientRectangle = New Stimulsoft.Base.Drawing.RectangleD(0, 2.06, 7.49, 1.46)
         Me.DataBand1.DataSourceName = "wTblCont"
         Me.DataBand1.Name = "DataBand1"
+        AddHandler Me.DataBand1.GetFilter, New Stimulsoft.Report.Events.StiFilterEventHandler(AddressOf Me.DataBand1__GetFilter)
         Me.DataBand1.Sort = New String(-1) {}
         Me.DataBand1.Border = New Stimulsoft.Base.Drawing.StiBorder(Stimulsoft.Base.Drawing.StiBorderSides.None, System.Drawing.Color.Black, 1, Stimulsoft.Base.Drawing.StiPenStyle.Solid, False, 4, New Stimulsoft.Base.Drawing.StiSolidBrush(System.Drawing.Color.Black))
         Me.DataBand1.Brush = New Stimulsoft.Base.Drawing.StiSolidBrush(System.Drawing.Color.Transparent)
@@ -364,6 +365,7 @@ Partial Public Class Report
         Me.DataBand3.ClientRectangle = New Stimulsoft.Base.Drawing.RectangleD(0, 0.99, 3.48, 0.19)
         Me.DataBand3.DataSourceName = "wtbl"
         Me.DataBand3.Name = "DataBand3"
+        AddHandler Me.DataBand3.GetFilter, New Stimulsoft.Report.Events.StiFilterEventHandler(AddressOf Me.DataBand3__GetFilter)
         Me.DataBand3.Sort = New String(-1) {}
         Me.DataBand3.Border = New Stimulsoft.Base.Drawing.StiBorder(Stimulsoft.Base.Drawing.StiBorderSides.None, System.Drawing.Color.Black, 1, Stimulsoft.Base.Drawing.StiPenStyle.Solid, False, 4, New Stimulsoft.Base.Drawing.StiSolidBrush(System.Drawing.Color.Black))
         Me.DataBand3.Brush = New Stimulsoft.Base.Drawing.StiSolidBrush(System.Drawing.Color.Transparent)
@@ -593,6 +595,7 @@ Partial Public Class Report
         Me.DataBand4.DataSourceName = "wtbl"
         Me.DataBand4.Guid = "94d3be2a3e09425fa1dd54e9efbbd644"
         Me.DataBand4.Name = "DataBand4"
+        AddHandler Me.DataBand4.GetFilter, New Stimulsoft.Report.Events.StiFilterEventHandler(AddressOf Me.DataBand4__GetFilter)
         Me.DataBand4.Sort = New String(-1) {}
         Me.DataBand4.Border = New Stimulsoft.Base.Drawing.StiBorder(Stimulsoft.Base.Drawing.StiBorderSides.None, System.Drawing.Color.Black, 1, Stimulsoft.Base.Drawing.StiPenStyle.Solid, False, 4, New Stimulsoft.Base.Drawing.StiSolidBrush(System.Drawing.Color.Black))
         Me.DataBand4.Brush = New Stimulsoft.Base.Drawing.StiSolidBrush(System.Drawing.Color.Transparent)
