@@ -878,6 +878,7 @@ Partial Public Class Report
         Me.Data1.ClientRectangle = New Stimulsoft.Base.Drawing.RectangleD(0, 2.7, 7.79, 0.2)
         Me.Data1.DataSourceName = "wtbl"
         Me.Data1.Name = "Data1"
+        AddHandler Me.Data1.GetFilter, New Stimulsoft.Report.Events.StiFilterEventHandler(AddressOf Me.Data1__GetFilter)
         Me.Data1.Sort = New String() {"ASC", "DENUMIRE"}
         Me.Data1.Border = New Stimulsoft.Base.Drawing.StiBorder(Stimulsoft.Base.Drawing.StiBorderSides.None, System.Drawing.Color.Black, 1, Stimulsoft.Base.Drawing.StiPenStyle.Solid, False, 4, New Stimulsoft.Base.Drawing.StiSolidBrush(System.Drawing.Color.Black))
         Me.Data1.Brush = New Stimulsoft.Base.Drawing.StiSolidBrush(System.Drawing.Color.Transparent)
