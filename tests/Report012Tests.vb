@@ -1,0 +1,21 @@
+''' <summary>
+''' 012 Report (contract list) through RunReport's entry, on tests/data/012: three contracts, one
+''' with no invoiced amount and one with a negative sum.
+''' </summary>
+Public Class Report012Tests
+    Private Shared ReadOnly Data012 As String = System.IO.Path.Combine(AppContext.BaseDirectory, "..", "..", "..", "data", "012", "contracte.xml")
+
+    <Fact>
+    Public Sub ListsContractsWithTheirTotals()
+        Dim text As String = RunReport.Program.Run({"012", "Report", Data012, "var_cf=RO123", "varData=31.03.2014"})
+        Dim all As String() = text.Split({vbCrLf, vbLf}, StringSplitOptions.RemoveEmptyEntries)
+        Assert.Equal({
+            "Data1 | 1. | Alfa SRL | RO111 | 12 | 10/01/2014 | 10/01/2015 | 1,234,567.50 | 1,000.00",
+            "Data1 | 2. | Beta SA | RO222 | 7 | 01/06/2013 | 01/06/2014 | 500.25 | 0.00",
+            "Data1 | 3. | Gama SRL | RO333 | 31 | 20/02/2014 | 31/12/2014 | -100.00 | 250.50",
+            "ReportSummary1 | TOTAL : | 1,234,967.75 | 1,250.50"},
+            all.Where(Function(l) l.StartsWith("Data1") OrElse l.StartsWith("ReportSummary1")).ToArray())
+        Assert.Contains(all, Function(l) l.EndsWith("| Cod fiscal : RO123 | Data: | 31.03.2014"))
+        Assert.Contains("PageFooter1 | pagina 1/1 | (c) Northwind Labs S.R.L.   www.northwind.example", all)
+    End Sub
+End Class
