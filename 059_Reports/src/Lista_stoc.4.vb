@@ -604,6 +604,7 @@ Partial Public Class Lista_stoc
         AddHandler Me.GroupHeaderBand4.BeginRender, New System.EventHandler(AddressOf Me.GroupHeaderBand4__BeginRender)
         AddHandler Me.GroupHeaderBand4.EndRender, New System.EventHandler(AddressOf Me.GroupHeaderBand4__EndRender)
         AddHandler Me.Data1.Rendering, New System.EventHandler(AddressOf Me.Data1__Rendering)
+        AddHandler Me.Data1.GetFilter, New Stimulsoft.Report.Events.StiFilterEventHandler(AddressOf Me.Data1__GetFilter)
         AddHandler Me.DataBand1.Rendering, New System.EventHandler(AddressOf Me.DataBand1__Rendering)
         AddHandler Me.DataBand2.Rendering, New System.EventHandler(AddressOf Me.DataBand2__Rendering)
 
