@@ -151,6 +151,7 @@ Public Class Etichete
         Me.DataBand1.Columns = 3
         Me.DataBand1.ColumnWidth = 5.7
         Me.DataBand1.DataSourceName = "TBL"
+        AddHandler Me.DataBand1.GetFilter, New Stimulsoft.Report.Events.StiFilterEventHandler(AddressOf Me.DataBand1__GetFilter)
         Me.DataBand1.Name = "DataBand1"
         Me.DataBand1.Sort = New String() {}
         Me.DataBand1.Border = New Stimulsoft.Base.Drawing.StiBorder(Stimulsoft.Base.Drawing.StiBorderSides.None, System.Drawing.Color.Black, 1, Stimulsoft.Base.Drawing.StiPenStyle.Solid, False, 4, New Stimulsoft.Base.Drawing.StiSolidBrush(System.Drawing.Color.Black))
