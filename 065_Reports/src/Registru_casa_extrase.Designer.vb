@@ -274,6 +274,7 @@ Partial Public Class Registru_casa_extrase
         'Data1
         '
         AddHandler Me.Data1.Rendering, New System.EventHandler(AddressOf Me.Data1_Rendering)
+        AddHandler Me.Data1.GetFilter, New Stimulsoft.Report.Events.StiFilterEventHandler(AddressOf Me.Data1__GetFilter)
         Me.GroupFooter1 = New Stimulsoft.Report.Components.StiGroupFooterBand()
         Me.GroupFooter1.CanShrink = True
         '
