@@ -918,6 +918,7 @@ Partial Public Class Jurnal_vanzari
         Me.Data1.DataSourceName = "wtbl"
         Me.Data1.Name = "Data1"
         Me.Data1.Sort = New String() {"ASC", "DATA", "ASC", "ORD0", "ASC", "ORD1"}
+        AddHandler Me.Data1.GetFilter, AddressOf Me.Data1__GetFilter
         Me.Data1.Border = New Stimulsoft.Base.Drawing.StiBorder(Stimulsoft.Base.Drawing.StiBorderSides.None, System.Drawing.Color.Black, 1, Stimulsoft.Base.Drawing.StiPenStyle.Solid, False, 4, New Stimulsoft.Base.Drawing.StiSolidBrush(System.Drawing.Color.Black))
         Me.Data1.Brush = New Stimulsoft.Base.Drawing.StiSolidBrush(System.Drawing.Color.Transparent)
         Me.Data1.BusinessObjectGuid = Nothing

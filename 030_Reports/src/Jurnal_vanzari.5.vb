@@ -152,6 +152,7 @@ Partial Public Class Jurnal_vanzari
         Me.DataBand1.Guid = "e4a428aa0b664981853e1721f371defe"
         Me.DataBand1.Name = "DataBand1"
         Me.DataBand1.Sort = New String() {"ASC", "TOT", "ASC", "PROC"}
+        AddHandler Me.DataBand1.GetFilter, AddressOf Me.DataBand1__GetFilter
         Me.DataBand1.Border = New Stimulsoft.Base.Drawing.StiBorder(Stimulsoft.Base.Drawing.StiBorderSides.None, System.Drawing.Color.Black, 1, Stimulsoft.Base.Drawing.StiPenStyle.Solid, False, 4, New Stimulsoft.Base.Drawing.StiSolidBrush(System.Drawing.Color.Black))
         Me.DataBand1.Brush = New Stimulsoft.Base.Drawing.StiSolidBrush(System.Drawing.Color.Transparent)
         Me.DataBand1.BusinessObjectGuid = Nothing
