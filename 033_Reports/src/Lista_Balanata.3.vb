@@ -1232,6 +1232,7 @@ Partial Public Class Lista_Balanata
         AddHandler Me.Data1.BeginRender, New System.EventHandler(AddressOf Me.Data1__BeginRender)
         AddHandler Me.Data1.EndRender, New System.EventHandler(AddressOf Me.Data1__EndRender)
         AddHandler Me.Data1.Rendering, New System.EventHandler(AddressOf Me.Data1__Rendering)
+        AddHandler Me.Data1.GetFilter, New Stimulsoft.Report.Events.StiFilterEventHandler(AddressOf Me.Data1__GetFilter)
         '
         'Lista_BalantaWordsToEnd
         '
