@@ -314,6 +314,13 @@ Partial Public Class Listapontaj
     Public Sub Text22__GetValue(ByVal sender As System.Object, ByVal e As Stimulsoft.Report.Events.StiGetValueEventArgs)
         e.Value = ToString(sender, vnz.GRUPA, True)
     End Sub
+    ''' <summary>
+    ''' The grouping value for the group band inside each subunit: a new group starts whenever
+    ''' GRUPA differs from the previous row's value.
+    ''' </summary>
+    Public Sub GroupHeaderBand1__GetValue(ByVal sender As System.Object, ByVal e As Stimulsoft.Report.Events.StiValueEventArgs)
+        e.Value = vnz.GRUPA
+    End Sub
     Public Sub Text21__GetValue(ByVal sender As System.Object, ByVal e As Stimulsoft.Report.Events.StiGetValueEventArgs)
         e.Value = "GRUPA : "
     End Sub

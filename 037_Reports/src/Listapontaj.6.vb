@@ -420,6 +420,7 @@ Partial Public Class Listapontaj
         '
         Me.GroupHeaderBand1 = New Stimulsoft.Report.Components.StiGroupHeaderBand
         Me.GroupHeaderBand1.ClientRectangle = New Stimulsoft.Base.Drawing.RectangleD(0, 3.39, 11.59, 0.26)
+        AddHandler Me.GroupHeaderBand1.GetValue, New Stimulsoft.Report.Events.StiValueEventHandler(AddressOf Me.GroupHeaderBand1__GetValue)
         CType(Me.GroupHeaderBand1, Stimulsoft.Report.Components.StiComponent).Name = "GroupHeaderBand1"
         CType(Me.GroupHeaderBand1, Stimulsoft.Report.Components.StiContainer).Border = New Stimulsoft.Base.Drawing.StiBorder(Stimulsoft.Base.Drawing.StiBorderSides.None, System.Drawing.Color.Black, 1.0, Stimulsoft.Base.Drawing.StiPenStyle.Solid, False, 4, New Stimulsoft.Base.Drawing.StiSolidBrush(System.Drawing.Color.Black))
         CType(Me.GroupHeaderBand1, Stimulsoft.Report.Components.StiContainer).Brush = New Stimulsoft.Base.Drawing.StiSolidBrush(System.Drawing.Color.Transparent)
