@@ -35,6 +35,7 @@ Partial Class Jurnal_cumparari
         Me.Data1.ClientRectangle = New Stimulsoft.Base.Drawing.RectangleD(0, 3.37, 11.1, 0.33)
         Me.Data1.DataSourceName = "wtbl"
         Me.Data1.Name = "Data1"
+        AddHandler Me.Data1.GetFilter, New Stimulsoft.Report.Events.StiFilterEventHandler(AddressOf Me.Data1__GetFilter)
         Me.Data1.Sort = New String() {"ASC", "DATA", "ASC", "ORD0", "ASC", "ORD1"}
         Me.Data1.Border = New Stimulsoft.Base.Drawing.StiBorder(Stimulsoft.Base.Drawing.StiBorderSides.None, System.Drawing.Color.Black, 1, Stimulsoft.Base.Drawing.StiPenStyle.Solid, False, 4, New Stimulsoft.Base.Drawing.StiSolidBrush(System.Drawing.Color.Black))
         Me.Data1.Brush = New Stimulsoft.Base.Drawing.StiSolidBrush(System.Drawing.Color.Transparent)

@@ -378,6 +378,7 @@ Partial Class Jurnal_cumparari
         Me.DataBand1.DataSourceName = "wtrec"
         Me.DataBand1.Guid = "5216249f5e764fd18196e12d609f9748"
         Me.DataBand1.Name = "DataBand1"
+        AddHandler Me.DataBand1.GetFilter, New Stimulsoft.Report.Events.StiFilterEventHandler(AddressOf Me.DataBand1__GetFilter)
         Me.DataBand1.Sort = New String() {"ASC", "TOT", "ASC", "PROC"}
         Me.DataBand1.Border = New Stimulsoft.Base.Drawing.StiBorder(Stimulsoft.Base.Drawing.StiBorderSides.None, System.Drawing.Color.Black, 1.0R, Stimulsoft.Base.Drawing.StiPenStyle.Solid, False, 4.0R, New Stimulsoft.Base.Drawing.StiSolidBrush(System.Drawing.Color.Black))
         Me.DataBand1.Brush = New Stimulsoft.Base.Drawing.StiSolidBrush(System.Drawing.Color.Transparent)
