@@ -1002,6 +1002,7 @@ Partial Public Class Lista_stoc
         Me.Data1.ClientRectangle = New Stimulsoft.Base.Drawing.RectangleD(0, 4.26, 11.29, 0.2)
         Me.Data1.DataSourceName = "stoc"
         Me.Data1.Name = "Data1"
+        AddHandler Me.Data1.GetFilter, New Stimulsoft.Report.Events.StiFilterEventHandler(AddressOf Me.Data1__GetFilter)
         Me.Data1.Sort = New String() {"ASC", "{GetData1_Sort1}", "ASC", "{GetData1_Sort3}", "ASC", "{GetData1_Sort5}", "ASC", "{GetData1_Sort7}", "ASC", "PRTVA", "ASC", "{GetData1_Sort11}"}
         Me.Data1.Border = New Stimulsoft.Base.Drawing.StiBorder(Stimulsoft.Base.Drawing.StiBorderSides.None, System.Drawing.Color.Black, 1, Stimulsoft.Base.Drawing.StiPenStyle.Solid, False, 4, New Stimulsoft.Base.Drawing.StiSolidBrush(System.Drawing.Color.Black))
         Me.Data1.Brush = New Stimulsoft.Base.Drawing.StiSolidBrush(System.Drawing.Color.Transparent)
