@@ -264,9 +264,10 @@ namespace Stimulsoft.Report.Engine
                 }
                 report.Line++;
                 report.LineThrough++;
+                Print(band, target);
+                // Rendering after the row's texts: the reports' row counters start at 1 and step on here.
                 foreach (var g in u.Groups) g.InvokeRendering();
                 band.InvokeRendering();
-                Print(band, target);
                 foreach (var detail in u.Details) RenderUnit(detail, target, band);
                 source.SetCurrent(row);
                 previous = k;
