@@ -701,6 +701,7 @@ Public Class Lista_stat
         Me.Data1.ClientRectangle = New Stimulsoft.Base.Drawing.RectangleD(0R, 2.88R, 7.77R, 0.55R)
         Me.Data1.DataSourceName = "stat"
         Me.Data1.Name = "Data1"
+        AddHandler Me.Data1.GetFilter, New Stimulsoft.Report.Events.StiFilterEventHandler(AddressOf Me.Data1__GetFilter)
         Me.Data1.Sort = New String(-1) {}
         Me.Data1.Border = New Stimulsoft.Base.Drawing.StiBorder(Stimulsoft.Base.Drawing.StiBorderSides.None, System.Drawing.Color.Black, 1.0R, Stimulsoft.Base.Drawing.StiPenStyle.Solid, False, 4, New Stimulsoft.Base.Drawing.StiSolidBrush(System.Drawing.Color.Black))
         Me.Data1.Brush = New Stimulsoft.Base.Drawing.StiSolidBrush(System.Drawing.Color.Transparent)
