@@ -105,7 +105,7 @@ namespace Stimulsoft.Report.Engine
                 else if (c is StiPageHeaderBand) pageHeaders.Add(c);
                 else if (c is StiPageFooterBand) pageFooters.Add(c);
                 else if (c is StiBand) body.Add(c);
-                else pageLevel.Add(c);
+                else if (!(c is StiPrimitive)) pageLevel.Add(c); // lines tied to points in the bands: not printed on the page
             }
 
             StartPage(titles);
