@@ -1,5 +1,5 @@
 // Rebuilt: the constructor calls InitializeComponent and only its last slice, InitializeComponent4, survived.
-// This creates the components the fields declare, places them in their bands (left to right as printed),
+// This creates the components the fields declare, gives them their left-to-right places in their bands,
 // hooks the GetValue and condition handlers, sets the text formats, the data band, the group keys and the
 // sum services, then calls InitializeComponent4, which parents them, hooks the band events and adds the data source.
 using System;
