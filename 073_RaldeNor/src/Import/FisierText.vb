@@ -323,7 +323,7 @@ Public Class FisierText
 
                     ' The first 24 characters of a DAT line hold the account.
                     Dim ibanDecript As String = linie.Substring(0, 24)
-                    Dim SumaString As String = linie.Substring(23)
+                    Dim SumaString As String = linie.Substring(24)
                     Dim ValidContIban As Boolean = Conventie.Validari.validareContIBan(ibanDecript, Conventie.Validari.Iban.LungimiIban.Andora, True)
 
                     If Not ValidContIban Then myData.EroriImport.Add(New EroareImportDate(EroareImportDate.TipMesajEroare.ContInvalid, "Contul iban " & ibanDecript & " este invalid sau nu este cont PRISAVIK", iPozitieLinie, linie))
