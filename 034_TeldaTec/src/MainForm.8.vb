@@ -180,8 +180,7 @@ Partial Public Class MainForm
     End Sub
 
     Private Sub CautaInListaToolStripMenuItem_Click(ByVal sender As Object, ByVal e As System.EventArgs) Handles CautaInListaToolStripMenuItem.Click
-        Dim a As New Cautare()
-        a.Show()
+        Cautare.Show()
     End Sub
 
     Private Sub AfiseazaListaIbanuriIgnorateToolStripMenuItem_Click(ByVal sender As Object, ByVal e As System.EventArgs) Handles AfiseazaListaIbanuriIgnorateToolStripMenuItem.Click
