@@ -87,10 +87,9 @@ Partial Public Class MainForm
         For Each file As String In FileIO.FileSystem.GetFiles(FisierF2Curent.DirectorIntrare, FileIO.SearchOption.SearchTopLevelOnly, Conventie.MascaOriceFisierF2)
             Dim NumeFisier() As String
             Dim idConventia As String
-            ' GetFiles returns full paths, so the ID is the third underscore-separated piece of
-            ' the whole path. This holds only while the folder path has no underscore and every
-            ' matching name has at least two underscores; otherwise the index shifts or throws.
-            NumeFisier = Split(file, "_")
+            ' GetFiles returns full paths; the ID is the third underscore-separated piece of the
+            ' file name (F2_*_??????_*.dat).
+            NumeFisier = Split(FileIO.FileSystem.GetName(file), "_")
             idConventia = NumeFisier(2)
             If Not IdConventieComboBox.Items.Contains(idConventia) Then
                 IdConventieComboBox.Items.Add(idConventia)
