@@ -18,6 +18,8 @@ Public Class Viramente
     End Sub
 
     Private Sub ViramenteDataGridView_SelectionChanged(ByVal sender As Object, ByVal e As System.EventArgs) Handles ViramenteDataGridView.SelectionChanged
+        ' Mono raises this with no row selected while the window is being made.
+        If ViramenteDataGridView.SelectedRows.Count = 0 Then Exit Sub
         For Each li As DataGridViewRow In MainForm.ViramenteDataGridView.Rows
             If li.Cells(0).Value = ViramenteDataGridView.SelectedRows(0).Cells(0).Value Then
                 MainForm.ViramenteDataGridView.FirstDisplayedScrollingRowIndex = li.Index
