@@ -36,7 +36,8 @@ Public Class Log
     End Sub
 
     Private Sub SelecteazaTotToolStripMenuItem_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles SelecteazaTotToolStripMenuItem.Click
-        LogRichTextBox.SelectAll()
+        ' Select from the start to the end: Mono's RichTextBox.SelectAll selects nothing.
+        LogRichTextBox.Select(0, LogRichTextBox.TextLength)
     End Sub
 
     Private Sub CopiazaToolStripMenuItem_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles CopiazaToolStripMenuItem.Click
