@@ -1,4 +1,3 @@
-Imports System.Drawing.Printing
 
 Namespace Sistem
 
