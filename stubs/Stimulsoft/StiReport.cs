@@ -87,11 +87,7 @@ namespace Stimulsoft.Report
                 if (conversionType == typeof(TimeSpan)) return TimeSpan.Parse(text, inv);
                 if (conversionType == typeof(Guid)) return new Guid(text);
             }
-            if (conversionType == typeof(string))
-            {
-                if (value is DateTime) return ((DateTime)value).ToString(inv);
-                return Convert.ToString(value, inv);
-            }
+            if (conversionType == typeof(string)) return ToString(null, value, true);
             return Convert.ChangeType(value, conversionType, inv);
         }
 

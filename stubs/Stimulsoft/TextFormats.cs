@@ -20,9 +20,7 @@ namespace Stimulsoft.Report.Components.TextFormats
 
         public virtual string Format(object value)
         {
-            if (value == null || value == DBNull.Value) return "";
-            if (value is DateTime) return ((DateTime)value).ToString(Invariant);
-            return Convert.ToString(value, Invariant);
+            return StiReport.ToString(Component, value, true);
         }
 
         /// <summary>The value as a decimal, or null when it is not a number.</summary>
@@ -36,6 +34,14 @@ namespace Stimulsoft.Report.Components.TextFormats
             }
             try { return Convert.ToDecimal(value, Invariant); }
             catch (Exception ex) when (ex is InvalidCastException || ex is FormatException || ex is OverflowException) { return null; }
+        }
+
+        /// <summary>A string that reads as a date becomes that date; any other value stays as it is.</summary>
+        protected static object AsDate(object value)
+        {
+            DateTime parsed;
+            var text = value as string;
+            return text != null && DateTime.TryParse(text, Invariant, DateTimeStyles.None, out parsed) ? parsed : value;
         }
 
         /// <summary>The value rounded to the digits, with the given separators and negative pattern (.NET's numbering: 0 "(n)", 1 "-n", 2 "- n", 3 "n-", 4 "n -").</summary>
@@ -138,12 +144,7 @@ namespace Stimulsoft.Report.Components.TextFormats
         public override string Format(object value)
         {
             if (value == null || value == DBNull.Value) return NullDisplay;
-            if (value is string)
-            {
-                DateTime parsed;
-                if (!DateTime.TryParse((string)value, Invariant, DateTimeStyles.None, out parsed)) return (string)value;
-                value = parsed;
-            }
+            value = AsDate(value);
             if (value is DateTime) return ((DateTime)value).ToString(StringFormat, Invariant);
             return base.Format(value);
         }
@@ -162,11 +163,7 @@ namespace Stimulsoft.Report.Components.TextFormats
         public override string Format(object value)
         {
             if (value is TimeSpan) value = DateTime.MinValue + (TimeSpan)value;
-            if (value is string)
-            {
-                DateTime parsed;
-                if (DateTime.TryParse((string)value, Invariant, DateTimeStyles.None, out parsed)) value = parsed;
-            }
+            value = AsDate(value);
             if (value is DateTime) return ((DateTime)value).ToString(StringFormat, Invariant);
             return base.Format(value);
         }
@@ -190,7 +187,6 @@ namespace Stimulsoft.Report.Components.TextFormats
             if (value == null || value == DBNull.Value) return "";
             var formattable = value as IFormattable;
             if (formattable == null) return base.Format(value);
-            if (value is string) return (string)value;
             return formattable.ToString(format, Invariant);
         }
 

@@ -83,80 +83,10 @@ namespace Stimulsoft.Report.Chart
         public float[] Numbers { get; set; }
     }
 
-    public class StiXBottomAxis
+    /// <summary>What every axis stores: labels, range, title, ticks and line, then a number, a flag and the direction.</summary>
+    public abstract class StiAxis
     {
-        public StiXBottomAxis(StiAxisLabels labels, StiAxisRange range, StiAxisTitle title, StiAxisTicks ticks, StiArrowStyle arrowStyle, StiPenStyle lineStyle, Color lineColor, float lineWidth, bool visible, float number1, bool flag1, StiShowXAxis showXAxis, bool flag2, StiLegendDirection direction)
-        {
-            Labels = labels; Range = range; Title = title; Ticks = ticks; ArrowStyle = arrowStyle;
-            LineStyle = lineStyle; LineColor = lineColor; LineWidth = lineWidth; Visible = visible;
-            Number1 = number1; Flags = new[] { flag1, flag2 }; ShowXAxis = showXAxis; Direction = direction;
-        }
-
-        public StiAxisLabels Labels { get; set; }
-        public StiAxisRange Range { get; set; }
-        public StiAxisTitle Title { get; set; }
-        public StiAxisTicks Ticks { get; set; }
-        public StiArrowStyle ArrowStyle { get; set; }
-        public StiPenStyle LineStyle { get; set; }
-        public Color LineColor { get; set; }
-        public float LineWidth { get; set; }
-        public bool Visible { get; set; }
-        public float Number1 { get; set; }
-        public bool[] Flags { get; set; }
-        public StiShowXAxis ShowXAxis { get; set; }
-        public StiLegendDirection Direction { get; set; }
-    }
-
-    public class StiXTopAxis
-    {
-        public StiXTopAxis(StiAxisLabels labels, StiAxisRange range, StiAxisTitle title, StiAxisTicks ticks, StiArrowStyle arrowStyle, StiPenStyle lineStyle, Color lineColor, float lineWidth, bool visible, float number1, bool flag1, bool flag2, StiLegendDirection direction)
-        {
-            Labels = labels; Range = range; Title = title; Ticks = ticks; ArrowStyle = arrowStyle;
-            LineStyle = lineStyle; LineColor = lineColor; LineWidth = lineWidth; Visible = visible;
-            Number1 = number1; Flags = new[] { flag1, flag2 }; Direction = direction;
-        }
-
-        public StiAxisLabels Labels { get; set; }
-        public StiAxisRange Range { get; set; }
-        public StiAxisTitle Title { get; set; }
-        public StiAxisTicks Ticks { get; set; }
-        public StiArrowStyle ArrowStyle { get; set; }
-        public StiPenStyle LineStyle { get; set; }
-        public Color LineColor { get; set; }
-        public float LineWidth { get; set; }
-        public bool Visible { get; set; }
-        public float Number1 { get; set; }
-        public bool[] Flags { get; set; }
-        public StiLegendDirection Direction { get; set; }
-    }
-
-    public class StiYLeftAxis
-    {
-        public StiYLeftAxis(StiAxisLabels labels, StiAxisRange range, StiAxisTitle title, StiAxisTicks ticks, StiArrowStyle arrowStyle, StiPenStyle lineStyle, Color lineColor, float lineWidth, bool visible, float number1, bool flag1, StiShowYAxis showYAxis, StiLegendDirection direction)
-        {
-            Labels = labels; Range = range; Title = title; Ticks = ticks; ArrowStyle = arrowStyle;
-            LineStyle = lineStyle; LineColor = lineColor; LineWidth = lineWidth; Visible = visible;
-            Number1 = number1; Flag1 = flag1; ShowYAxis = showYAxis; Direction = direction;
-        }
-
-        public StiAxisLabels Labels { get; set; }
-        public StiAxisRange Range { get; set; }
-        public StiAxisTitle Title { get; set; }
-        public StiAxisTicks Ticks { get; set; }
-        public StiArrowStyle ArrowStyle { get; set; }
-        public StiPenStyle LineStyle { get; set; }
-        public Color LineColor { get; set; }
-        public float LineWidth { get; set; }
-        public bool Visible { get; set; }
-        public float Number1 { get; set; }
-        public bool Flag1 { get; set; }
-        public StiShowYAxis ShowYAxis { get; set; }
-        public StiLegendDirection Direction { get; set; }
-    }
-
-    public class StiYRightAxis
-    {
-        public StiYRightAxis(StiAxisLabels labels, StiAxisRange range, StiAxisTitle title, StiAxisTicks ticks, StiArrowStyle arrowStyle, StiPenStyle lineStyle, Color lineColor, float lineWidth, bool visible, float number1, bool flag1, StiLegendDirection direction)
+        protected StiAxis(StiAxisLabels labels, StiAxisRange range, StiAxisTitle title, StiAxisTicks ticks, StiArrowStyle arrowStyle, StiPenStyle lineStyle, Color lineColor, float lineWidth, bool visible, float number1, bool flag1, StiLegendDirection direction)
         {
             Labels = labels; Range = range; Title = title; Ticks = ticks; ArrowStyle = arrowStyle;
             LineStyle = lineStyle; LineColor = lineColor; LineWidth = lineWidth; Visible = visible;
@@ -177,44 +107,82 @@ namespace Stimulsoft.Report.Chart
         public StiLegendDirection Direction { get; set; }
     }
 
+    public class StiXBottomAxis : StiAxis
+    {
+        public StiXBottomAxis(StiAxisLabels labels, StiAxisRange range, StiAxisTitle title, StiAxisTicks ticks, StiArrowStyle arrowStyle, StiPenStyle lineStyle, Color lineColor, float lineWidth, bool visible, float number1, bool flag1, StiShowXAxis showXAxis, bool flag2, StiLegendDirection direction)
+            : base(labels, range, title, ticks, arrowStyle, lineStyle, lineColor, lineWidth, visible, number1, flag1, direction)
+        {
+            ShowXAxis = showXAxis; Flag2 = flag2;
+        }
+
+        public StiShowXAxis ShowXAxis { get; set; }
+        public bool Flag2 { get; set; }
+    }
+
+    public class StiXTopAxis : StiAxis
+    {
+        public StiXTopAxis(StiAxisLabels labels, StiAxisRange range, StiAxisTitle title, StiAxisTicks ticks, StiArrowStyle arrowStyle, StiPenStyle lineStyle, Color lineColor, float lineWidth, bool visible, float number1, bool flag1, bool flag2, StiLegendDirection direction)
+            : base(labels, range, title, ticks, arrowStyle, lineStyle, lineColor, lineWidth, visible, number1, flag1, direction)
+        {
+            Flag2 = flag2;
+        }
+
+        public bool Flag2 { get; set; }
+    }
+
+    public class StiYLeftAxis : StiAxis
+    {
+        public StiYLeftAxis(StiAxisLabels labels, StiAxisRange range, StiAxisTitle title, StiAxisTicks ticks, StiArrowStyle arrowStyle, StiPenStyle lineStyle, Color lineColor, float lineWidth, bool visible, float number1, bool flag1, StiShowYAxis showYAxis, StiLegendDirection direction)
+            : base(labels, range, title, ticks, arrowStyle, lineStyle, lineColor, lineWidth, visible, number1, flag1, direction)
+        {
+            ShowYAxis = showYAxis;
+        }
+
+        public StiShowYAxis ShowYAxis { get; set; }
+    }
+
+    public class StiYRightAxis : StiAxis
+    {
+        public StiYRightAxis(StiAxisLabels labels, StiAxisRange range, StiAxisTitle title, StiAxisTicks ticks, StiArrowStyle arrowStyle, StiPenStyle lineStyle, Color lineColor, float lineWidth, bool visible, float number1, bool flag1, StiLegendDirection direction)
+            : base(labels, range, title, ticks, arrowStyle, lineStyle, lineColor, lineWidth, visible, number1, flag1, direction)
+        {
+        }
+    }
+
     /// <summary>Major and minor grid lines: colour, pen style and whether shown, then a number.</summary>
-    public class StiGridLinesHor
+    public abstract class StiGridLines
+    {
+        protected StiGridLines(Color color, StiPenStyle style, bool visible, Color minorColor, StiPenStyle minorStyle, bool minorVisible, int number1)
+        {
+            Color = color; Style = style; Visible = visible;
+            MinorColor = minorColor; MinorStyle = minorStyle; MinorVisible = minorVisible; Number1 = number1;
+        }
+
+        public Color Color { get; set; }
+        public StiPenStyle Style { get; set; }
+        public bool Visible { get; set; }
+        public Color MinorColor { get; set; }
+        public StiPenStyle MinorStyle { get; set; }
+        public bool MinorVisible { get; set; }
+        public int Number1 { get; set; }
+    }
+
+    public class StiGridLinesHor : StiGridLines
     {
         public StiGridLinesHor(Color color, StiPenStyle style, bool visible, Color minorColor, StiPenStyle minorStyle, bool minorVisible, int number1)
-        {
-            Color = color; Style = style; Visible = visible;
-            MinorColor = minorColor; MinorStyle = minorStyle; MinorVisible = minorVisible; Number1 = number1;
-        }
-
-        public Color Color { get; set; }
-        public StiPenStyle Style { get; set; }
-        public bool Visible { get; set; }
-        public Color MinorColor { get; set; }
-        public StiPenStyle MinorStyle { get; set; }
-        public bool MinorVisible { get; set; }
-        public int Number1 { get; set; }
+            : base(color, style, visible, minorColor, minorStyle, minorVisible, number1) { }
     }
 
-    public class StiGridLinesVert
+    public class StiGridLinesVert : StiGridLines
     {
         public StiGridLinesVert(Color color, StiPenStyle style, bool visible, Color minorColor, StiPenStyle minorStyle, bool minorVisible, int number1)
-        {
-            Color = color; Style = style; Visible = visible;
-            MinorColor = minorColor; MinorStyle = minorStyle; MinorVisible = minorVisible; Number1 = number1;
-        }
-
-        public Color Color { get; set; }
-        public StiPenStyle Style { get; set; }
-        public bool Visible { get; set; }
-        public Color MinorColor { get; set; }
-        public StiPenStyle MinorStyle { get; set; }
-        public bool MinorVisible { get; set; }
-        public int Number1 { get; set; }
+            : base(color, style, visible, minorColor, minorStyle, minorVisible, number1) { }
     }
 
-    public class StiInterlacingHor
+    /// <summary>Interlaced strips: their brush and whether shown.</summary>
+    public abstract class StiInterlacing
     {
-        public StiInterlacingHor(StiBrush brush, bool visible)
+        protected StiInterlacing(StiBrush brush, bool visible)
         {
             Brush = brush;
             Visible = visible;
@@ -224,16 +192,14 @@ namespace Stimulsoft.Report.Chart
         public bool Visible { get; set; }
     }
 
-    public class StiInterlacingVert
+    public class StiInterlacingHor : StiInterlacing
     {
-        public StiInterlacingVert(StiBrush brush, bool visible)
-        {
-            Brush = brush;
-            Visible = visible;
-        }
+        public StiInterlacingHor(StiBrush brush, bool visible) : base(brush, visible) { }
+    }
 
-        public StiBrush Brush { get; set; }
-        public bool Visible { get; set; }
+    public class StiInterlacingVert : StiInterlacing
+    {
+        public StiInterlacingVert(StiBrush brush, bool visible) : base(brush, visible) { }
     }
 
     public class StiClusteredBarArea
