@@ -6,8 +6,7 @@
 Public Class Report001Tests
     <Fact>
     Public Sub GroupsByDayAndReservationWithDayAndGeneralTotals()
-        Dim text As String = RunReport.Program.Run({"001", "Report", System.IO.Path.Combine(AppContext.BaseDirectory, "..", "..", "..", "data", "001", "cantina.xml")})
-        Dim lines As String() = text.Split({vbCrLf, vbLf}, StringSplitOptions.RemoveEmptyEntries)
+        Dim lines As String() = ReportRunner.Lines("001", "Report", "cantina.xml")
         Assert.Equal({
             "GroupHeader1 | 01/03/2024",
             "Data1 | Pop Maria | 7 | 1 | 1 | 2 | fara sare | 1",

@@ -3,11 +3,8 @@
 ''' holds accounts 301 and 302, warehouse 2 account 371; the row Nisip has ALES = 0.
 ''' </summary>
 Public Class Report002
-    Private Shared ReadOnly Data002 As String = System.IO.Path.Combine(AppContext.BaseDirectory, "..", "..", "..", "data", "002")
-
     Private Shared Function Lines(ByVal dataFile As String) As String()
-        Dim text As String = RunReport.Program.Run({"002", "Lista_stoc", System.IO.Path.Combine(Data002, dataFile), "var_per=31.03.2014"})
-        Return text.Split({vbCrLf, vbLf}, StringSplitOptions.RemoveEmptyEntries)
+        Return ReportRunner.Lines("002", "Lista_stoc", dataFile, "var_per=31.03.2014")
     End Function
 
     <Fact>

@@ -4,12 +4,10 @@
 ''' (Ionescu) one Consultatii row. Doctors come in the order of their group key, tbm.ID.
 ''' </summary>
 Public Class Report003Tests
-    Private Shared ReadOnly Data003 As String = System.IO.Path.Combine(AppContext.BaseDirectory, "..", "..", "..", "data", "003")
-
     <Fact>
     Public Sub ListsEachDoctorOnItsOwnPageWithServiceAndKindSubtotals()
-        Dim text As String = RunReport.Program.Run({"003", "Servicii_medicale", System.IO.Path.Combine(Data003, "servicii.xml"), "vPer=03.2014"})
-        Dim body As String() = text.Split({vbCrLf, vbLf}, StringSplitOptions.RemoveEmptyEntries).Where(Function(l) Not l.StartsWith("GroupHeaderBand1") AndAlso Not l.StartsWith("Page1")).ToArray()
+        Dim all As String() = ReportRunner.Lines("003", "Servicii_medicale", "servicii.xml", "vPer=03.2014")
+        Dim body As String() = all.Where(Function(l) Not l.StartsWith("GroupHeaderBand1") AndAlso Not l.StartsWith("Page1")).ToArray()
         Assert.Equal({
             "-- page 1 --",
             "Data1",
@@ -45,6 +43,6 @@ Public Class Report003Tests
             "GroupFooterBand2 | TOTAL  Consultatii | 150.00",
             "FooterBand2 | TOTAL PRESTATII | 150.00",
             "PageFooter1 | pagina 2/2 | (c) Northwind Labs          www.northwind.example"}, body)
-        Assert.Contains("Popescu Dan", text.Split({vbLf}, StringSplitOptions.None).First(Function(l) l.StartsWith("GroupHeaderBand1")))
+        Assert.Contains("Popescu Dan", all.First(Function(l) l.StartsWith("GroupHeaderBand1")))
     End Sub
 End Class

@@ -5,14 +5,13 @@
 Public Class Report006Tests
     <Fact>
     Public Sub ListsOperationsWithBlankMissingDateAndDocumentAndTheTotal()
-        Dim data As String = System.IO.Path.Combine(AppContext.BaseDirectory, "..", "..", "..", "data", "006", "wtbl.xml")
-        Dim text As String = RunReport.Program.Run({"006", "Lista_Cl_Fr", data, "var_per=03.2014", "varPentru=Casa"})
+        Dim lines As String() = ReportRunner.Lines("006", "Lista_Cl_Fr", "wtbl.xml", "var_per=03.2014", "varPentru=Casa")
         Assert.Equal({
             "Data1 | 1. | 03/03/2014 | 12 | Alfa SRL | compensare | 1,234,567.50",
             "Data1 | 2. | Beta SA | regularizare | -20.00",
             "Data1 | 3. | 10/03/2014 | 7 | Gama SRL | diferente curs | 100.25",
             "ReportSummary1 | TOTAL: | 1,234,647.75",
             "PageFooter1 | pagina 1 din 1 | (c) Sample Company S.R.L.   www.samplecompany.example"},
-            text.Split({vbCrLf, vbLf}, StringSplitOptions.RemoveEmptyEntries).Skip(3).ToArray())
+            lines.Skip(3).ToArray())
     End Sub
 End Class

@@ -6,8 +6,7 @@
 Public Class Report008Tests
     <Fact>
     Public Sub ListsSelectedRowsPerSubunitWithCardAndFullTotals()
-        Dim data As String = System.IO.Path.Combine(AppContext.BaseDirectory, "..", "..", "..", "data", "008", "wtbl.xml")
-        Dim text As String = RunReport.Program.Run({"008", "Statav", data, "var_denSm1=avans", "var_denSm2=avans", "var_lunaRO=martie", "var_an=2014"})
+        Dim lines As String() = ReportRunner.Lines("008", "Statav", "wtbl.xml", "var_denSm1=avans", "var_denSm2=avans", "var_lunaRO=martie", "var_an=2014")
         Assert.Equal({
             "ReportTitle1 | Cod fiscal : | STAT  AVANS    luna  martie - 2014",
             "PageHeader1 | Nr.crt | Marca | Nume si prenume | Suma avans | card | Suma avans | Semnatura",
@@ -20,6 +19,6 @@ Public Class Report008Tests
             "GroupFooter1 | Total subunitate : | (1) | Birou | 1500 | 1500",
             "ReportSummary1 | TOTAL GENERAL | (3) | 2700 | 3900",
             "PageFooter1 | pagina 1/1 | (c) Acme Systems    www.acme.example"},
-            text.Split({vbCrLf, vbLf}, StringSplitOptions.RemoveEmptyEntries).Skip(1).ToArray())
+            lines.Skip(1).ToArray())
     End Sub
 End Class

@@ -5,9 +5,7 @@
 ''' </summary>
 Public Class Report009Tests
     Private Shared Function Bands(ByVal varTip As String) As String()()
-        Dim data As String = System.IO.Path.Combine(AppContext.BaseDirectory, "..", "..", "..", "data", "009", "wtbl.xml")
-        Dim text As String = RunReport.Program.Run({"009", "Chitanta", data, "varTip=" & varTip, "wAmPrimitDela=Ionescu Ana"})
-        Return text.Split({vbCrLf, vbLf}, StringSplitOptions.RemoveEmptyEntries).Skip(1).Select(Function(l) l.Split({" | "}, StringSplitOptions.None)).ToArray()
+        Return ReportRunner.Lines("009", "Chitanta", "wtbl.xml", "varTip=" & varTip, "wAmPrimitDela=Ionescu Ana").Skip(1).Select(Function(l) l.Split({" | "}, StringSplitOptions.None)).ToArray()
     End Function
 
     <Fact>

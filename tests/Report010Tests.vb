@@ -5,8 +5,7 @@
 Public Class Report010Tests
     <Fact>
     Public Sub ListsDeductionsWithASubtotalOnlyForEmployeesWithSeveralLines()
-        Dim data As String = System.IO.Path.Combine(AppContext.BaseDirectory, "..", "..", "..", "data", "010", "wtbl.xml")
-        Dim text As String = RunReport.Program.Run({"010", "Lista_retineri", data, "var_lunaRO=martie", "var_an=2014"})
+        Dim lines As String() = ReportRunner.Lines("010", "Lista_retineri", "wtbl.xml", "var_lunaRO=martie", "var_an=2014")
         Assert.Equal({
             "ReportTitle1 | Cod fiscal : | LISTA RETINERI LUNA  martie - 2014",
             "PageHeader1 | Nr.crt | Marca | Nume si prenume | Retinere | Suma/% | Retinut luna | Ramas",
@@ -18,6 +17,6 @@ Public Class Report010Tests
             "Data1 | 3. | 12 | Toma Vlad | Chirie | 300 | 300.00 | 0.00",
             "ReportSummary1 | TOTAL GENERAL | 1 000.00 | 1800.50",
             "PageFooter1 | pagina 1/1 | (c) Northwind Payroll S.R.L.          www.northwind-payroll.example"},
-            text.Split({vbCrLf, vbLf}, StringSplitOptions.RemoveEmptyEntries).Skip(1).ToArray())
+            lines.Skip(1).ToArray())
     End Sub
 End Class

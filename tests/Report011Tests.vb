@@ -3,11 +3,8 @@
 ''' has two lines (POZ 2 listed before POZ 1) at VAT rates 24 and 9, document 106 one line at 24.
 ''' </summary>
 Public Class Report011Tests
-    Private Shared ReadOnly Data011 As String = System.IO.Path.Combine(AppContext.BaseDirectory, "..", "..", "..", "data", "011", "nir.xml")
-
     Private Shared Function Lines(ParamArray ByVal fields As String()) As String()
-        Dim text As String = RunReport.Program.Run({"011", "Report", Data011}.Concat(fields).ToArray())
-        Return text.Split({vbCrLf, vbLf}, StringSplitOptions.RemoveEmptyEntries)
+        Return ReportRunner.Lines("011", "Report", "nir.xml", fields)
     End Function
 
     <Fact>

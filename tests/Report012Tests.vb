@@ -3,12 +3,9 @@
 ''' with no invoiced amount and one with a negative sum.
 ''' </summary>
 Public Class Report012Tests
-    Private Shared ReadOnly Data012 As String = System.IO.Path.Combine(AppContext.BaseDirectory, "..", "..", "..", "data", "012", "contracte.xml")
-
     <Fact>
     Public Sub ListsContractsWithTheirTotals()
-        Dim text As String = RunReport.Program.Run({"012", "Report", Data012, "var_cf=RO123", "varData=31.03.2014"})
-        Dim all As String() = text.Split({vbCrLf, vbLf}, StringSplitOptions.RemoveEmptyEntries)
+        Dim all As String() = ReportRunner.Lines("012", "Report", "contracte.xml", "var_cf=RO123", "varData=31.03.2014")
         Assert.Equal({
             "Data1 | 1. | Alfa SRL | RO111 | 12 | 10/01/2014 | 10/01/2015 | 1,234,567.50 | 1,000.00",
             "Data1 | 2. | Beta SA | RO222 | 7 | 01/06/2013 | 01/06/2014 | 500.25 | 0.00",

@@ -3,14 +3,11 @@
 ''' holds receipts 101 and 102 (POZ 1 and 2, listed in reverse), 102 cancelled; copy 2 holds 101.
 ''' </summary>
 Public Class Report013Tests
-    Private Shared ReadOnly Data013 As String = System.IO.Path.Combine(AppContext.BaseDirectory, "..", "..", "..", "data", "013")
-
     <Fact>
     Public Sub PrintsOneReceiptARowByCopyAndPositionMarkingTheCancelledOne()
-        Dim logo As String = System.IO.Path.Combine(Data013, "logo.png")
-        Dim text As String = RunReport.Program.Run({"013", "Chitanta", System.IO.Path.Combine(Data013, "chitante.xml"),
-            "var_cf=RO123", "wDela1=Ion Pop", "wCapSoc=1234.5", "wLogoImg=" & logo, "wImgStampila=" & logo})
-        Dim all As String() = text.Split({vbCrLf, vbLf}, StringSplitOptions.RemoveEmptyEntries)
+        Dim logo As String = ReportRunner.DataPath("013", "logo.png")
+        Dim all As String() = ReportRunner.Lines("013", "Chitanta", "chitante.xml",
+            "var_cf=RO123", "wDela1=Ion Pop", "wCapSoc=1234.5", "wLogoImg=" & logo, "wImgStampila=" & logo)
         Assert.Equal({"GroupHeaderBand1", "Data1", "Data1", "GroupHeaderBand1", "Data1"}, all.Skip(1).Select(Function(l) l.Split(" "c)(0)).ToArray())
         Dim receipts As String() = all.Where(Function(l) l.StartsWith("Data1")).ToArray()
         Assert.Contains("| RO123 | CH | 1,234.50 | nr. | 101 |", receipts(0))

@@ -3,12 +3,9 @@
 ''' tests/data/014: centre 10 has two invoices, centre 20 (listed first) one.
 ''' </summary>
 Public Class Report014Tests
-    Private Shared ReadOnly Data014 As String = System.IO.Path.Combine(AppContext.BaseDirectory, "..", "..", "..", "data", "014", "ccost.xml")
-
     <Fact>
     Public Sub ListsEachCentreWithItsSubtotalsAndTheGrandTotal()
-        Dim text As String = RunReport.Program.Run({"014", "Lista_repartizare_centre_cost", Data014, "var_cf=RO123", "var_perioada=03.2014"})
-        Dim all As String() = text.Split({vbCrLf, vbLf}, StringSplitOptions.RemoveEmptyEntries)
+        Dim all As String() = ReportRunner.Lines("014", "Lista_repartizare_centre_cost", "ccost.xml", "var_cf=RO123", "var_perioada=03.2014")
         Assert.Equal({
             "GroupHeader1 | Centru: | 10 | Magazin",
             "Data1 | 1. | 5 | Alfa SRL | 101 | 01/03/2014 | 1,000.00 | 0.00",

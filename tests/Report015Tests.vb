@@ -3,12 +3,9 @@
 ''' 03/03/2014 (POZ 2 listed before POZ 1) and one on 05/03/2014, listed first.
 ''' </summary>
 Public Class Report015Tests
-    Private Shared ReadOnly Data015 As String = System.IO.Path.Combine(AppContext.BaseDirectory, "..", "..", "..", "data", "015", "consum.xml")
-
     <Fact>
     Public Sub ListsConsumptionByDateWithDailySubtotalsAndTheGrandTotal()
-        Dim text As String = RunReport.Program.Run({"015", "Report", Data015, "varGestiune=1 Depozit", "var_per=01.03.2014 - 31.03.2014"})
-        Dim all As String() = text.Split({vbCrLf, vbLf}, StringSplitOptions.RemoveEmptyEntries)
+        Dim all As String() = ReportRunner.Lines("015", "Report", "consum.xml", "varGestiune=1 Depozit", "var_per=01.03.2014 - 31.03.2014")
         Dim body As String() = all.SkipWhile(Function(l) Not l.StartsWith("GroupHeader1")).ToArray()
         Assert.Equal({"GroupHeader1 | 03/03/2014", "Data1", "Data1", "GroupFooter1 | Total | 03/03/2014 | 4.50",
                       "GroupHeader1 | 05/03/2014", "Data1", "GroupFooter1 | Total | 05/03/2014 | 25.00",

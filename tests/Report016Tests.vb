@@ -3,12 +3,9 @@
 ''' has three components, Drojdie not chosen (ALES = 0); product Covrig 15 has one.
 ''' </summary>
 Public Class Report016Tests
-    Private Shared ReadOnly Data016 As String = System.IO.Path.Combine(AppContext.BaseDirectory, "..", "..", "..", "data", "016", "retete.xml")
-
     <Fact>
     Public Sub ListsTheChosenComponentsOfEachProduct()
-        Dim text As String = RunReport.Program.Run({"016", "Lista_vanzari", Data016, "var_cf=RO123"})
-        Dim all As String() = text.Split({vbCrLf, vbLf}, StringSplitOptions.RemoveEmptyEntries)
+        Dim all As String() = ReportRunner.Lines("016", "Lista_vanzari", "retete.xml", "var_cf=RO123")
         Assert.Equal({
             "GroupHeader3 | Produs  : | 15 | Covrig | UM | Cantitate | Masura: | 10.000 | buc",
             "Data1 | 1. | 101 | Faina | kg | 1.200",

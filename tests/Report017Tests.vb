@@ -3,12 +3,9 @@
 ''' only Popescu has a SARB value; Georgescu's row has no SARB element at all.
 ''' </summary>
 Public Class Report017Tests
-    Private Shared ReadOnly Data017 As String = System.IO.Path.Combine(AppContext.BaseDirectory, "..", "..", "..", "data", "017")
-
     <Fact>
     Public Sub ListsNumberedClientsWithExpiryDatesAndTheBirthdayLineOnlyWhereSarbIsSet()
-        Dim text As String = RunReport.Program.Run({"017", "Lista_Cl_Fr", System.IO.Path.Combine(Data017, "clienti.xml"), "varTit=Expirari ITP", "var_densoc=Contoso", "var_cf=RO123"})
-        Dim lines As String() = text.Split({vbCrLf, vbLf}, StringSplitOptions.RemoveEmptyEntries)
+        Dim lines As String() = ReportRunner.Lines("017", "Lista_Cl_Fr", "clienti.xml", "varTit=Expirari ITP", "var_densoc=Contoso", "var_cf=RO123")
         Assert.StartsWith("ReportTitle1 | Contoso | RO123 | Expirari ITP | ", lines(1))
         Assert.Equal({
             "Data1 | 1. | 12 | Popescu Ion | Sarbatorit in Sf. Ion ! | Brasov | 0722111222 | B-12-ABC Logan | 05/04/2013",

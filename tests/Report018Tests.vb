@@ -3,12 +3,9 @@
 ''' tests/data/018: Pop Vasile has ALES = 0; Vasile Radu's period has no end (year 2500).
 ''' </summary>
 Public Class Report018Tests
-    Private Shared ReadOnly Data018 As String = System.IO.Path.Combine(AppContext.BaseDirectory, "..", "..", "..", "data", "018")
-
     <Fact>
     Public Sub GroupsSelectedDependantsPerEmployeeAndLeavesAnOpenPeriodWithoutEnd()
-        Dim text As String = RunReport.Program.Run({"018", "Coasigurati", System.IO.Path.Combine(Data018, "coasig.xml"), "varTitlu=Coasigurati", "var_densoc=Contoso", "var_cf=RO123"})
-        Dim lines As String() = text.Split({vbCrLf, vbLf}, StringSplitOptions.RemoveEmptyEntries)
+        Dim lines As String() = ReportRunner.Lines("018", "Coasigurati", "coasig.xml", "varTitlu=Coasigurati", "var_densoc=Contoso", "var_cf=RO123")
         Assert.Equal({
             "ReportTitle1 | Contoso | Cod fiscal : RO123 | Coasigurati",
             "PageHeader1 | Salariat | In intretinere | Grad rudenie | CNP | De la | pana la",

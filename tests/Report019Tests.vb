@@ -4,12 +4,9 @@
 ''' without a document number.
 ''' </summary>
 Public Class Report019Tests
-    Private Shared ReadOnly Data019 As String = System.IO.Path.Combine(AppContext.BaseDirectory, "..", "..", "..", "data", "019")
-
     <Fact>
     Public Sub ListsOperationsByDateHidingZeroAmountsAndTotalsEachColumn()
-        Dim text As String = RunReport.Program.Run({"019", "Lista_Cl_Fr", System.IO.Path.Combine(Data019, "jurnal.xml"), "varPer=Martie 2014", "var_densoc=Contoso", "var_cf=RO123"})
-        Dim lines As String() = text.Split({vbCrLf, vbLf}, StringSplitOptions.RemoveEmptyEntries)
+        Dim lines As String() = ReportRunner.Lines("019", "Lista_Cl_Fr", "jurnal.xml", "varPer=Martie 2014", "var_densoc=Contoso", "var_cf=RO123")
         Assert.Equal({
             "Data1 | 1. | 02/03/2014 | CH 7 | Vanzare cu amanuntul | 300.00",
             "Data1 | 2. | 05/03/2014 | FC 12 | Incasare client Alfa | 1,250.50",

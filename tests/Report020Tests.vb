@@ -3,12 +3,9 @@
 ''' tests/data/020: the card amounts 250.004 and 100.004 carry a third decimal.
 ''' </summary>
 Public Class Report020Tests
-    Private Shared ReadOnly Data020 As String = System.IO.Path.Combine(AppContext.BaseDirectory, "..", "..", "..", "data", "020")
-
     <Fact>
     Public Sub ListsDaysAndTotalsEachColumnOverRoundedAmounts()
-        Dim text As String = RunReport.Program.Run({"020", "Lista_incasari", System.IO.Path.Combine(Data020, "incasari.xml"), "pTitlu=martie 2014", "var_densoc=Contoso", "var_cf=RO123", "pPL=Centru"})
-        Dim lines As String() = text.Split({vbCrLf, vbLf}, StringSplitOptions.RemoveEmptyEntries)
+        Dim lines As String() = ReportRunner.Lines("020", "Lista_incasari", "incasari.xml", "pTitlu=martie 2014", "var_densoc=Contoso", "var_cf=RO123", "pPL=Centru")
         Assert.StartsWith("ReportTitle1 | Cod fiscal : RO123 | Contoso | Incasari vanzari  martie 2014 | Centru | ", lines(1))
         Assert.Equal({
             "Data1 | 1. | 01/03/2014 | 1,500.00 | 250.00 | 40.00 | 0.00 | 12.50 | 300.00 | 0.00 | 2,102.50",

@@ -4,12 +4,9 @@
 ''' below zero.
 ''' </summary>
 Public Class Report021Tests
-    Private Shared ReadOnly Data021 As String = System.IO.Path.Combine(AppContext.BaseDirectory, "..", "..", "..", "data", "021")
-
     <Fact>
     Public Sub ListsSelectedRowsByWarehouseAndAccountSortedByNameWithTheirTotals()
-        Dim text As String = RunReport.Program.Run({"021", "Lista_stoc", System.IO.Path.Combine(Data021, "stoc.xml"), "var_d1=01.03.2014", "var_d2=31.03.2014", "var_densoc=Contoso", "var_cf=RO123"})
-        Dim lines As String() = text.Split({vbCrLf, vbLf}, StringSplitOptions.RemoveEmptyEntries)
+        Dim lines As String() = ReportRunner.Lines("021", "Lista_stoc", "stoc.xml", "var_d1=01.03.2014", "var_d2=31.03.2014", "var_densoc=Contoso", "var_cf=RO123")
         Assert.StartsWith("ReportTitle1 | Cod fiscal : RO123 | Contoso | Lista stoc perioada  01.03.2014 - 31.03.2014 | ", lines(1))
         Assert.Equal({
             "GroupHeader2 | GESTIUNE: | 1 | Depozit",

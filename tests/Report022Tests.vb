@@ -3,12 +3,9 @@
 ''' tests/data/022: three months of one employee, given out of order.
 ''' </summary>
 Public Class Report022Tests
-    Private Shared ReadOnly Data022 As String = System.IO.Path.Combine(AppContext.BaseDirectory, "..", "..", "..", "data", "022")
-
     <Fact>
     Public Sub PrintsTheEmployeeFromTheFirstRowAndTheMonthsNewestFirstOverTwoPages()
-        Dim text As String = RunReport.Program.Run({"022", "Report", System.IO.Path.Combine(Data022, "adev.xml"), "var_densoc=Contoso", "var_cf=RO123", "wCAEN=4711"})
-        Dim lines As String() = text.Split({vbCrLf, vbLf}, StringSplitOptions.RemoveEmptyEntries)
+        Dim lines As String() = ReportRunner.Lines("022", "Report", "adev.xml", "var_densoc=Contoso", "var_cf=RO123", "wCAEN=4711")
         Dim title As String() = lines(1).Split({" | "}, StringSplitOptions.None)
         Assert.Equal("ReportTitle1", title(0))
         For Each value As String In {"Contoso", "RO123", "4711", "Popescu Ion", "1800101080011", "BV", "123456"}

@@ -5,9 +5,8 @@
 Public Class Report023Tests
     <Fact>
     Public Sub ListsEmployeesByNameWithVoucherAndDayTotals()
-        Dim text As String = RunReport.Program.Run({"023", "Report", System.IO.Path.Combine(AppContext.BaseDirectory, "..", "..", "..", "data", "023", "tichete.xml"),
-                                                    "var_lunaRO=martie", "var_an=2014", "wSemnat1=Ion Sef", "wSemnat2=Ana Contabil", "wVarZluna=21"})
-        Dim lines As String() = text.Split({vbCrLf, vbLf}, StringSplitOptions.RemoveEmptyEntries)
+        Dim lines As String() = ReportRunner.Lines("023", "Report", "tichete.xml",
+                                                   "var_lunaRO=martie", "var_an=2014", "wSemnat1=Ion Sef", "wSemnat2=Ana Contabil", "wVarZluna=21")
         Assert.Equal({
             "Data1 | 1. | Ionescu Ana | 2850202123456 | 21 | 18 | 18",
             "Data1 | 2. | Popescu Ion | 1800101123456 | 21 | 20 | 20",

@@ -4,9 +4,8 @@
 ''' </summary>
 Public Class Report024Tests
     Private Shared Function Lines(ByVal vizMatC As String) As String()
-        Dim text As String = RunReport.Program.Run({"024", "Deviz", System.IO.Path.Combine(AppContext.BaseDirectory, "..", "..", "..", "data", "024", "deviz.xml"),
-                                                    "varBeldeDorSubsol=Deviz emis de Service", "wTOTb=23.77", "wTOTm=90", "wCotaTVA=24", "wTOTb_CUTVA=29.47", "wVizMatC=" & vizMatC})
-        Return text.Split({vbCrLf, vbLf}, StringSplitOptions.RemoveEmptyEntries)
+        Return ReportRunner.Lines("024", "Deviz", "deviz.xml",
+                                  "varBeldeDorSubsol=Deviz emis de Service", "wTOTb=23.77", "wTOTm=90", "wCotaTVA=24", "wTOTb_CUTVA=29.47", "wVizMatC=" & vizMatC)
     End Function
 
     <Fact>

@@ -6,8 +6,7 @@
 Public Class Report025Tests
     <Fact>
     Public Sub ListsStockByWarehouseAndAccountWithInitialAndIncomingValueTotals()
-        Dim text As String = RunReport.Program.Run({"025", "Lista_stoc", System.IO.Path.Combine(AppContext.BaseDirectory, "..", "..", "..", "data", "025", "stoc.xml"), "var_per=03.2014"})
-        Dim lines As String() = text.Split({vbCrLf, vbLf}, StringSplitOptions.RemoveEmptyEntries)
+        Dim lines As String() = ReportRunner.Lines("025", "Lista_stoc", "stoc.xml", "var_per=03.2014")
         Assert.Equal({
             "GroupHeader2 | Gestiune : | 1 | Depozit",
             "GroupHeader1 | Cont : | 301",

@@ -6,8 +6,7 @@
 Public Class Report026Tests
     <Fact>
     Public Sub ListsEachSelectedAccountsOwnEntriesTurnoverAndClosingBalance()
-        Dim text As String = RunReport.Program.Run({"026", "Report", System.IO.Path.Combine(AppContext.BaseDirectory, "..", "..", "..", "data", "026", "cartem.xml")})
-        Dim lines As String() = text.Split({vbCrLf, vbLf}, StringSplitOptions.RemoveEmptyEntries)
+        Dim lines As String() = ReportRunner.Lines("026", "Report", "cartem.xml")
         Assert.Equal({
             "GroupHeaderBand1 | 401    - Furnizori",
             "DataBand1 | Sold initial creditor : | 100.00",

@@ -5,9 +5,8 @@
 Public Class Report027Tests
     <Fact>
     Public Sub ListsPartnersByNameWithRowAndColumnTotalsAndBlanksZeroPeriods()
-        Dim text As String = RunReport.Program.Run({"027", "Report", System.IO.Path.Combine(AppContext.BaseDirectory, "..", "..", "..", "data", "027", "rest.xml"),
-                                                    "var_perioada=31.03.2014", "wd1=30", "wd2=60", "wd12=360"})
-        Dim lines As String() = text.Split({vbCrLf, vbLf}, StringSplitOptions.RemoveEmptyEntries)
+        Dim lines As String() = ReportRunner.Lines("027", "Report", "rest.xml",
+                                                   "var_perioada=31.03.2014", "wd1=30", "wd2=60", "wd12=360")
         Assert.Equal({
             "PageHeader1 | CNP | Nr.crt. | NUMELE SI PRENUMELE | SOLD | RESTANTE | 30 | 60 | 360 | TOTAL",
             "Data1 | 1. | 1,750,505 | Albu Ion | 80.50 | 80.50 | 30.00 | 50.50 | 80.50",

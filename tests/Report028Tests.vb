@@ -4,11 +4,9 @@
 ''' the rows come unsorted.
 ''' </summary>
 Public Class Report028Tests
-    Private Shared ReadOnly Data028 As String = System.IO.Path.Combine(AppContext.BaseDirectory, "..", "..", "..", "data", "028", "nota.xml")
-
     <Fact>
     Public Sub PrintsEachDocumentWithRoundedRowValuesAndItsNetVatAndGrossTotals()
-        Dim lines As String() = RunReport.Program.Run({"028", "Report", Data028, "var_densoc=SC Test SRL", "var_cf=RO123"}).Split({vbCrLf, vbLf}, StringSplitOptions.RemoveEmptyEntries)
+        Dim lines As String() = ReportRunner.Lines("028", "Report", "nota.xml", "var_densoc=SC Test SRL", "var_cf=RO123")
         Assert.Equal({
             "Data1 | 1. | Cozonac | buc | 2.000 | 12.50 | 25.00 | 2.25 | 345",
             "Data1 | 2. | Paine | buc | 10.000 | 1.01 | 10.05 | 1.91 | 345",
@@ -26,7 +24,7 @@ Public Class Report028Tests
 
     <Fact>
     Public Sub NewPageGrpOneStartsEachDocumentOnANewPage()
-        Dim lines As String() = RunReport.Program.Run({"028", "Report", Data028, "var_NewPageGrp=1"}).Split({vbCrLf, vbLf}, StringSplitOptions.RemoveEmptyEntries)
+        Dim lines As String() = ReportRunner.Lines("028", "Report", "nota.xml", "var_NewPageGrp=1")
         Assert.Equal({"-- page 1 --", "Cozonac", "Paine", "TVA ajustare", "-- page 2 --", "Manopera"},
             lines.Where(Function(l) l.StartsWith("--") OrElse l.StartsWith("Data1")).Select(Function(l) If(l.StartsWith("--"), l, l.Split({" | "}, StringSplitOptions.None)(2))).Take(6).ToArray())
     End Sub

@@ -5,8 +5,7 @@
 Public Class Report029Tests
     <Fact>
     Public Sub PrintsOnlyTheRequestedNoteWithRoundedLineValuesAndTotals()
-        Dim text As String = RunReport.Program.Run({"029", "Report", System.IO.Path.Combine(AppContext.BaseDirectory, "..", "..", "..", "data", "029", "nir.xml"), "var_nrdoc=15"})
-        Dim lines As String() = text.Split({vbCrLf, vbLf}, StringSplitOptions.RemoveEmptyEntries)
+        Dim lines As String() = ReportRunner.Lines("029", "Report", "nir.xml", "var_nrdoc=15")
         Assert.Equal({
             "Data1 | 1. | Ciment | BUC | 1.000 | 0.33 | 0.33 | 0.06 | 0.00 | 371",
             "Data1 | 2. | Vopsea | BUC | 3.000 | 2.50 | 7.50 | 0.60 | 0.00 | 371",

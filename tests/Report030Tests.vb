@@ -4,11 +4,8 @@
 ''' row Anulat with ACTIV = 0.
 ''' </summary>
 Public Class Report030Tests
-    Private Shared ReadOnly Data030 As String = System.IO.Path.Combine(AppContext.BaseDirectory, "..", "..", "..", "data", "030", "jurnal.xml")
-
     Private Shared Function Lines(ParamArray fields As String()) As String()
-        Dim text As String = RunReport.Program.Run({"030", "Jurnal_vanzari", Data030}.Concat(fields).ToArray())
-        Return text.Split({vbCrLf, vbLf}, StringSplitOptions.RemoveEmptyEntries)
+        Return ReportRunner.Lines("030", "Jurnal_vanzari", "jurnal.xml", fields)
     End Function
 
     <Fact>

@@ -4,11 +4,8 @@
 ''' on 3 May; opening balance 500.
 ''' </summary>
 Public Class Report031Tests
-    Private Shared ReadOnly Data031 As String = System.IO.Path.Combine(AppContext.BaseDirectory, "..", "..", "..", "data", "031", "casa.xml")
-
     Private Shared Function Lines(ParamArray fields As String()) As String()
-        Dim text As String = RunReport.Program.Run({"031", "Registru_casa_extrase", Data031, "wSoldTot=500", "var_zi=99"}.Concat(fields).ToArray())
-        Return text.Split({vbCrLf, vbLf}, StringSplitOptions.RemoveEmptyEntries)
+        Return ReportRunner.Lines("031", "Registru_casa_extrase", "casa.xml", {"wSoldTot=500", "var_zi=99"}.Concat(fields).ToArray())
     End Function
 
     <Fact>

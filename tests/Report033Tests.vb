@@ -4,11 +4,8 @@
 ''' 5121, and 5311 with TOT = -1.
 ''' </summary>
 Public Class Report033Tests
-    Private Shared ReadOnly Data033 As String = System.IO.Path.Combine(AppContext.BaseDirectory, "..", "..", "..", "data", "033", "balanta.xml")
-
     Private Shared Function Lines(ParamArray fields As String()) As String()
-        Dim text As String = RunReport.Program.Run({"033", "Lista_Balanata", Data033, "var_perioada=03.2024"}.Concat(fields).ToArray())
-        Return text.Split({vbCrLf, vbLf}, StringSplitOptions.RemoveEmptyEntries)
+        Return ReportRunner.Lines("033", "Lista_Balanata", "balanta.xml", {"var_perioada=03.2024"}.Concat(fields).ToArray())
     End Function
 
     <Fact>

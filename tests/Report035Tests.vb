@@ -3,12 +3,9 @@
 ''' tests/data/035: two employees with their medical certificates.
 ''' </summary>
 Public Class Report035Tests
-    Private Shared ReadOnly Data035 As String = System.IO.Path.Combine(AppContext.BaseDirectory, "..", "..", "..", "data", "035", "concedii.xml")
-
     <Fact>
     Public Sub ListsNumberedCertificatesForTheMonthAndTheCounty()
-        Dim text As String = RunReport.Program.Run({"035", "Report", Data035, "var_luna=3", "var_an=2024", "var_casaasig=Cluj", "wSemnat1=Director"})
-        Dim lines As String() = text.Split({vbCrLf, vbLf}, StringSplitOptions.RemoveEmptyEntries)
+        Dim lines As String() = ReportRunner.Lines("035", "Report", "concedii.xml", "var_luna=3", "var_an=2024", "var_casaasig=Cluj", "wSemnat1=Director")
         Assert.EndsWith("| Cluj | Conform Ordin nr. 430/2010 ,Art. 81, Alin. 6 | luna : 3 - 2024", lines(1))
         Assert.Equal({
             "Data1 | 1. | Pop Ion | 1800101080011 | Dr. Ionescu | CCMAG | 1234567 | Spitalul Judetean",

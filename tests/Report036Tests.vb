@@ -3,12 +3,9 @@
 ''' document 12 with two materials (one line value 1.25 x 0.5), document 13 with one.
 ''' </summary>
 Public Class Report036Tests
-    Private Shared ReadOnly Data036 As String = System.IO.Path.Combine(AppContext.BaseDirectory, "..", "..", "..", "data", "036", "bon.xml")
-
     <Fact>
     Public Sub PrintsOneVoucherPerDocumentWithRoundedLineValuesAndTheirTotal()
-        Dim text As String = RunReport.Program.Run({"036", "Report", Data036, "var_densoc=Contoso", "val_lblDenLuc=Loc"})
-        Dim lines As String() = text.Split({vbCrLf, vbLf}, StringSplitOptions.RemoveEmptyEntries).Where(Function(l) Not l.StartsWith("Page") AndAlso Not l.StartsWith("--")).ToArray()
+        Dim lines As String() = ReportRunner.Lines("036", "Report", "bon.xml", "var_densoc=Contoso", "val_lblDenLuc=Loc").Where(Function(l) Not l.StartsWith("Page") AndAlso Not l.StartsWith("--")).ToArray()
         Assert.Equal(7, lines.Length)
         Assert.Contains("| NUMAR DOCUMENT | 12 |", lines(0))
         Assert.Contains("| 03/04/2024 |", lines(0))

@@ -3,12 +3,9 @@
 ''' with two employees in group A and one in group B (listed between them), subunit 2 with one.
 ''' </summary>
 Public Class Report037Tests
-    Private Shared ReadOnly Data037 As String = System.IO.Path.Combine(AppContext.BaseDirectory, "..", "..", "..", "data", "037", "pontaj.xml")
-
     <Fact>
     Public Sub GroupsEmployeesBySubunitThenGroupAndShowsOnlyNonZeroExtraHours()
-        Dim text As String = RunReport.Program.Run({"037", "Listapontaj", Data037, "var_lunaRO=Martie", "var_an=2024"})
-        Dim lines As String() = text.Split({vbCrLf, vbLf}, StringSplitOptions.RemoveEmptyEntries)
+        Dim lines As String() = ReportRunner.Lines("037", "Listapontaj", "pontaj.xml", "var_lunaRO=Martie", "var_an=2024")
         Dim body As String() = lines.SkipWhile(Function(l) Not l.StartsWith("GroupHeader3")).TakeWhile(Function(l) Not l.StartsWith("ReportSummary")).ToArray()
         Assert.Equal({
             "GroupHeader3 | SUBUNITATE : | 1 - Productie",

@@ -3,11 +3,8 @@
 ''' reads wtbl's first row (April 2022); the second row (December 2021) is never read.
 ''' </summary>
 Public Class Report038Tests
-    Private Shared ReadOnly Data038 As String = System.IO.Path.Combine(AppContext.BaseDirectory, "..", "..", "..", "data", "038", "anexa.xml")
-
     Private Shared Function Title(ParamArray pairs As String()) As String()
-        Dim text As String = RunReport.Program.Run({"038", "Report", Data038}.Concat(pairs).ToArray())
-        Dim line As String = text.Split({vbCrLf, vbLf}, StringSplitOptions.RemoveEmptyEntries).Single(Function(l) l.StartsWith("Anexa 10 |"))
+        Dim line As String = ReportRunner.Lines("038", "Report", "anexa.xml", pairs).Single(Function(l) l.StartsWith("Anexa 10 |"))
         Return line.Split({" | "}, StringSplitOptions.None)
     End Function
 

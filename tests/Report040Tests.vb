@@ -6,9 +6,7 @@
 Public Class Report040Tests
     <Fact>
     Public Sub GroupsByTipAndTotalsTheSumasemnColumnsPerGroup()
-        Dim data As String = System.IO.Path.Combine(AppContext.BaseDirectory, "..", "..", "..", "data", "040", "cashflow.xml")
-        Dim text As String = RunReport.Program.Run({"040", "Report", data})
-        Dim body As String() = text.Split({vbCrLf, vbLf}, StringSplitOptions.RemoveEmptyEntries).Where(Function(l) l.StartsWith("Group") OrElse l.StartsWith("Data1")).ToArray()
+        Dim body As String() = ReportRunner.Lines("040", "Report", "cashflow.xml").Where(Function(l) l.StartsWith("Group") OrElse l.StartsWith("Data1")).ToArray()
         Assert.Equal({
             "GroupHeaderBand1 | Incasari",
             "Data1 | Vanzari | 200.00 | 201.00 | 202.00 | 203.00 | 204.00 | 205.00 | 206.00 | 207.00 | 208.00 | 209.00 | 210.00 | 211.00",

@@ -4,9 +4,7 @@
 ''' </summary>
 Public Class Report041Tests
     Private Shared Function Lines(ByVal an As String) As String()
-        Dim data As String = System.IO.Path.Combine(AppContext.BaseDirectory, "..", "..", "..", "data", "041", "co.xml")
-        Dim text As String = RunReport.Program.Run({"041", "StatCO", data, "var_an=" & an, "var_pr_som=0.5", "txtSan=CASS", "txtPens=CAS"})
-        Return text.Split({vbCrLf, vbLf}, StringSplitOptions.RemoveEmptyEntries).Where(Function(l) l.StartsWith("Data1") OrElse l.StartsWith("PageHeaderBand1")).ToArray()
+        Return ReportRunner.Lines("041", "StatCO", "co.xml", "var_an=" & an, "var_pr_som=0.5", "txtSan=CASS", "txtPens=CAS").Where(Function(l) l.StartsWith("Data1") OrElse l.StartsWith("PageHeaderBand1")).ToArray()
     End Function
 
     <Fact>

@@ -5,8 +5,7 @@
 Public Class Report042Tests
     <Fact>
     Public Sub ListsEachDocumentsRowsByPozWithValueAndVatDifferencesAndTheirTotals()
-        Dim data As String = System.IO.Path.Combine(AppContext.BaseDirectory, "..", "..", "..", "data", "042", "pv.xml")
-        Dim lines As String() = RunReport.Program.Run({"042", "Modificare_preturi", data}).Split({vbCrLf, vbLf}, StringSplitOptions.RemoveEmptyEntries)
+        Dim lines As String() = ReportRunner.Lines("042", "Modificare_preturi", "pv.xml")
         Dim headers As String() = lines.Where(Function(l) l.StartsWith("GroupHeader1")).ToArray()
         Assert.Equal(2, headers.Length)
         Assert.Contains("| G1 / Magazin |", headers(0))

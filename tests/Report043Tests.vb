@@ -5,8 +5,7 @@
 Public Class Report043Tests
     <Fact>
     Public Sub ListsAssetsByNameAndStoreWithRoundedValuesAndTheirTotal()
-        Dim data As String = System.IO.Path.Combine(AppContext.BaseDirectory, "..", "..", "..", "data", "043", "iesiri.xml")
-        Dim lines As String() = RunReport.Program.Run({"043", "Lista_iesire_folosinta", data}).Split({vbCrLf, vbLf}, StringSplitOptions.RemoveEmptyEntries)
+        Dim lines As String() = ReportRunner.Lines("043", "Lista_iesire_folosinta", "iesiri.xml")
         Assert.Equal({
             "Data1 | 1. | 1,001 | Birou | Sediu | 10/02/2023 | 1 | 1,250.50",
             "Data1 | 2. | 1,202 | Scaun | Depozit | 11/30/2023 | 2 | 0.00",

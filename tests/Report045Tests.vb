@@ -5,8 +5,7 @@
 Public Class Report045Tests
     <Fact>
     Public Sub OneNoticePerClientWithItsUnpaidDocumentsAndTheirRoundedTotal()
-        Dim data As String = System.IO.Path.Combine(AppContext.BaseDirectory, "..", "..", "..", "data", "045", "restante.xml")
-        Dim lines As String() = RunReport.Program.Run({"045", "Report", data}).Split({vbCrLf, vbLf}, StringSplitOptions.RemoveEmptyEntries)
+        Dim lines As String() = ReportRunner.Lines("045", "Report", "restante.xml")
         Dim body As String() = lines.Where(Function(l) l.StartsWith("--") OrElse l.StartsWith("DataBand1")).ToList() _
             .Concat(lines.Where(Function(l) l.StartsWith("GroupFooterBand1")).Select(Function(l) l.Split({" | "}, StringSplitOptions.None)(5))).ToArray()
         Assert.Equal({

@@ -5,8 +5,7 @@
 ''' </summary>
 Public Class Report047Tests
     Private Shared Function Lines(ParamArray fields As String()) As String()
-        Dim text As String = RunReport.Program.Run({"047", "Lista_bon_transfer", System.IO.Path.Combine(AppContext.BaseDirectory, "..", "..", "..", "data", "047", "bon.xml")}.Concat(fields).ToArray())
-        Return text.Split({vbCrLf, vbLf}, StringSplitOptions.RemoveEmptyEntries)
+        Return ReportRunner.Lines("047", "Lista_bon_transfer", "bon.xml", fields)
     End Function
 
     <Fact>

@@ -5,8 +5,7 @@
 ''' </summary>
 Public Class Report048Tests
     Private Shared Function Lines() As String()
-        Dim text As String = RunReport.Program.Run({"048", "Jurnal_cumparari", System.IO.Path.Combine(AppContext.BaseDirectory, "..", "..", "..", "data", "048", "jurnal.xml"), "var_PER=03.2024"})
-        Return text.Split({vbCrLf, vbLf}, StringSplitOptions.RemoveEmptyEntries)
+        Return ReportRunner.Lines("048", "Jurnal_cumparari", "jurnal.xml", "var_PER=03.2024")
     End Function
 
     <Fact>

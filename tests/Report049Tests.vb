@@ -6,8 +6,7 @@
 Public Class Report049Tests
     <Fact>
     Public Sub ListsSelectedItemsByWarehouseAccountSubgroupAndRateWithTotalsAtEachLevel()
-        Dim text As String = RunReport.Program.Run({"049", "Lista_stoc", System.IO.Path.Combine(AppContext.BaseDirectory, "..", "..", "..", "data", "049", "stoc.xml"), "var_per=03.2024"})
-        Dim lines As String() = text.Split({vbCrLf, vbLf}, StringSplitOptions.RemoveEmptyEntries)
+        Dim lines As String() = ReportRunner.Lines("049", "Lista_stoc", "stoc.xml", "var_per=03.2024")
         Assert.Equal({
             "GroupHeader2 | Gestiune : | 1 | Depozit",
             "GroupHeader1 | Cont : | 302",

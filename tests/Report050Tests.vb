@@ -6,8 +6,7 @@
 Public Class Report050Tests
     <Fact>
     Public Sub ListsMaterialsPerGroupAndTheInvoiceRecap()
-        Dim text As String = RunReport.Program.Run({"050", "Anexa", System.IO.Path.Combine(AppContext.BaseDirectory, "..", "..", "..", "data", "050", "deviz.xml"), "varExpSoftSubsol=(c) Soft"})
-        Dim lines As String() = text.Split({vbCrLf, vbLf}, StringSplitOptions.RemoveEmptyEntries)
+        Dim lines As String() = ReportRunner.Lines("050", "Anexa", "deviz.xml", "varExpSoftSubsol=(c) Soft")
         Assert.Equal({
             "Data1 | 1. | Cot | buc | 4.00 | 2.25 | 9.00 | 0.81",
             "Data1 | 2. | Teava | m | 10.00 | 5.50 | 55.00 | 10.45",

@@ -4,8 +4,7 @@
 ''' </summary>
 Public Class Report051Tests
     Private Shared Function Lines(ParamArray fields As String()) As String()
-        Dim text As String = RunReport.Program.Run({"051", "Report", System.IO.Path.Combine(AppContext.BaseDirectory, "..", "..", "..", "data", "051", "jurnal.xml")}.Concat(fields).ToArray())
-        Return text.Split({vbCrLf, vbLf}, StringSplitOptions.RemoveEmptyEntries)
+        Return ReportRunner.Lines("051", "Report", "jurnal.xml", fields)
     End Function
 
     <Fact>

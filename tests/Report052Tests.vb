@@ -4,8 +4,7 @@
 ''' </summary>
 Public Class Report052Tests
     Private Shared Function Lines(ParamArray fields As String()) As String()
-        Dim text As String = RunReport.Program.Run({"052", "Lista_stat", System.IO.Path.Combine(AppContext.BaseDirectory, "..", "..", "..", "data", "052", "stat.xml"), "vTxtSubgr=Sectie"}.Concat(fields).ToArray())
-        Return text.Split({vbCrLf, vbLf}, StringSplitOptions.RemoveEmptyEntries)
+        Return ReportRunner.Lines("052", "Lista_stat", "stat.xml", {"vTxtSubgr=Sectie"}.Concat(fields).ToArray())
     End Function
 
     <Fact>

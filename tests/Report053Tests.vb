@@ -7,12 +7,11 @@
 Public Class Report053Tests
     <Fact>
     Public Sub NumbersTheRowsAndBlanksTheYear9998EndDates()
-        Dim data As String = System.IO.Path.Combine(AppContext.BaseDirectory, "..", "..", "..", "data", "053", "persoane.xml")
         Dim culture As Globalization.CultureInfo = Threading.Thread.CurrentThread.CurrentCulture
         Dim lines As String()
         Try
             Threading.Thread.CurrentThread.CurrentCulture = New Globalization.CultureInfo("ro-RO")
-            lines = RunReport.Program.Run({"053", "Lista_persoane", data, "var_cf=RO123", "wRTitle=Lista salariati"}).Split({vbCrLf, vbLf}, StringSplitOptions.RemoveEmptyEntries)
+            lines = ReportRunner.Lines("053", "Lista_persoane", "persoane.xml", "var_cf=RO123", "wRTitle=Lista salariati")
         Finally
             Threading.Thread.CurrentThread.CurrentCulture = culture
         End Try

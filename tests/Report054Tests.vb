@@ -6,8 +6,7 @@
 ''' </summary>
 Public Class Report054Tests
     Private Shared Function Lines(ParamArray vars As String()) As String()
-        Dim data As String = System.IO.Path.Combine(AppContext.BaseDirectory, "..", "..", "..", "data", "054", "factura.xml")
-        Return RunReport.Program.Run({"054", "Lista_factura", data, "var_an=2024", "wden_fc=FACTURA"}.Concat(vars).ToArray()).Split({vbCrLf, vbLf}, StringSplitOptions.RemoveEmptyEntries)
+        Return ReportRunner.Lines("054", "Lista_factura", "factura.xml", {"var_an=2024", "wden_fc=FACTURA"}.Concat(vars).ToArray())
     End Function
 
     <Fact>

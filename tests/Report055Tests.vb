@@ -5,8 +5,7 @@
 Public Class Report055Tests
     <Fact>
     Public Sub ListsEachEmployeesMonthsInOrderWithTheirTotals()
-        Dim data As String = System.IO.Path.Combine(AppContext.BaseDirectory, "..", "..", "..", "data", "055", "stat.xml")
-        Dim lines As String() = RunReport.Program.Run({"055", "Lista_stat", data, "wSemnat1=Director"}).Split({vbCrLf, vbLf}, StringSplitOptions.RemoveEmptyEntries)
+        Dim lines As String() = ReportRunner.Lines("055", "Lista_stat", "stat.xml", "wSemnat1=Director")
         Assert.Equal({
             "Data1 | 1. | 9 | 2023 | 3000 | 0 | 21 | 168 | 0 | 1 | 1 | 1000 | 0 | 0 | 10 | 0 | 250 | 1100 | 100 | 5 | 0 | 600 | 0 | 60 | 0 | 0 | 500 | 0 | 540",
             "Data1 | 2. | 10 | 2023 | 3000 | 0 | 22 | 176 | 0 | 1 | 2 | 2000 | 0 | 0 | 20 | 0 | 500 | 2100 | 200 | 10 | 0 | 1200 | 0 | 120 | 0 | 0 | 1 000 | 0 | 1 080",

@@ -5,8 +5,7 @@
 Public Class Report056Tests
     <Fact>
     Public Sub ListsOneRowPerAssetUnderTheTitleAndCountsThePages()
-        Dim data As String = System.IO.Path.Combine(AppContext.BaseDirectory, "..", "..", "..", "data", "056", "nrinv.xml")
-        Dim lines As String() = RunReport.Program.Run({"056", "Report", data, "var_densoc=SC Test SRL", "var_CF=RO123", "var_perioada=2024"}).Split({vbCrLf, vbLf}, StringSplitOptions.RemoveEmptyEntries)
+        Dim lines As String() = ReportRunner.Lines("056", "Report", "nrinv.xml", "var_densoc=SC Test SRL", "var_CF=RO123", "var_perioada=2024")
         Assert.Equal({
             "ReportTitle1 | RO123 | SC Test SRL | REGISTRUL NUMERELOR DE INVENTAR | 2024",
             "Data1 | 1,001 | 2.1.7.1 | Strung | Atelier",

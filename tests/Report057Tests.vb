@@ -5,8 +5,7 @@
 ''' </summary>
 Public Class Report057Tests
     Private Shared Function Lines(ParamArray vars As String()) As String()
-        Dim data As String = System.IO.Path.Combine(AppContext.BaseDirectory, "..", "..", "..", "data", "057", "stoc.xml")
-        Return RunReport.Program.Run({"057", "Lista_stoc", data, "var_per=31.03.2024"}.Concat(vars).ToArray()).Split({vbCrLf, vbLf}, StringSplitOptions.RemoveEmptyEntries)
+        Return ReportRunner.Lines("057", "Lista_stoc", "stoc.xml", {"var_per=31.03.2024"}.Concat(vars).ToArray())
     End Function
 
     <Fact>

@@ -6,8 +6,7 @@
 Public Class Report058Tests
     <Fact>
     Public Sub ListsDoctorsByNameWithoutTheirZeroCellsAndTotalsEveryColumn()
-        Dim data As String = System.IO.Path.Combine(AppContext.BaseDirectory, "..", "..", "..", "data", "058", "servicii.xml")
-        Dim lines As String() = RunReport.Program.Run({"058", "Servicii_medicale", data, "vPer=03.2024"}).Split({vbCrLf, vbLf}, StringSplitOptions.RemoveEmptyEntries)
+        Dim lines As String() = ReportRunner.Lines("058", "Servicii_medicale", "servicii.xml", "vPer=03.2024")
         Assert.Equal({
             "PageHeaderBand1 | Nume medic | Col1 | Col2 | Col3 | Col4 | Col5 | Col6 | Col7 | Col8 | Col9 | Col10 | Col11 | Col12 | Col13",
             "Data1 | Albu Ana | 200 | 30 | 5 | 2",

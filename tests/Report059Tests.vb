@@ -5,8 +5,7 @@
 ''' </summary>
 Public Class Report059Tests
     Private Shared Function Lines(ParamArray vars As String()) As String()
-        Dim data As String = System.IO.Path.Combine(AppContext.BaseDirectory, "..", "..", "..", "data", "059", "stoc.xml")
-        Return RunReport.Program.Run({"059", "Lista_stoc", data, "var_per=31.03.2014"}.Concat(vars).ToArray()).Split({vbCrLf, vbLf}, StringSplitOptions.RemoveEmptyEntries)
+        Return ReportRunner.Lines("059", "Lista_stoc", "stoc.xml", {"var_per=31.03.2014"}.Concat(vars).ToArray())
     End Function
 
     <Fact>

@@ -5,8 +5,7 @@
 Public Class Report060Tests
     <Fact>
     Public Sub ListsTheMonthsNewestFirstUnderTheEmployeesIdentityAndServiceLength()
-        Dim data As String = System.IO.Path.Combine(AppContext.BaseDirectory, "..", "..", "..", "data", "060", "wtbl.xml")
-        Dim lines As String() = RunReport.Program.Run({"060", "Report", data, "var_densoc=Contoso", "wCAEN=6201", "wSemnat1=Director"}).Split({vbCrLf, vbLf}, StringSplitOptions.RemoveEmptyEntries)
+        Dim lines As String() = ReportRunner.Lines("060", "Report", "wtbl.xml", "var_densoc=Contoso", "wCAEN=6201", "wSemnat1=Director")
         Assert.Equal({
             "Data1 | 1. | 1 | 2,014 | 3 000 | 15",
             "Data1 | 2. | 10 | 2,013 | 2 900 | 15",

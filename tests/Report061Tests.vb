@@ -4,8 +4,7 @@
 ''' </summary>
 Public Class Report061Tests
     Private Shared Function Labels(ParamArray vars As String()) As String()
-        Dim data As String = System.IO.Path.Combine(AppContext.BaseDirectory, "..", "..", "..", "data", "061", "tbl.xml")
-        Return RunReport.Program.Run({"061", "Etichete", data}.Concat(vars).ToArray()).Split({vbCrLf, vbLf}, StringSplitOptions.RemoveEmptyEntries).Where(Function(l) l.StartsWith("DataBand1")).ToArray()
+        Return ReportRunner.Lines("061", "Etichete", "tbl.xml", vars).Where(Function(l) l.StartsWith("DataBand1")).ToArray()
     End Function
 
     <Fact>

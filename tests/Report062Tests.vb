@@ -5,8 +5,7 @@
 Public Class Report062Tests
     <Fact>
     Public Sub GroupsThePeopleByDayWithTheDaysAndTheGrandTotals()
-        Dim data As String = System.IO.Path.Combine(AppContext.BaseDirectory, "..", "..", "..", "data", "062", "wtbl.xml")
-        Dim lines As String() = RunReport.Program.Run({"062", "Report", data, "var_densoc=Contoso"}).Split({vbCrLf, vbLf}, StringSplitOptions.RemoveEmptyEntries)
+        Dim lines As String() = ReportRunner.Lines("062", "Report", "wtbl.xml", "var_densoc=Contoso")
         Assert.Equal({
             "GroupHeader1 | 01/03/2014",
             "Data1 | 1. | 2 | Ionescu Ana | 11 | 2 | 3 | 0 | 1 | 2 | 0",

@@ -5,8 +5,7 @@
 Public Class Report063Tests
     <Fact>
     Public Sub ChartsEachProductAgainstItsSortValueInTheCallersOrderUnderTheTitle()
-        Dim data As String = System.IO.Path.Combine(AppContext.BaseDirectory, "..", "..", "..", "data", "063", "vnz.xml")
-        Dim lines As String() = RunReport.Program.Run({"063", "Lista_vanzari", data, "wTipLista=valoric", "var_d1=01.03.2014", "var_d2=31.03.2014", "var_densoc=Contoso", "var_cf=RO123"}).Split({vbCrLf, vbLf}, StringSplitOptions.RemoveEmptyEntries)
+        Dim lines As String() = ReportRunner.Lines("063", "Lista_vanzari", "vnz.xml", "wTipLista=valoric", "var_d1=01.03.2014", "var_d2=31.03.2014", "var_densoc=Contoso", "var_cf=RO123")
         Assert.Equal({
             "-- page 1 --",
             "ReportTitle1 | Contoso | Cod fiscal : RO123 | Top vanzari valoric perioada  01.03.2014 - 31.03.2014",

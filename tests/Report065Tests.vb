@@ -6,9 +6,7 @@
 ''' </summary>
 Public Class Report065Tests
     Private Shared Function Lines(ParamArray fields As String()) As String()
-        Dim data As String = System.IO.Path.Combine(AppContext.BaseDirectory, "..", "..", "..", "data", "065", "wtbl.xml")
-        Dim text As String = RunReport.Program.Run({"065", "Registru_casa_extrase", data, "varData1=2014-03-01", "varData2=2014-03-31", "wSoldTot=100", "var_densoc=Contoso", "wSemnat1=Casier"}.Concat(fields).ToArray())
-        Return text.Split({vbCrLf, vbLf}, StringSplitOptions.RemoveEmptyEntries)
+        Return ReportRunner.Lines("065", "Registru_casa_extrase", "wtbl.xml", {"varData1=2014-03-01", "varData2=2014-03-31", "wSoldTot=100", "var_densoc=Contoso", "wSemnat1=Casier"}.Concat(fields).ToArray())
     End Function
 
     <Fact>

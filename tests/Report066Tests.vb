@@ -3,12 +3,9 @@
 ''' tests/data/066: on 1 March products Paine (two components) and Corn, on 2 March Paine again.
 ''' </summary>
 Public Class Report066Tests
-    Private Shared ReadOnly Data066 As String = System.IO.Path.Combine(AppContext.BaseDirectory, "..", "..", "..", "data", "066")
-
     <Fact>
     Public Sub CostsEachProductFromItsComponentsAndTotalsEachDateOnItsOwnPage()
-        Dim text As String = RunReport.Program.Run({"066", "Lista_vanzari", System.IO.Path.Combine(Data066, "prod.xml"), "var_d1=01.03.2014", "var_d2=31.03.2014", "var_gest=Depozit"})
-        Dim lines As String() = text.Split({vbCrLf, vbLf}, StringSplitOptions.RemoveEmptyEntries)
+        Dim lines As String() = ReportRunner.Lines("066", "Lista_vanzari", "prod.xml", "var_d1=01.03.2014", "var_d2=31.03.2014", "var_gest=Depozit")
         Assert.Equal({
             "-- page 1 --",
             "GroupHeader2 | 01/03/2014 | UM | Cantitate | Pret fara TVA | Valoare",

@@ -3,12 +3,9 @@
 ''' accounts 2131 (Strung, and Freza which was revalued) and 2133 (Autoturism).
 ''' </summary>
 Public Class Report068Tests
-    Private Shared ReadOnly Data068 As String = System.IO.Path.Combine(AppContext.BaseDirectory, "..", "..", "..", "data", "068")
-
     <Fact>
     Public Sub ListsAssetsByAccountWithRemainingValuesAccountTotalsAndTheRevaluationOnlyWhereThereIsOne()
-        Dim text As String = RunReport.Program.Run({"068", "Report", System.IO.Path.Combine(Data068, "mfixe.xml"), "wdata1=31.12.2013", "wdata2=31.01.2014"})
-        Dim lines As String() = text.Split({vbCrLf, vbLf}, StringSplitOptions.RemoveEmptyEntries)
+        Dim lines As String() = ReportRunner.Lines("068", "Report", "mfixe.xml", "wdata1=31.12.2013", "wdata2=31.01.2014")
         Assert.Contains("SITUATIA AMORTIZARII MIJLOACELOR FIXE LA DATA DE 31.01.2014", lines(1))
         ' Row: no., [revaluation captions,] class, account, [revalued value,] life, [difference,]
         ' name, inventory no., date, value, qty, depreciated, months, remaining, monthly rate,

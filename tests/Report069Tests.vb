@@ -3,12 +3,9 @@
 ''' holds Alfa SA (two documents, one part paid) and Beta SRL, account 401 holds Gama SRL.
 ''' </summary>
 Public Class Report069Tests
-    Private Shared ReadOnly Data069 As String = System.IO.Path.Combine(AppContext.BaseDirectory, "..", "..", "..", "data", "069")
-
     <Fact>
     Public Sub ListsDocumentsByAccountAndPartnerWithBalancesAgeingBucketsAndTotals()
-        Dim text As String = RunReport.Program.Run({"069", "Lista_stoc", System.IO.Path.Combine(Data069, "scad.xml"), "varTitlCF=CLIENTI", "vard=15.03.2014", "LBL1=0-30", "LBL4=peste90", "varAchit=Achitat"})
-        Dim lines As String() = text.Split({vbCrLf, vbLf}, StringSplitOptions.RemoveEmptyEntries)
+        Dim lines As String() = ReportRunner.Lines("069", "Lista_stoc", "scad.xml", "varTitlCF=CLIENTI", "vard=15.03.2014", "LBL1=0-30", "LBL4=peste90", "varAchit=Achitat")
         Assert.Equal("PageHeader1 | Numar doc. | Data | Data scad. | Zile scad. | Valoare | Achitat | Z.Intarz | De achitat | 0-30 | peste90", lines(2))
         ' Totals: value, paid, to pay, then the buckets S1..S4.
         Assert.Equal({

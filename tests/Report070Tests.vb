@@ -3,11 +3,9 @@
 ''' FX-17 (type 381) in EUR with no due date, two lines and two VAT rates.
 ''' </summary>
 Public Class Report070Tests
-    Private Shared ReadOnly Data070 As String = System.IO.Path.Combine(AppContext.BaseDirectory, "..", "..", "..", "data", "070", "factura.xml")
-
     <Fact>
     Public Sub PrintsTheInvoiceWithItsLinesTotalsPaymentAccountsAndVatBreakdown()
-        Dim lines As String() = RunReport.Program.Run({"070", "Lista_facturi", Data070, "wSftExp=Gestiune v1", "pCont1=RO49BANK1", "pCont2=RO50BANK2", "pcodPl1=42", "pcodPl2=30"}).Split({vbCrLf, vbLf}, StringSplitOptions.RemoveEmptyEntries)
+        Dim lines As String() = ReportRunner.Lines("070", "Lista_facturi", "factura.xml", "wSftExp=Gestiune v1", "pCont1=RO49BANK1", "pCont2=RO50BANK2", "pcodPl1=42", "pcodPl2=30")
         Dim header As String() = lines(1).Split({" | "}, StringSplitOptions.None)
         Assert.Equal({"GroupHeaderBand1", "Nota creditare", "Numar:"}, header.Take(3).ToArray())
         Assert.Contains("FX-17", header)
@@ -26,7 +24,7 @@ Public Class Report070Tests
 
     <Fact>
     Public Sub WithoutAFirstAccountThePaymentLabelIsLeftOut()
-        Dim lines As String() = RunReport.Program.Run({"070", "Lista_facturi", Data070, "pCont2=RO50BANK2"}).Split({vbCrLf, vbLf}, StringSplitOptions.RemoveEmptyEntries)
+        Dim lines As String() = ReportRunner.Lines("070", "Lista_facturi", "factura.xml", "pCont2=RO50BANK2")
         Assert.Equal("GroupFooterBand1 | RO50BANK2 | Plata in 30 zile | TOTAL: | 280.00 | 42.00 | 322.00 | 322.00 | EUR", lines.Single(Function(l) l.StartsWith("GroupFooterBand1")))
     End Sub
 End Class

@@ -3,12 +3,9 @@
 ''' tests/data/071: two goods lines.
 ''' </summary>
 Public Class Report071Tests
-    Private Shared ReadOnly Data071 As String = System.IO.Path.Combine(AppContext.BaseDirectory, "..", "..", "..", "data", "071")
-
     <Fact>
     Public Sub PrintsTheTransportDataTheQrCodeAndTheNumberedGoodsLines()
-        Dim text As String = RunReport.Program.Run({"071", "Lista_facturi", System.IO.Path.Combine(Data071, "tr.xml"), "pUIT=8K2M7RT4QW", "pQr=UIT:8K2M7RT4QW", "pMas=B123ABC", "pIdx=4242", "pLocI=Bucuresti", "pLocD=Cluj", "wSftExp=Gestiune v1"})
-        Dim lines As String() = text.Split({vbCrLf, vbLf}, StringSplitOptions.RemoveEmptyEntries)
+        Dim lines As String() = ReportRunner.Lines("071", "Lista_facturi", "tr.xml", "pUIT=8K2M7RT4QW", "pQr=UIT:8K2M7RT4QW", "pMas=B123ABC", "pIdx=4242", "pLocI=Bucuresti", "pLocD=Cluj", "wSftExp=Gestiune v1")
         Dim title As String() = lines(1).Split({" | "}, StringSplitOptions.None)
         Assert.Equal("ReportTitleBand1", title(0))
         Assert.Contains("Nr.masina: B123ABC", title)

@@ -4,11 +4,9 @@
 ''' deleted (CSTORN 1, quantity 0); receipt 12 has no receipt number or CIF.
 ''' </summary>
 Public Class Report072Tests
-    Private Shared ReadOnly Data072 As String = System.IO.Path.Combine(AppContext.BaseDirectory, "..", "..", "..", "data", "072", "vanzari.xml")
-
     <Fact>
     Public Sub ListsSalesByDayAndDocumentWithDeletionsTotalsAndTakings()
-        Dim lines As String() = RunReport.Program.Run({"072", "Lista_stoc", Data072, "vTit=Lista vanzari", "var_densoc=SC Test SRL", "var_cf=RO123", "vnCifB=1"}).Split({vbCrLf, vbLf}, StringSplitOptions.RemoveEmptyEntries)
+        Dim lines As String() = ReportRunner.Lines("072", "Lista_stoc", "vanzari.xml", "vTit=Lista vanzari", "var_densoc=SC Test SRL", "var_cf=RO123", "vnCifB=1")
         Assert.Equal({
             "ReportTitle1 | SC Test SRL | CIF: RO123 | Lista vanzari",
             "PageHeader1 | Nr.crt | Denumire articol | Cod | U.M. | Cantitate | Pret unitar | Valoare | Mod plata | stergeri | Valoare | (c) Fabrikam Systems S.R.L.",

@@ -4,12 +4,9 @@
 ''' with "B2", Gama's is a bare "B2".
 ''' </summary>
 Public Class Report074Tests
-    Private Shared ReadOnly Data074 As String = System.IO.Path.Combine(AppContext.BaseDirectory, "..", "..", "..", "data", "074", "stare.xml")
-
     <Fact>
     Public Sub ListsInvoicesNewestFirstWithTheirStatusAndTheGrandTotal()
-        Dim text As String = RunReport.Program.Run({"074", "Lista_facturi", Data074, "pTipPart=Client", "wSftExp=Gestiune v1"})
-        Dim lines As String() = text.Split({vbCrLf, vbLf}, StringSplitOptions.RemoveEmptyEntries)
+        Dim lines As String() = ReportRunner.Lines("074", "Lista_facturi", "stare.xml", "pTipPart=Client", "wSftExp=Gestiune v1")
         Assert.Equal({
             "PageHeader1 | Nr.crt. | Client | Factura | Data | Suma | Index | Stare",
             "Data1 | 1. | Delta SRL | 100 | 03/05/2024 | 50.00 | 5004",
@@ -25,7 +22,7 @@ Public Class Report074Tests
     Public Sub OnlyAStatusLongerThanB2ThatStartsWithB2PrintsRed()
         Dim report As Stimulsoft.Report.StiReport = CType(Activator.CreateInstance(System.Reflection.Assembly.Load("Reports074").GetType("Reports.Lista_facturi")), Stimulsoft.Report.StiReport)
         Dim data As New System.Data.DataSet()
-        data.ReadXml(Data074)
+        data.ReadXml(ReportRunner.DataPath("074", "stare.xml"))
         report.RegData(data)
         report.Render()
         Dim red As String() = report.RenderedPages(0).GetComponents().OfType(Of Stimulsoft.Report.Components.StiText)().
