@@ -1,7 +1,8 @@
-// Rebuilt: the constructor calls InitializeComponent, which no file held. This creates the components
-// the fields declare and places them as in part 029 (the same goods-received layout, whose left edges it
-// takes), hooks every handler of the class, sets the formats the handlers call, the data band, the group
-// key, the sum services and the data source with its columns.
+// Rebuilt: the constructor calls InitializeComponent, which no file held. This creates the bands, panel
+// and texts the fields declare (not the lines, nor the panel that held only lines: they print nothing) and
+// places them as in part 029 (the same goods-received layout, whose left edges it takes), hooks every
+// handler of the class, sets the formats the handlers call, the data band, the group key, the sum services
+// and the data source with its columns.
 using System;
 using Stimulsoft.Base.Drawing;
 using Stimulsoft.Report.Components;
@@ -165,35 +166,6 @@ namespace Reports
             this.Text46.Name = "Text46";
             this.Text46.GetValue += new StiGetValueEventHandler(this.Text46__GetValue);
             this.Text46.Page = this.Page1;
-            this.HorizontalLine8 = new StiHorizontalLinePrimitive();
-            this.StartPointPrimitive18 = new StiStartPointPrimitive();
-            this.EndPointPrimitive16 = new StiEndPointPrimitive();
-            this.StartPointPrimitive27 = new StiStartPointPrimitive();
-            this.EndPointPrimitive17 = new StiEndPointPrimitive();
-            this.StartPointPrimitive28 = new StiStartPointPrimitive();
-            this.EndPointPrimitive18 = new StiEndPointPrimitive();
-            this.StartPointPrimitive37 = new StiStartPointPrimitive();
-            this.EndPointPrimitive20 = new StiEndPointPrimitive();
-            this.StartPointPrimitive45 = new StiStartPointPrimitive();
-            this.StartPointPrimitive47 = new StiStartPointPrimitive();
-            this.EndPointPrimitive23 = new StiEndPointPrimitive();
-            this.StartPointPrimitive1 = new StiStartPointPrimitive();
-            this.StartPointPrimitive2 = new StiStartPointPrimitive();
-            this.StartPointPrimitive4 = new StiStartPointPrimitive();
-            this.EndPointPrimitive27 = new StiEndPointPrimitive();
-            this.EndPointPrimitive36 = new StiEndPointPrimitive();
-            this.EndPointPrimitive37 = new StiEndPointPrimitive();
-            this.EndPointPrimitive45 = new StiEndPointPrimitive();
-            this.EndPointPrimitive46 = new StiEndPointPrimitive();
-            this.EndPointPrimitive47 = new StiEndPointPrimitive();
-            this.EndPointPrimitive48 = new StiEndPointPrimitive();
-            this.EndPointPrimitive49 = new StiEndPointPrimitive();
-            this.EndPointPrimitive50 = new StiEndPointPrimitive();
-            this.HorizontalLine15 = new StiHorizontalLinePrimitive();
-            this.EndPointPrimitive21 = new StiEndPointPrimitive();
-            this.EndPointPrimitive1 = new StiEndPointPrimitive();
-            this.EndPointPrimitive2 = new StiEndPointPrimitive();
-            this.EndPointPrimitive4 = new StiEndPointPrimitive();
             // 
             // Data1
             // 
@@ -215,10 +187,6 @@ namespace Reports
             this.Text61.Name = "Text61";
             this.Text61.GetValue += new StiGetValueEventHandler(this.Text61__GetValue);
             this.Text61.Page = this.Page1;
-            this.Panel1 = new StiPanel();
-            this.Panel1.ClientRectangle = new RectangleD(7.0, 0, 0.5, 0.2);
-            this.Panel1.Name = "Panel1";
-            this.Panel1.Page = this.Page1;
             this.Text18 = new StiText();
             this.Text18.ClientRectangle = new RectangleD(3.52, 0, 0.5, 0.2);
             this.Text18.Name = "Text18";
@@ -314,45 +282,6 @@ namespace Reports
             this.Text59.Name = "Text59";
             this.Text59.GetValue += new StiGetValueEventHandler(this.Text59__GetValue);
             this.Text59.Page = this.Page1;
-            this.HorizontalLine17 = new StiHorizontalLinePrimitive();
-            this.HorizontalLine18 = new StiHorizontalLinePrimitive();
-            this.StartPointPrimitive32 = new StiStartPointPrimitive();
-            this.EndPointPrimitive32 = new StiEndPointPrimitive();
-            this.StartPointPrimitive31 = new StiStartPointPrimitive();
-            this.EndPointPrimitive31 = new StiEndPointPrimitive();
-            this.StartPointPrimitive30 = new StiStartPointPrimitive();
-            this.EndPointPrimitive30 = new StiEndPointPrimitive();
-            this.HorizontalLine6 = new StiHorizontalLinePrimitive();
-            this.HorizontalLine2 = new StiHorizontalLinePrimitive();
-            this.StartPointPrimitive29 = new StiStartPointPrimitive();
-            this.EndPointPrimitive29 = new StiEndPointPrimitive();
-            // 
-            // The lines that run across the bands and their start points, on the page
-            // 
-            this.VerticalLine29 = new StiVerticalLinePrimitive();
-            this.VerticalLine30 = new StiVerticalLinePrimitive();
-            this.VerticalLine31 = new StiVerticalLinePrimitive();
-            this.VerticalLine32 = new StiVerticalLinePrimitive();
-            this.StartPointPrimitive36 = new StiStartPointPrimitive();
-            this.StartPointPrimitive16 = new StiStartPointPrimitive();
-            this.StartPointPrimitive17 = new StiStartPointPrimitive();
-            this.StartPointPrimitive20 = new StiStartPointPrimitive();
-            this.StartPointPrimitive21 = new StiStartPointPrimitive();
-            this.StartPointPrimitive22 = new StiStartPointPrimitive();
-            this.StartPointPrimitive23 = new StiStartPointPrimitive();
-            this.StartPointPrimitive24 = new StiStartPointPrimitive();
-            this.StartPointPrimitive25 = new StiStartPointPrimitive();
-            this.StartPointPrimitive26 = new StiStartPointPrimitive();
-            this.VerticalLine16 = new StiVerticalLinePrimitive();
-            this.VerticalLine17 = new StiVerticalLinePrimitive();
-            this.VerticalLine18 = new StiVerticalLinePrimitive();
-            this.VerticalLine20 = new StiVerticalLinePrimitive();
-            this.VerticalLine21 = new StiVerticalLinePrimitive();
-            this.VerticalLine23 = new StiVerticalLinePrimitive();
-            this.VerticalLine1 = new StiVerticalLinePrimitive();
-            this.VerticalLine2 = new StiVerticalLinePrimitive();
-            this.VerticalLine4 = new StiVerticalLinePrimitive();
-            this.EndPointPrimitive28 = new StiEndPointPrimitive();
             this.Text54_Sum = new StiSumDecimalFunctionService();
             this.Text16_Sum = new StiSumDecimalFunctionService();
             this.Text53_Sum = new StiSumDecimalFunctionService();
@@ -387,43 +316,13 @@ namespace Reports
                     this.Text10,
                     this.Text13,
                     this.Text3,
-                    this.Text46,
-                    this.HorizontalLine8,
-                    this.StartPointPrimitive18,
-                    this.EndPointPrimitive16,
-                    this.StartPointPrimitive27,
-                    this.EndPointPrimitive17,
-                    this.StartPointPrimitive28,
-                    this.EndPointPrimitive18,
-                    this.StartPointPrimitive37,
-                    this.EndPointPrimitive20,
-                    this.StartPointPrimitive45,
-                    this.StartPointPrimitive47,
-                    this.EndPointPrimitive23,
-                    this.StartPointPrimitive1,
-                    this.StartPointPrimitive2,
-                    this.StartPointPrimitive4,
-                    this.EndPointPrimitive27,
-                    this.EndPointPrimitive36,
-                    this.EndPointPrimitive37,
-                    this.EndPointPrimitive45,
-                    this.EndPointPrimitive46,
-                    this.EndPointPrimitive47,
-                    this.EndPointPrimitive48,
-                    this.EndPointPrimitive49,
-                    this.EndPointPrimitive50,
-                    this.HorizontalLine15,
-                    this.EndPointPrimitive21,
-                    this.EndPointPrimitive1,
-                    this.EndPointPrimitive2,
-                    this.EndPointPrimitive4});
+                    this.Text46});
             this.Panel2.Components.Clear();
             this.Panel2.Components.AddRange(new StiComponent[] {
                     this.Text61});
             this.Data1.Components.Clear();
             this.Data1.Components.AddRange(new StiComponent[] {
                     this.Panel2,
-                    this.Panel1,
                     this.Text18,
                     this.Text19,
                     this.Text45,
@@ -441,19 +340,7 @@ namespace Reports
                     this.Text16,
                     this.Text53,
                     this.Text56,
-                    this.Text59,
-                    this.HorizontalLine17,
-                    this.HorizontalLine18,
-                    this.StartPointPrimitive32,
-                    this.EndPointPrimitive32,
-                    this.StartPointPrimitive31,
-                    this.EndPointPrimitive31,
-                    this.StartPointPrimitive30,
-                    this.EndPointPrimitive30,
-                    this.HorizontalLine6,
-                    this.HorizontalLine2,
-                    this.StartPointPrimitive29,
-                    this.EndPointPrimitive29});
+                    this.Text59});
             this.Page1.Components.Clear();
             this.Page1.Components.AddRange(new StiComponent[] {
                     this.PageHeader1,
@@ -461,31 +348,7 @@ namespace Reports
                     this.Text51,
                     this.GroupHeader1,
                     this.Data1,
-                    this.GroupFooter1,
-                    this.VerticalLine29,
-                    this.VerticalLine30,
-                    this.VerticalLine31,
-                    this.VerticalLine32,
-                    this.StartPointPrimitive36,
-                    this.StartPointPrimitive16,
-                    this.StartPointPrimitive17,
-                    this.StartPointPrimitive20,
-                    this.StartPointPrimitive21,
-                    this.StartPointPrimitive22,
-                    this.StartPointPrimitive23,
-                    this.StartPointPrimitive24,
-                    this.StartPointPrimitive25,
-                    this.StartPointPrimitive26,
-                    this.VerticalLine16,
-                    this.VerticalLine17,
-                    this.VerticalLine18,
-                    this.VerticalLine20,
-                    this.VerticalLine21,
-                    this.VerticalLine23,
-                    this.VerticalLine1,
-                    this.VerticalLine2,
-                    this.VerticalLine4,
-                    this.EndPointPrimitive28});
+                    this.GroupFooter1});
             this.Pages.Clear();
             this.Pages.AddRange(new StiPage[] {
                     this.Page1});

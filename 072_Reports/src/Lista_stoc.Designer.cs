@@ -1,8 +1,8 @@
-// Rebuilt: the constructor calls InitializeComponent, which no file held. This creates the components
-// the fields declare and places them in their bands (the title and page footer as in part 074, whose
-// same-named texts it takes), hooks every handler of the class (texts, conditions, group keys, band
-// and report events), sets the formats the handlers call, the sum services and the sources vnz and
-// TOTP with their columns.
+// Rebuilt: the constructor calls InitializeComponent, which no file held. This creates the bands and texts
+// the fields declare (not the lines, which print nothing) and places them in their bands (the title and
+// page footer as in part 074, whose same-named texts it takes), hooks every handler of the class (texts,
+// conditions, group keys, band and report events), sets the formats the handlers call, the sum services
+// and the sources vnz and TOTP with their columns.
 using System;
 using Stimulsoft.Base.Drawing;
 using Stimulsoft.Report.Components;
@@ -125,54 +125,6 @@ namespace Reports
             this.Text39.Name = "Text39";
             this.Text39.Page = this.Page1;
             this.Text39.GetValue += new StiGetValueEventHandler(this.Text39__GetValue);
-            this.EndPointPrimitive1 = new StiEndPointPrimitive();
-            this.EndPointPrimitive1.Name = "EndPointPrimitive1";
-            this.EndPointPrimitive1.Page = this.Page1;
-            this.StartPointPrimitive2 = new StiStartPointPrimitive();
-            this.StartPointPrimitive2.Name = "StartPointPrimitive2";
-            this.StartPointPrimitive2.Page = this.Page1;
-            this.EndPointPrimitive2 = new StiEndPointPrimitive();
-            this.EndPointPrimitive2.Name = "EndPointPrimitive2";
-            this.EndPointPrimitive2.Page = this.Page1;
-            this.StartPointPrimitive3 = new StiStartPointPrimitive();
-            this.StartPointPrimitive3.Name = "StartPointPrimitive3";
-            this.StartPointPrimitive3.Page = this.Page1;
-            this.EndPointPrimitive3 = new StiEndPointPrimitive();
-            this.EndPointPrimitive3.Name = "EndPointPrimitive3";
-            this.EndPointPrimitive3.Page = this.Page1;
-            this.StartPointPrimitive4 = new StiStartPointPrimitive();
-            this.StartPointPrimitive4.Name = "StartPointPrimitive4";
-            this.StartPointPrimitive4.Page = this.Page1;
-            this.EndPointPrimitive4 = new StiEndPointPrimitive();
-            this.EndPointPrimitive4.Name = "EndPointPrimitive4";
-            this.EndPointPrimitive4.Page = this.Page1;
-            this.StartPointPrimitive5 = new StiStartPointPrimitive();
-            this.StartPointPrimitive5.Name = "StartPointPrimitive5";
-            this.StartPointPrimitive5.Page = this.Page1;
-            this.EndPointPrimitive5 = new StiEndPointPrimitive();
-            this.EndPointPrimitive5.Name = "EndPointPrimitive5";
-            this.EndPointPrimitive5.Page = this.Page1;
-            this.StartPointPrimitive6 = new StiStartPointPrimitive();
-            this.StartPointPrimitive6.Name = "StartPointPrimitive6";
-            this.StartPointPrimitive6.Page = this.Page1;
-            this.EndPointPrimitive6 = new StiEndPointPrimitive();
-            this.EndPointPrimitive6.Name = "EndPointPrimitive6";
-            this.EndPointPrimitive6.Page = this.Page1;
-            this.StartPointPrimitive7 = new StiStartPointPrimitive();
-            this.StartPointPrimitive7.Name = "StartPointPrimitive7";
-            this.StartPointPrimitive7.Page = this.Page1;
-            this.EndPointPrimitive7 = new StiEndPointPrimitive();
-            this.EndPointPrimitive7.Name = "EndPointPrimitive7";
-            this.EndPointPrimitive7.Page = this.Page1;
-            this.StartPointPrimitive1 = new StiStartPointPrimitive();
-            this.StartPointPrimitive1.Name = "StartPointPrimitive1";
-            this.StartPointPrimitive1.Page = this.Page1;
-            this.StartPointPrimitive8 = new StiStartPointPrimitive();
-            this.StartPointPrimitive8.Name = "StartPointPrimitive8";
-            this.StartPointPrimitive8.Page = this.Page1;
-            this.EndPointPrimitive8 = new StiEndPointPrimitive();
-            this.EndPointPrimitive8.Name = "EndPointPrimitive8";
-            this.EndPointPrimitive8.Page = this.Page1;
             this.Text45 = new StiText();
             this.Text45.ClientRectangle = new RectangleD(7.0, 0.02, 0.75, 0.15);
             this.Text45.Name = "Text45";
@@ -438,35 +390,6 @@ namespace Reports
             this.Text37.Name = "Text37";
             this.Text37.Page = this.Page1;
             this.Text37.GetValue += new StiGetValueEventHandler(this.Text37__GetValue);
-            this.HorizontalLinePrimitive1 = new StiHorizontalLinePrimitive();
-            this.HorizontalLinePrimitive1.ClientRectangle = new RectangleD(2.0, 0.02, 3.55, 0.01);
-            this.HorizontalLinePrimitive1.Name = "HorizontalLinePrimitive1";
-            this.HorizontalLinePrimitive1.Page = this.Page1;
-            this.Rectangle1 = new StiRectanglePrimitive();
-            this.Rectangle1.ClientRectangle = new RectangleD(1.95, 0, 3.65, 0.25);
-            this.Rectangle1.Name = "Rectangle1";
-            this.Rectangle1.Page = this.Page1;
-            this.VerticalLine1 = new StiVerticalLinePrimitive();
-            this.VerticalLine1.Name = "VerticalLine1";
-            this.VerticalLine1.Page = this.Page1;
-            this.VerticalLine2 = new StiVerticalLinePrimitive();
-            this.VerticalLine2.Name = "VerticalLine2";
-            this.VerticalLine2.Page = this.Page1;
-            this.VerticalLine3 = new StiVerticalLinePrimitive();
-            this.VerticalLine3.Name = "VerticalLine3";
-            this.VerticalLine3.Page = this.Page1;
-            this.VerticalLine4 = new StiVerticalLinePrimitive();
-            this.VerticalLine4.Name = "VerticalLine4";
-            this.VerticalLine4.Page = this.Page1;
-            this.VerticalLine5 = new StiVerticalLinePrimitive();
-            this.VerticalLine5.Name = "VerticalLine5";
-            this.VerticalLine5.Page = this.Page1;
-            this.VerticalLine6 = new StiVerticalLinePrimitive();
-            this.VerticalLine6.Name = "VerticalLine6";
-            this.VerticalLine6.Page = this.Page1;
-            this.VerticalLinePrimitive1 = new StiVerticalLinePrimitive();
-            this.VerticalLinePrimitive1.Name = "VerticalLinePrimitive1";
-            this.VerticalLinePrimitive1.Page = this.Page1;
             this.Text14_Sum = new StiSumDecimalFunctionService();
             this.Text41_Sum = new StiSumDecimalFunctionService();
             this.Text29_Sum = new StiSumDecimalFunctionService();
@@ -504,22 +427,6 @@ namespace Reports
                     this.Text32,
                     this.Text38,
                     this.Text39,
-                    this.EndPointPrimitive1,
-                    this.StartPointPrimitive2,
-                    this.EndPointPrimitive2,
-                    this.StartPointPrimitive3,
-                    this.EndPointPrimitive3,
-                    this.StartPointPrimitive4,
-                    this.EndPointPrimitive4,
-                    this.StartPointPrimitive5,
-                    this.EndPointPrimitive5,
-                    this.StartPointPrimitive6,
-                    this.EndPointPrimitive6,
-                    this.StartPointPrimitive7,
-                    this.EndPointPrimitive7,
-                    this.StartPointPrimitive1,
-                    this.StartPointPrimitive8,
-                    this.EndPointPrimitive8,
                     this.Text45});
             this.GroupHeader2.Components.Clear();
             this.GroupHeader2.Components.AddRange(new StiComponent[] {
@@ -569,9 +476,7 @@ namespace Reports
             this.FooterBand2.Components.Clear();
             this.FooterBand2.Components.AddRange(new StiComponent[] {
                     this.Text36,
-                    this.Text37,
-                    this.HorizontalLinePrimitive1,
-                    this.Rectangle1});
+                    this.Text37});
             this.Page1.Components.Clear();
             this.Page1.Components.AddRange(new StiComponent[] {
                     this.ReportTitle1,
@@ -584,14 +489,7 @@ namespace Reports
                     this.GroupFooter2,
                     this.FooterBand1,
                     this.DataBand1,
-                    this.FooterBand2,
-                    this.VerticalLine1,
-                    this.VerticalLine2,
-                    this.VerticalLine3,
-                    this.VerticalLine4,
-                    this.VerticalLine5,
-                    this.VerticalLine6,
-                    this.VerticalLinePrimitive1});
+                    this.FooterBand2});
             this.Pages.Clear();
             this.Pages.AddRange(new StiPage[] {
                     this.Page1});
