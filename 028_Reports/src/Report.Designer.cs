@@ -2,7 +2,8 @@
 // and texts the fields declare (not the lines, nor the panel that held only lines: they print nothing) and
 // places them as in part 029 (the same goods-received layout, whose left edges it takes), hooks every
 // handler of the class, sets the formats the handlers call, the data band, the group key, the sum services
-// and the data source with its columns.
+// and the data source with its columns. Page is set only on the texts whose totals SetText fills: it
+// reaches the report through it.
 using System;
 using Stimulsoft.Base.Drawing;
 using Stimulsoft.Report.Components;
@@ -31,14 +32,12 @@ namespace Reports
             this.PageHeader1 = new StiPageHeaderBand();
             this.PageHeader1.ClientRectangle = new RectangleD(0, 0.15, 7.79, 0.17);
             this.PageHeader1.Name = "PageHeader1";
-            this.PageHeader1.Page = this.Page1;
             // 
             // PageFooter1
             // 
             this.PageFooter1 = new StiPageFooterBand();
             this.PageFooter1.ClientRectangle = new RectangleD(0, 10.99, 7.79, 0.3);
             this.PageFooter1.Name = "PageFooter1";
-            this.PageFooter1.Page = this.Page1;
             this.Text50 = new StiText();
             this.Text50.ClientRectangle = new RectangleD(0.58, 0, 0.5, 0.2);
             this.Text50.Name = "Text50";
@@ -48,12 +47,10 @@ namespace Reports
             this.Text28.ClientRectangle = new RectangleD(5.5, 0, 0.5, 0.2);
             this.Text28.Name = "Text28";
             this.Text28.GetValue += new StiGetValueEventHandler(this.Text28__GetValue);
-            this.Text28.Page = this.Page1;
             this.Text51 = new StiText();
             this.Text51.ClientRectangle = new RectangleD(9.36, 0, 0.5, 0.2);
             this.Text51.Name = "Text51";
             this.Text51.GetValue += new StiGetValueEventHandler(this.Text51__GetValue);
-            this.Text51.Page = this.Page1;
             // 
             // GroupHeader1
             // 
@@ -64,108 +61,87 @@ namespace Reports
             this.GroupHeader1.BeforePrint += new EventHandler(this.GroupHeader1_BeforePrint);
             this.GroupHeader1.BeginRender += new EventHandler(this.GroupHeader1__BeginRender);
             this.GroupHeader1.EndRender += new EventHandler(this.GroupHeader1__EndRender);
-            this.GroupHeader1.Page = this.Page1;
             this.Text11 = new StiText();
             this.Text11.ClientRectangle = new RectangleD(0.1, 0, 0.5, 0.2);
             this.Text11.Name = "Text11";
             this.Text11.GetValue += new StiGetValueEventHandler(this.Text11__GetValue);
-            this.Text11.Page = this.Page1;
             this.Text17 = new StiText();
             this.Text17.ClientRectangle = new RectangleD(0.1, 0, 0.5, 0.2);
             this.Text17.Name = "Text17";
             this.Text17.GetValue += new StiGetValueEventHandler(this.Text17__GetValue);
-            this.Text17.Page = this.Page1;
             this.Text20 = new StiText();
             this.Text20.ClientRectangle = new RectangleD(0.4, 0, 0.5, 0.2);
             this.Text20.Name = "Text20";
             this.Text20.GetValue += new StiGetValueEventHandler(this.Text20__GetValue);
-            this.Text20.Page = this.Page1;
             this.Text24 = new StiText();
             this.Text24.ClientRectangle = new RectangleD(3.2, 0, 0.5, 0.2);
             this.Text24.Name = "Text24";
             this.Text24.GetValue += new StiGetValueEventHandler(this.Text24__GetValue);
-            this.Text24.Page = this.Page1;
             this.Text26 = new StiText();
             this.Text26.ClientRectangle = new RectangleD(6.9, 0, 0.5, 0.2);
             this.Text26.Name = "Text26";
             this.Text26.GetValue += new StiGetValueEventHandler(this.Text26__GetValue);
-            this.Text26.Page = this.Page1;
             this.Text15 = new StiText();
             this.Text15.ClientRectangle = new RectangleD(3.52, 0, 0.5, 0.2);
             this.Text15.Name = "Text15";
             this.Text15.GetValue += new StiGetValueEventHandler(this.Text15__GetValue);
-            this.Text15.Page = this.Page1;
             this.Text25 = new StiText();
             this.Text25.ClientRectangle = new RectangleD(4.03, 0, 0.5, 0.2);
             this.Text25.Name = "Text25";
             this.Text25.GetValue += new StiGetValueEventHandler(this.Text25__GetValue);
-            this.Text25.Page = this.Page1;
             this.Text38 = new StiText();
             this.Text38.ClientRectangle = new RectangleD(4.84, 0, 0.5, 0.2);
             this.Text38.Name = "Text38";
             this.Text38.GetValue += new StiGetValueEventHandler(this.Text38__GetValue);
-            this.Text38.Page = this.Page1;
             this.Text40 = new StiText();
             this.Text40.ClientRectangle = new RectangleD(5.68, 0, 0.5, 0.2);
             this.Text40.Name = "Text40";
             this.Text40.GetValue += new StiGetValueEventHandler(this.Text40__GetValue);
-            this.Text40.Page = this.Page1;
             this.Text5 = new StiText();
             this.Text5.ClientRectangle = new RectangleD(1.42, 0, 0.5, 0.2);
             this.Text5.Name = "Text5";
             this.Text5.GetValue += new StiGetValueEventHandler(this.Text5__GetValue);
-            this.Text5.Page = this.Page1;
             this.Text6 = new StiText();
             this.Text6.ClientRectangle = new RectangleD(3.35, 0, 0.5, 0.2);
             this.Text6.Name = "Text6";
             this.Text6.GetValue += new StiGetValueEventHandler(this.Text6__GetValue);
-            this.Text6.Page = this.Page1;
             this.Text36 = new StiText();
             this.Text36.ClientRectangle = new RectangleD(2.56, 0, 0.5, 0.2);
             this.Text36.Name = "Text36";
             this.Text36.GetValue += new StiGetValueEventHandler(this.Text36__GetValue);
-            this.Text36.Page = this.Page1;
             this.Text37 = new StiText();
             this.Text37.ClientRectangle = new RectangleD(4.4, 0, 0.5, 0.2);
             this.Text37.Name = "Text37";
             this.Text37.GetValue += new StiGetValueEventHandler(this.Text37__GetValue);
             this.Text37.TextFormat = new StiDateFormatService("dd/MM/yyyy", " ");
-            this.Text37.Page = this.Page1;
             this.Text4 = new StiText();
             this.Text4.ClientRectangle = new RectangleD(0.05, 0, 0.5, 0.2);
             this.Text4.Name = "Text4";
             this.Text4.GetValue += new StiGetValueEventHandler(this.Text4__GetValue);
-            this.Text4.Page = this.Page1;
             this.Text7 = new StiText();
             this.Text7.ClientRectangle = new RectangleD(2.37, 0, 0.5, 0.2);
             this.Text7.Name = "Text7";
             this.Text7.GetValue += new StiGetValueEventHandler(this.Text7__GetValue);
-            this.Text7.Page = this.Page1;
             this.Text9 = new StiText();
             this.Text9.ClientRectangle = new RectangleD(3.84, 0, 0.5, 0.2);
             this.Text9.Name = "Text9";
             this.Text9.GetValue += new StiGetValueEventHandler(this.Text9__GetValue);
-            this.Text9.Page = this.Page1;
             this.Text10 = new StiText();
             this.Text10.ClientRectangle = new RectangleD(4.55, 0, 0.5, 0.2);
             this.Text10.Name = "Text10";
             this.Text10.GetValue += new StiGetValueEventHandler(this.Text10__GetValue);
-            this.Text10.Page = this.Page1;
             this.Text13 = new StiText();
             this.Text13.ClientRectangle = new RectangleD(0.76, 0, 0.5, 0.2);
             this.Text13.Name = "Text13";
             this.Text13.GetValue += new StiGetValueEventHandler(this.Text13__GetValue);
-            this.Text13.Page = this.Page1;
             this.Text3 = new StiText();
             this.Text3.ClientRectangle = new RectangleD(0.02, 0, 0.5, 0.2);
             this.Text3.Name = "Text3";
             this.Text3.GetValue += new StiGetValueEventHandler(this.Text3__GetValue);
-            this.Text3.Page = this.Page1;
             this.Text46 = new StiText();
             this.Text46.ClientRectangle = new RectangleD(0.71, 0, 0.5, 0.2);
             this.Text46.Name = "Text46";
             this.Text46.GetValue += new StiGetValueEventHandler(this.Text46__GetValue);
-            this.Text46.Page = this.Page1;
             // 
             // Data1
             // 
@@ -177,55 +153,45 @@ namespace Reports
                     "ASC",
                     "DPRODUS"};
             this.Data1.Rendering += new EventHandler(this.DATA1__Rendering);
-            this.Data1.Page = this.Page1;
             this.Panel2 = new StiPanel();
             this.Panel2.ClientRectangle = new RectangleD(0.1, 0, 0.5, 0.2);
             this.Panel2.Name = "Panel2";
-            this.Panel2.Page = this.Page1;
             this.Text61 = new StiText();
             this.Text61.ClientRectangle = new RectangleD(0.06, 0, 0.5, 0.2);
             this.Text61.Name = "Text61";
             this.Text61.GetValue += new StiGetValueEventHandler(this.Text61__GetValue);
-            this.Text61.Page = this.Page1;
             this.Text18 = new StiText();
             this.Text18.ClientRectangle = new RectangleD(3.52, 0, 0.5, 0.2);
             this.Text18.Name = "Text18";
             this.Text18.GetValue += new StiGetValueEventHandler(this.Text18__GetValue);
             this.Text18.TextFormat = new StiNumberFormatService(1, ".", 3, ",", 3, false, false, " ");
-            this.Text18.Page = this.Page1;
             this.Text19 = new StiText();
             this.Text19.ClientRectangle = new RectangleD(6.91, 0, 0.5, 0.2);
             this.Text19.Name = "Text19";
             this.Text19.GetValue += new StiGetValueEventHandler(this.Text19__GetValue);
-            this.Text19.Page = this.Page1;
             this.Text45 = new StiText();
             this.Text45.ClientRectangle = new RectangleD(5.61, 0, 0.5, 0.2);
             this.Text45.Name = "Text45";
             this.Text45.GetValue += new StiGetValueEventHandler(this.Text45__GetValue);
             this.Text45.TextFormat = new StiNumberFormatService(1, ".", 2, ",", 3, false, false, " ");
-            this.Text45.Page = this.Page1;
             this.Text47 = new StiText();
             this.Text47.ClientRectangle = new RectangleD(4.84, 0, 0.5, 0.2);
             this.Text47.Name = "Text47";
             this.Text47.GetValue += new StiGetValueEventHandler(this.Text47__GetValue);
             this.Text47.TextFormat = new StiNumberFormatService(1, ".", 2, ",", 3, false, false, " ");
-            this.Text47.Page = this.Page1;
             this.Text60 = new StiText();
             this.Text60.ClientRectangle = new RectangleD(4.13, 0, 0.5, 0.2);
             this.Text60.Name = "Text60";
             this.Text60.GetValue += new StiGetValueEventHandler(this.Text60__GetValue);
             this.Text60.TextFormat = new StiNumberFormatService(1, ".", 2, ",", 3, false, false, " ");
-            this.Text60.Page = this.Page1;
             this.Text12 = new StiText();
             this.Text12.ClientRectangle = new RectangleD(0.48, 0, 0.5, 0.2);
             this.Text12.Name = "Text12";
             this.Text12.GetValue += new StiGetValueEventHandler(this.Text12__GetValue);
-            this.Text12.Page = this.Page1;
             this.Text62 = new StiText();
             this.Text62.ClientRectangle = new RectangleD(3.2, 0, 0.5, 0.2);
             this.Text62.Name = "Text62";
             this.Text62.GetValue += new StiGetValueEventHandler(this.Text62__GetValue);
-            this.Text62.Page = this.Page1;
             // 
             // GroupFooter1
             // 
@@ -233,27 +199,22 @@ namespace Reports
             this.GroupFooter1.ClientRectangle = new RectangleD(0, 3.2, 7.79, 1.61);
             this.GroupFooter1.Name = "GroupFooter1";
             this.GroupFooter1.AfterPrint += new EventHandler(this.GroupFooter1_AfterPrint);
-            this.GroupFooter1.Page = this.Page1;
             this.Text21 = new StiText();
             this.Text21.ClientRectangle = new RectangleD(0.61, 0, 0.5, 0.2);
             this.Text21.Name = "Text21";
             this.Text21.GetValue += new StiGetValueEventHandler(this.Text21__GetValue);
-            this.Text21.Page = this.Page1;
             this.Text22 = new StiText();
             this.Text22.ClientRectangle = new RectangleD(2.61, 0, 0.5, 0.2);
             this.Text22.Name = "Text22";
             this.Text22.GetValue += new StiGetValueEventHandler(this.Text22__GetValue);
-            this.Text22.Page = this.Page1;
             this.Text23 = new StiText();
             this.Text23.ClientRectangle = new RectangleD(4.61, 0, 0.5, 0.2);
             this.Text23.Name = "Text23";
             this.Text23.GetValue += new StiGetValueEventHandler(this.Text23__GetValue);
-            this.Text23.Page = this.Page1;
             this.Text1 = new StiText();
             this.Text1.ClientRectangle = new RectangleD(0.24, 0, 0.5, 0.2);
             this.Text1.Name = "Text1";
             this.Text1.GetValue += new StiGetValueEventHandler(this.Text1__GetValue);
-            this.Text1.Page = this.Page1;
             this.Text54 = new StiText();
             this.Text54.ClientRectangle = new RectangleD(4.82, 0, 0.5, 0.2);
             this.Text54.Name = "Text54";
@@ -276,12 +237,10 @@ namespace Reports
             this.Text56.ClientRectangle = new RectangleD(1.92, 0, 0.5, 0.2);
             this.Text56.Name = "Text56";
             this.Text56.GetValue += new StiGetValueEventHandler(this.Text56__GetValue);
-            this.Text56.Page = this.Page1;
             this.Text59 = new StiText();
             this.Text59.ClientRectangle = new RectangleD(3.48, 0, 0.5, 0.2);
             this.Text59.Name = "Text59";
             this.Text59.GetValue += new StiGetValueEventHandler(this.Text59__GetValue);
-            this.Text59.Page = this.Page1;
             this.Text54_Sum = new StiSumDecimalFunctionService();
             this.Text16_Sum = new StiSumDecimalFunctionService();
             this.Text53_Sum = new StiSumDecimalFunctionService();

@@ -2,7 +2,8 @@
 // the fields declare (not the lines, which print nothing) and places them in their bands (the title and
 // page footer as in part 074, whose same-named texts it takes), hooks every handler of the class (texts,
 // conditions, group keys, band and report events), sets the formats the handlers call, the sum services
-// and the sources vnz and TOTP with their columns.
+// and the sources vnz and TOTP with their columns. Page is set only on the texts whose totals SetText
+// fills: it reaches the report through it.
 using System;
 using Stimulsoft.Base.Drawing;
 using Stimulsoft.Report.Components;
@@ -35,21 +36,17 @@ namespace Reports
             this.ReportTitle1 = new StiReportTitleBand();
             this.ReportTitle1.ClientRectangle = new RectangleD(0, 0.15, 7.79, 0.8);
             this.ReportTitle1.Name = "ReportTitle1";
-            this.ReportTitle1.Page = this.Page1;
             this.Text7 = new StiText();
             this.Text7.ClientRectangle = new RectangleD(1.12, 0.41, 5.54, 0.2);
             this.Text7.Name = "Text7";
-            this.Text7.Page = this.Page1;
             this.Text7.GetValue += new StiGetValueEventHandler(this.Text7__GetValue);
             this.Text46 = new StiText();
             this.Text46.ClientRectangle = new RectangleD(0.09, 0.04, 4.42, 0.2);
             this.Text46.Name = "Text46";
-            this.Text46.Page = this.Page1;
             this.Text46.GetValue += new StiGetValueEventHandler(this.Text46__GetValue);
             this.Text47 = new StiText();
             this.Text47.ClientRectangle = new RectangleD(0.11, 0.21, 1.49, 0.2);
             this.Text47.Name = "Text47";
-            this.Text47.Page = this.Page1;
             this.Text47.GetValue += new StiGetValueEventHandler(this.Text47__GetValue);
             // 
             // PageFooter1
@@ -57,7 +54,6 @@ namespace Reports
             this.PageFooter1 = new StiPageFooterBand();
             this.PageFooter1.ClientRectangle = new RectangleD(0, 11.14, 7.79, 0.15);
             this.PageFooter1.Name = "PageFooter1";
-            this.PageFooter1.Page = this.Page1;
             this.Text44 = new StiText();
             this.Text44.ClientRectangle = new RectangleD(0.75, -0.02, 2.05, 0.2);
             this.Text44.Name = "Text44";
@@ -66,7 +62,6 @@ namespace Reports
             this.Text31 = new StiText();
             this.Text31.ClientRectangle = new RectangleD(4.6, -0.02, 3.1, 0.15);
             this.Text31.Name = "Text31";
-            this.Text31.Page = this.Page1;
             this.Text31.GetValue += new StiGetValueEventHandler(this.Text31__GetValue);
             // 
             // PageHeader1
@@ -74,61 +69,49 @@ namespace Reports
             this.PageHeader1 = new StiPageHeaderBand();
             this.PageHeader1.ClientRectangle = new RectangleD(0, 1.25, 7.79, 0.4);
             this.PageHeader1.Name = "PageHeader1";
-            this.PageHeader1.Page = this.Page1;
             this.Text3 = new StiText();
             this.Text3.ClientRectangle = new RectangleD(0.07, 0.2, 0.35, 0.17);
             this.Text3.Name = "Text3";
-            this.Text3.Page = this.Page1;
             this.Text3.GetValue += new StiGetValueEventHandler(this.Text3__GetValue);
             this.Text4 = new StiText();
             this.Text4.ClientRectangle = new RectangleD(0.43, 0.2, 2.1, 0.17);
             this.Text4.Name = "Text4";
-            this.Text4.Page = this.Page1;
             this.Text4.GetValue += new StiGetValueEventHandler(this.Text4__GetValue);
             this.Text5 = new StiText();
             this.Text5.ClientRectangle = new RectangleD(2.6, 0.2, 0.55, 0.17);
             this.Text5.Name = "Text5";
-            this.Text5.Page = this.Page1;
             this.Text5.GetValue += new StiGetValueEventHandler(this.Text5__GetValue);
             this.Text18 = new StiText();
             this.Text18.ClientRectangle = new RectangleD(3.2, 0.2, 0.35, 0.17);
             this.Text18.Name = "Text18";
-            this.Text18.Page = this.Page1;
             this.Text18.GetValue += new StiGetValueEventHandler(this.Text18__GetValue);
             this.Text20 = new StiText();
             this.Text20.ClientRectangle = new RectangleD(3.6, 0.2, 0.55, 0.17);
             this.Text20.Name = "Text20";
-            this.Text20.Page = this.Page1;
             this.Text20.GetValue += new StiGetValueEventHandler(this.Text20__GetValue);
             this.Text28 = new StiText();
             this.Text28.ClientRectangle = new RectangleD(4.2, 0.2, 0.65, 0.17);
             this.Text28.Name = "Text28";
-            this.Text28.Page = this.Page1;
             this.Text28.GetValue += new StiGetValueEventHandler(this.Text28__GetValue);
             this.Text33 = new StiText();
             this.Text33.ClientRectangle = new RectangleD(4.9, 0.2, 0.65, 0.17);
             this.Text33.Name = "Text33";
-            this.Text33.Page = this.Page1;
             this.Text33.GetValue += new StiGetValueEventHandler(this.Text33__GetValue);
             this.Text32 = new StiText();
             this.Text32.ClientRectangle = new RectangleD(5.6, 0.2, 0.65, 0.17);
             this.Text32.Name = "Text32";
-            this.Text32.Page = this.Page1;
             this.Text32.GetValue += new StiGetValueEventHandler(this.Text32__GetValue);
             this.Text38 = new StiText();
             this.Text38.ClientRectangle = new RectangleD(6.95, 0.2, 0.8, 0.17);
             this.Text38.Name = "Text38";
-            this.Text38.Page = this.Page1;
             this.Text38.GetValue += new StiGetValueEventHandler(this.Text38__GetValue);
             this.Text39 = new StiText();
             this.Text39.ClientRectangle = new RectangleD(6.3, 0.02, 1.45, 0.17);
             this.Text39.Name = "Text39";
-            this.Text39.Page = this.Page1;
             this.Text39.GetValue += new StiGetValueEventHandler(this.Text39__GetValue);
             this.Text45 = new StiText();
             this.Text45.ClientRectangle = new RectangleD(7.0, 0.02, 0.75, 0.15);
             this.Text45.Name = "Text45";
-            this.Text45.Page = this.Page1;
             this.Text45.GetValue += new StiGetValueEventHandler(this.Text45__GetValue);
             // 
             // GroupHeader2
@@ -136,20 +119,17 @@ namespace Reports
             this.GroupHeader2 = new StiGroupHeaderBand();
             this.GroupHeader2.ClientRectangle = new RectangleD(0, 1.95, 7.79, 0.2);
             this.GroupHeader2.Name = "GroupHeader2";
-            this.GroupHeader2.Page = this.Page1;
             this.GroupHeader2.GetValue += new StiValueEventHandler(this.GroupHeader2__GetValue);
             this.GroupHeader2.BeginRender += new EventHandler(this.GroupHeader2__BeginRender);
             this.GroupHeader2.EndRender += new EventHandler(this.GroupHeader2__EndRender);
             this.Text10 = new StiText();
             this.Text10.ClientRectangle = new RectangleD(0.6, 0, 1.0, 0.17);
             this.Text10.Name = "Text10";
-            this.Text10.Page = this.Page1;
             this.Text10.GetValue += new StiGetValueEventHandler(this.Text10__GetValue);
             this.Text10.TextFormat = new StiDateFormatService("dd/MM/yyyy", " ");
             this.Text11 = new StiText();
             this.Text11.ClientRectangle = new RectangleD(0.07, 0, 0.5, 0.17);
             this.Text11.Name = "Text11";
-            this.Text11.Page = this.Page1;
             this.Text11.GetValue += new StiGetValueEventHandler(this.Text11__GetValue);
             // 
             // GroupHeader3
@@ -157,39 +137,32 @@ namespace Reports
             this.GroupHeader3 = new StiGroupHeaderBand();
             this.GroupHeader3.ClientRectangle = new RectangleD(0, 2.35, 7.79, 0.2);
             this.GroupHeader3.Name = "GroupHeader3";
-            this.GroupHeader3.Page = this.Page1;
             this.GroupHeader3.GetValue += new StiValueEventHandler(this.GroupHeader3__GetValue);
             this.GroupHeader3.BeginRender += new EventHandler(this.GroupHeader3__BeginRender);
             this.GroupHeader3.EndRender += new EventHandler(this.GroupHeader3__EndRender);
             this.Text21 = new StiText();
             this.Text21.ClientRectangle = new RectangleD(0.07, 0, 0.8, 0.17);
             this.Text21.Name = "Text21";
-            this.Text21.Page = this.Page1;
             this.Text21.GetValue += new StiGetValueEventHandler(this.Text21__GetValue);
             this.Text22 = new StiText();
             this.Text22.ClientRectangle = new RectangleD(0.9, 0, 1.05, 0.17);
             this.Text22.Name = "Text22";
-            this.Text22.Page = this.Page1;
             this.Text22.GetValue += new StiGetValueEventHandler(this.Text22__GetValue);
             this.Text15 = new StiText();
             this.Text15.ClientRectangle = new RectangleD(2.0, 0, 0.55, 0.17);
             this.Text15.Name = "Text15";
-            this.Text15.Page = this.Page1;
             this.Text15.GetValue += new StiGetValueEventHandler(this.Text15__GetValue);
             this.Text23 = new StiText();
             this.Text23.ClientRectangle = new RectangleD(2.6, 0, 0.55, 0.17);
             this.Text23.Name = "Text23";
-            this.Text23.Page = this.Page1;
             this.Text23.GetValue += new StiGetValueEventHandler(this.Text23__GetValue);
             this.Text25 = new StiText();
             this.Text25.ClientRectangle = new RectangleD(3.2, 0, 1.6, 0.17);
             this.Text25.Name = "Text25";
-            this.Text25.Page = this.Page1;
             this.Text25.GetValue += new StiGetValueEventHandler(this.Text25__GetValue);
             this.Text26 = new StiText();
             this.Text26.ClientRectangle = new RectangleD(5.6, 0, 0.65, 0.17);
             this.Text26.Name = "Text26";
-            this.Text26.Page = this.Page1;
             this.Text26.GetValue += new StiGetValueEventHandler(this.Text26__GetValue);
             // 
             // Data1
@@ -197,7 +170,6 @@ namespace Reports
             this.Data1 = new StiDataBand();
             this.Data1.ClientRectangle = new RectangleD(0, 2.75, 7.79, 0.2);
             this.Data1.Name = "Data1";
-            this.Data1.Page = this.Page1;
             this.Data1.DataSourceName = "vnz";
             this.Data1.Sort = new string[0];
             this.Data1.BeginRender += new EventHandler(this.Data1__BeginRender);
@@ -206,7 +178,6 @@ namespace Reports
             this.Text2 = new StiText();
             this.Text2.ClientRectangle = new RectangleD(3.6, 0, 0.55, 0.17);
             this.Text2.Name = "Text2";
-            this.Text2.Page = this.Page1;
             this.Text2.GetValue += new StiGetValueEventHandler(this.Text2__GetValue);
             this.Text2.BeforePrint += new EventHandler(this.Text2_Conditions);
             this.Text2.Border = new StiBorder(StiBorderSides.None, System.Drawing.Color.Black, 1, StiPenStyle.Solid, false, 4, new StiSolidBrush(System.Drawing.Color.Black));
@@ -214,41 +185,34 @@ namespace Reports
             this.Text8 = new StiText();
             this.Text8.ClientRectangle = new RectangleD(0.07, 0, 0.35, 0.17);
             this.Text8.Name = "Text8";
-            this.Text8.Page = this.Page1;
             this.Text8.GetValue += new StiGetValueEventHandler(this.Text8__GetValue);
             this.Text1 = new StiText();
             this.Text1.ClientRectangle = new RectangleD(0.43, 0, 2.1, 0.17);
             this.Text1.Name = "Text1";
-            this.Text1.Page = this.Page1;
             this.Text1.GetValue += new StiGetValueEventHandler(this.Text1__GetValue);
             this.Text1.BeforePrint += new EventHandler(this.Text1_Conditions);
             this.Text1.Border = new StiBorder(StiBorderSides.None, System.Drawing.Color.Black, 1, StiPenStyle.Solid, false, 4, new StiSolidBrush(System.Drawing.Color.Black));
             this.Text9 = new StiText();
             this.Text9.ClientRectangle = new RectangleD(2.6, 0, 0.55, 0.17);
             this.Text9.Name = "Text9";
-            this.Text9.Page = this.Page1;
             this.Text9.GetValue += new StiGetValueEventHandler(this.Text9__GetValue);
             this.Text19 = new StiText();
             this.Text19.ClientRectangle = new RectangleD(3.2, 0, 0.35, 0.17);
             this.Text19.Name = "Text19";
-            this.Text19.Page = this.Page1;
             this.Text19.GetValue += new StiGetValueEventHandler(this.Text19__GetValue);
             this.Text24 = new StiText();
             this.Text24.ClientRectangle = new RectangleD(4.2, 0, 0.65, 0.17);
             this.Text24.Name = "Text24";
-            this.Text24.Page = this.Page1;
             this.Text24.GetValue += new StiGetValueEventHandler(this.Text24__GetValue);
             this.Text24.TextFormat = new StiNumberFormatService(1, ".", 2, ",", 3, false, false, " ");
             this.Text27 = new StiText();
             this.Text27.ClientRectangle = new RectangleD(4.9, 0, 0.65, 0.17);
             this.Text27.Name = "Text27";
-            this.Text27.Page = this.Page1;
             this.Text27.GetValue += new StiGetValueEventHandler(this.Text27__GetValue);
             this.Text27.TextFormat = new StiNumberFormatService(1, ".", 2, ",", 3, false, false, " ");
             this.Text40 = new StiText();
             this.Text40.ClientRectangle = new RectangleD(6.95, 0, 0.8, 0.17);
             this.Text40.Name = "Text40";
-            this.Text40.Page = this.Page1;
             this.Text40.GetValue += new StiGetValueEventHandler(this.Text40__GetValue);
             this.Text40.BeforePrint += new EventHandler(this.Text40_Conditions);
             this.Text40.Border = new StiBorder(StiBorderSides.None, System.Drawing.Color.Black, 1, StiPenStyle.Solid, false, 4, new StiSolidBrush(System.Drawing.Color.Black));
@@ -256,7 +220,6 @@ namespace Reports
             this.Text48 = new StiText();
             this.Text48.ClientRectangle = new RectangleD(6.3, 0, 0.6, 0.17);
             this.Text48.Name = "Text48";
-            this.Text48.Page = this.Page1;
             this.Text48.GetValue += new StiGetValueEventHandler(this.Text48__GetValue);
             this.Text48.BeforePrint += new EventHandler(this.Text48_Conditions);
             this.Text48.Border = new StiBorder(StiBorderSides.None, System.Drawing.Color.Black, 1, StiPenStyle.Solid, false, 4, new StiSolidBrush(System.Drawing.Color.Black));
@@ -267,16 +230,13 @@ namespace Reports
             this.GroupFooter1 = new StiGroupFooterBand();
             this.GroupFooter1.ClientRectangle = new RectangleD(0, 3.15, 7.79, 0.2);
             this.GroupFooter1.Name = "GroupFooter1";
-            this.GroupFooter1.Page = this.Page1;
             this.Text12 = new StiText();
             this.Text12.ClientRectangle = new RectangleD(2.0, 0, 1.15, 0.17);
             this.Text12.Name = "Text12";
-            this.Text12.Page = this.Page1;
             this.Text12.GetValue += new StiGetValueEventHandler(this.Text12__GetValue);
             this.Text13 = new StiText();
             this.Text13.ClientRectangle = new RectangleD(3.2, 0, 0.95, 0.17);
             this.Text13.Name = "Text13";
-            this.Text13.Page = this.Page1;
             this.Text13.GetValue += new StiGetValueEventHandler(this.Text13__GetValue);
             this.Text14 = new StiText();
             this.Text14.ClientRectangle = new RectangleD(4.9, 0, 0.65, 0.17);
@@ -296,16 +256,13 @@ namespace Reports
             this.GroupFooter2 = new StiGroupFooterBand();
             this.GroupFooter2.ClientRectangle = new RectangleD(0, 3.55, 7.79, 0.2);
             this.GroupFooter2.Name = "GroupFooter2";
-            this.GroupFooter2.Page = this.Page1;
             this.Text16 = new StiText();
             this.Text16.ClientRectangle = new RectangleD(2.0, 0, 1.15, 0.17);
             this.Text16.Name = "Text16";
-            this.Text16.Page = this.Page1;
             this.Text16.GetValue += new StiGetValueEventHandler(this.Text16__GetValue);
             this.Text17 = new StiText();
             this.Text17.ClientRectangle = new RectangleD(3.2, 0, 0.95, 0.17);
             this.Text17.Name = "Text17";
-            this.Text17.Page = this.Page1;
             this.Text17.GetValue += new StiGetValueEventHandler(this.Text17__GetValue);
             this.Text17.TextFormat = new StiDateFormatService("dd/MM/yyyy", " ");
             this.Text29 = new StiText();
@@ -326,11 +283,9 @@ namespace Reports
             this.FooterBand1 = new StiFooterBand();
             this.FooterBand1.ClientRectangle = new RectangleD(0, 3.95, 7.79, 0.4);
             this.FooterBand1.Name = "FooterBand1";
-            this.FooterBand1.Page = this.Page1;
             this.Text54 = new StiText();
             this.Text54.ClientRectangle = new RectangleD(2.0, 0, 1.15, 0.17);
             this.Text54.Name = "Text54";
-            this.Text54.Page = this.Page1;
             this.Text54.GetValue += new StiGetValueEventHandler(this.Text54__GetValue);
             this.Text30 = new StiText();
             this.Text30.ClientRectangle = new RectangleD(4.9, 0, 0.65, 0.17);
@@ -341,7 +296,6 @@ namespace Reports
             this.Text6 = new StiText();
             this.Text6.ClientRectangle = new RectangleD(0.07, 0.2, 1.9, 0.17);
             this.Text6.Name = "Text6";
-            this.Text6.Page = this.Page1;
             this.Text6.GetValue += new StiGetValueEventHandler(this.Text6__GetValue);
             this.Text43 = new StiText();
             this.Text43.ClientRectangle = new RectangleD(6.95, 0, 0.8, 0.17);
@@ -355,7 +309,6 @@ namespace Reports
             this.DataBand1 = new StiDataBand();
             this.DataBand1.ClientRectangle = new RectangleD(0, 4.55, 7.79, 0.2);
             this.DataBand1.Name = "DataBand1";
-            this.DataBand1.Page = this.Page1;
             this.DataBand1.DataSourceName = "TOTP";
             this.DataBand1.Sort = new string[0];
             this.DataBand1.BeginRender += new EventHandler(this.DataBand1__BeginRender);
@@ -364,12 +317,10 @@ namespace Reports
             this.Text34 = new StiText();
             this.Text34.ClientRectangle = new RectangleD(2.0, 0, 2.1, 0.17);
             this.Text34.Name = "Text34";
-            this.Text34.Page = this.Page1;
             this.Text34.GetValue += new StiGetValueEventHandler(this.Text34__GetValue);
             this.Text35 = new StiText();
             this.Text35.ClientRectangle = new RectangleD(4.9, 0, 0.65, 0.17);
             this.Text35.Name = "Text35";
-            this.Text35.Page = this.Page1;
             this.Text35.GetValue += new StiGetValueEventHandler(this.Text35__GetValue);
             this.Text35.TextFormat = new StiNumberFormatService(1, ".", 2, ",", 3, false, false, " ");
             // 
@@ -378,7 +329,6 @@ namespace Reports
             this.FooterBand2 = new StiFooterBand();
             this.FooterBand2.ClientRectangle = new RectangleD(0, 4.95, 7.79, 0.3);
             this.FooterBand2.Name = "FooterBand2";
-            this.FooterBand2.Page = this.Page1;
             this.Text36 = new StiText();
             this.Text36.ClientRectangle = new RectangleD(4.9, 0.05, 0.65, 0.17);
             this.Text36.Name = "Text36";
@@ -388,7 +338,6 @@ namespace Reports
             this.Text37 = new StiText();
             this.Text37.ClientRectangle = new RectangleD(2.0, 0.05, 2.1, 0.17);
             this.Text37.Name = "Text37";
-            this.Text37.Page = this.Page1;
             this.Text37.GetValue += new StiGetValueEventHandler(this.Text37__GetValue);
             this.Text14_Sum = new StiSumDecimalFunctionService();
             this.Text41_Sum = new StiSumDecimalFunctionService();
