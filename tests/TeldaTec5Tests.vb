@@ -131,8 +131,7 @@ Public Class TeldaTec5Tests
     Public Sub SesiuneaSalvataSeRedeschideLaPasul2()
         Ruleaza(Sub(f, d)
                     Dim fisier = System.IO.Path.Combine(Intrare, "sesiune.txt")
-                    PanaLaPasul2(f)
-                    f.InainteButton.PerformClick()
+                    PanaLaPasul3(f)
                     Suma(f, 1, "75")
                     f.SalveazaSesiuneaSaveFileDialog.FileName = fisier
                     d.Raspuns = AddressOf ApasaOpenSave
@@ -156,8 +155,7 @@ Public Class TeldaTec5Tests
     Public Sub ExportCsvCuToateSumeleIntreGhilimele()
         Ruleaza(Sub(f, d)
                     Dim fisier = System.IO.Path.Combine(Iesire, "lista.csv")
-                    PanaLaPasul2(f)
-                    f.InainteButton.PerformClick()
+                    PanaLaPasul3(f)
                     Suma(f, 0, "10")
                     f.ExportSaveFileDialog.FileName = fisier
                     d.Raspuns = AddressOf ApasaOpenSave
@@ -173,8 +171,7 @@ Public Class TeldaTec5Tests
     <Fact>
     Public Sub ScadeSiAdunaOValoareLaToateSumele()
         Ruleaza(Sub(f, d)
-                    PanaLaPasul2(f)
-                    f.InainteButton.PerformClick()
+                    PanaLaPasul3(f)
                     Suma(f, 0, "100")
                     Suma(f, 1, "30")
                     d.Raspuns = Function(w)
@@ -198,8 +195,7 @@ Public Class TeldaTec5Tests
     <Fact>
     Public Sub ViramenteleValideSuntCeleCuSumaPesteZero()
         Ruleaza(Sub(f, d)
-                    PanaLaPasul2(f)
-                    f.InainteButton.PerformClick()
+                    PanaLaPasul3(f)
                     Suma(f, 0, "100")
                     Suma(f, 2, "7")
                     Dim randuri As String() = Nothing
@@ -217,8 +213,7 @@ Public Class TeldaTec5Tests
     <Fact>
     Public Sub InitializeazaViramentele()
         Ruleaza(Sub(f, d)
-                    PanaLaPasul2(f)
-                    f.InainteButton.PerformClick()
+                    PanaLaPasul3(f)
                     Suma(f, 0, "100")
                     d.Raspuns = Function(w) System.Windows.Forms.DialogResult.Yes
                     f.InitializeazaViramenteToolStripMenuItem.PerformClick()
@@ -244,8 +239,7 @@ Public Class TeldaTec5Tests
     <Fact>
     Public Sub CautareaGasesteRandulSiSeInchideLaSchimbareaPasului()
         Ruleaza(Sub(f, d)
-                    PanaLaPasul2(f)
-                    f.InainteButton.PerformClick()
+                    PanaLaPasul3(f)
                     f.CautaInListaToolStripMenuItem.PerformClick()
                     Dim cautare = TeldaTec.My.MyProject.Forms.Cautare
                     Assert.True(cautare.Visible)
@@ -260,8 +254,7 @@ Public Class TeldaTec5Tests
     <Fact>
     Public Sub ListareaPrevizualizeazaRandurileGrilei()
         Ruleaza(Sub(f, d)
-                    PanaLaPasul2(f)
-                    f.InainteButton.PerformClick()
+                    PanaLaPasul3(f)
                     Dim pagini = 0
                     d.Raspuns = Function(w)
                                     If TypeOf w Is System.Windows.Forms.PrintPreviewDialog Then
@@ -366,8 +359,7 @@ Public Class TeldaTec5Tests
         Try
             Ruleaza(Sub(f, d)
                         Assert.Equal({"000007"}, f.idConventieComboBox.Items.Cast(Of String))
-                        PanaLaPasul2(f)
-                        f.InainteButton.PerformClick()
+                        PanaLaPasul3(f)
                         Assert.Equal({"000042", "000007"}, TeldaTec.My.MySettings.Default.istoricIdConventii.Cast(Of String))
 
                         d.Raspuns = Function(w) System.Windows.Forms.DialogResult.Yes

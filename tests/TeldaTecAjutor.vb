@@ -114,13 +114,18 @@ Friend Module TeldaTecAjutor
         f.InainteButton.PerformClick()
     End Sub
 
+    ''' <summary>Steps 0 to 2: as PanaLaPasul2, then the sample F2 file read into the amounts grid.</summary>
+    Friend Sub PanaLaPasul3(ByVal f As TeldaTec.MainForm)
+        PanaLaPasul2(f)
+        f.InainteButton.PerformClick()
+    End Sub
+
     ''' <summary>
     ''' On to the DAT file: the F2 file read, 1500.50 and 999.999 typed, 21 December of this year
     ''' confirmed.
     ''' </summary>
     Friend Sub PanaLaPasul5(ByVal f As TeldaTec.MainForm, ByVal d As Dialoguri)
-        PanaLaPasul2(f)
-        f.InainteButton.PerformClick()
+        PanaLaPasul3(f)
         Suma(f, 0, "1500.50")
         Suma(f, 1, "999.999")
         f.InainteButton.PerformClick()

@@ -82,8 +82,7 @@ Public Class TeldaTecTests
     <Fact>
     Public Sub Pasul3SumeleTotalulSiComisionul()
         Ruleaza(Sub(f, d)
-                    PanaLaPasul2(f)
-                    f.InainteButton.PerformClick()
+                    PanaLaPasul3(f)
                     Suma(f, 0, "1500.50")
                     Suma(f, 1, "999.999")
                     Assert.Equal("2,500.50 RON", f.TotalFisierTextBox.Text)
@@ -102,8 +101,7 @@ Public Class TeldaTecTests
     <Fact>
     Public Sub Pasul3RefuzaTotalulZeroSiPesteLimita()
         Ruleaza(Sub(f, d)
-                    PanaLaPasul2(f)
-                    f.InainteButton.PerformClick()
+                    PanaLaPasul3(f)
                     f.InainteButton.PerformClick()
                     Suma(f, 0, "500000000")
                     Suma(f, 1, "0.01")
@@ -121,8 +119,7 @@ Public Class TeldaTecTests
     <Fact>
     Public Sub Pasul4DataPlatii()
         Ruleaza(Sub(f, d)
-                    PanaLaPasul2(f)
-                    f.InainteButton.PerformClick()
+                    PanaLaPasul3(f)
                     Suma(f, 0, "100")
                     f.InainteButton.PerformClick()
                     Dim urmatoarea As Date = RaldeNor.Sistem.Data.PrimaZiSaptamanaViitoare()
@@ -198,8 +195,7 @@ Public Class TeldaTecTests
     <Fact>
     Public Sub InapoiIntrerupereSiInchidereCuConfirmare()
         Ruleaza(Sub(f, d)
-                    PanaLaPasul2(f)
-                    f.InainteButton.PerformClick()
+                    PanaLaPasul3(f)
                     Suma(f, 0, "100")
                     d.Raspuns = Function(w) System.Windows.Forms.DialogResult.No
                     f.InapoiButton.PerformClick()
