@@ -33,7 +33,7 @@ Public Class RaldeNorTests
     Public Sub CriptorCodeazaSiDecodeazaFisierul()
         Dim linie As String = "RO75BRDE441SV123456789000000000123450" & vbLf
         Dim clar As Byte() = System.Text.Encoding.ASCII.GetBytes(linie)
-        Dim codat As Byte() = clar.Select(Function(b) CByte((b Mod 16) * 16 + b \ 16)).ToArray()
+        Dim codat As Byte() = Inversat(clar)
         Dim fisClar As String = System.IO.Path.GetTempFileName()
         Dim fisCodat As String = System.IO.Path.GetTempFileName()
         Dim fisDecodat As String = System.IO.Path.GetTempFileName()

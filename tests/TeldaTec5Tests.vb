@@ -89,7 +89,7 @@ Public Class TeldaTec5Tests
     Public Sub Pasul2SumeleDinUltimulFisierDat()
         Ruleaza(Sub(f, d)
                     Dim clar = "antet" & vbLf & "RO27BRDE441SV111111111000000000150050" & vbLf & Strain & "0000000020000" & vbLf & "subsol"
-                    System.IO.File.WriteAllBytes(System.IO.Path.Combine(Iesire, "00000042.dat"), System.Text.Encoding.ASCII.GetBytes(clar).Select(Function(b) CByte((b Mod 16) * 16 + b \ 16)).ToArray())
+                    System.IO.File.WriteAllBytes(System.IO.Path.Combine(Iesire, "00000042.dat"), Inversat(System.Text.Encoding.ASCII.GetBytes(clar)))
                     Importa(f, f.Optiune6SelectionButton)
                     Assert.Equal(3, f.PasCurent)
                     Assert.Equal({"1,500.50", "0.00", "0.00"}, Grila(f))

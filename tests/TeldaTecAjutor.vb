@@ -135,7 +135,12 @@ Friend Module TeldaTecAjutor
         f.InainteButton.PerformClick()
     End Sub
 
+    ''' <summary>The F2/DAT files' coding: the two halves of every byte swapped, the same both ways.</summary>
+    Friend Function Inversat(ByVal octeti As Byte()) As Byte()
+        Return octeti.Select(Function(b) CByte((b Mod 16) * 16 + b \ 16)).ToArray()
+    End Function
+
     Friend Function Decodat(ByVal fisier As String) As String
-        Return System.Text.Encoding.ASCII.GetString(System.IO.File.ReadAllBytes(fisier).Select(Function(b) CByte((b Mod 16) * 16 + b \ 16)).ToArray())
+        Return System.Text.Encoding.ASCII.GetString(Inversat(System.IO.File.ReadAllBytes(fisier)))
     End Function
 End Module
