@@ -10,7 +10,7 @@ Public Class Report013Tests
             "var_cf=RO123", "wDela1=Ion Pop", "wCapSoc=1234.5", "wLogoImg=" & logo, "wImgStampila=" & logo)
         Assert.Equal({"GroupHeaderBand1", "Data1", "Data1", "GroupHeaderBand1", "Data1"}, all.Skip(1).Select(Function(l) l.Split(" "c)(0)).ToArray())
         Dim receipts As String() = all.Where(Function(l) l.StartsWith("Data1")).ToArray()
-        Assert.Contains("| RO123 | CH | 1,234.50 | nr. | 101 |", receipts(0))
+        Assert.Contains("| RO123 | CH | 1234.50 | nr. | 101 |", receipts(0))
         Assert.Contains("| 1 500.00 | Ion Pop |", receipts(0))
         Assert.Contains("| 10/03/2014 |", receipts(0))
         Assert.DoesNotContain("ANULATA", receipts(0))

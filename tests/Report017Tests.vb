@@ -9,7 +9,7 @@ Public Class Report017Tests
         Assert.StartsWith("ReportTitle1 | Contoso | RO123 | Expirari ITP | ", lines(1))
         Assert.Equal({
             "Data1 | 1. | 12 | Popescu Ion | Sarbatorit in Sf. Ion ! | Brasov | 0722111222 | B-12-ABC Logan | 05/04/2013",
-            "Data1 | 2. | 1,250 | Ionescu Maria | Sacele | 0744333444 | BV-07-XYZ Golf | 20/05/2013",
+            "Data1 | 2. | 1250 | Ionescu Maria | Sacele | 0744333444 | BV-07-XYZ Golf | 20/05/2013",
             "Data1 | 3. | 7 | Georgescu Dan | Codlea | 0755666777 | CV-01-DAN Octavia | 30/06/2013",
             "PageFooter1 | pagina 1 din 1 | (c) Sample Company S.R.L.   www.sample-company.example"}, lines.Skip(3).ToArray())
     End Sub

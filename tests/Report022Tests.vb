@@ -12,9 +12,9 @@ Public Class Report022Tests
             Assert.Contains(value, title)
         Next
         Assert.Equal({
-            "Data1 | 1. | 2 | 2,020 | 3 250 | 3 100",
-            "Data1 | 2. | 1 | 2,020 | 3 200 | 3 050",
-            "Data1 | 3. | 12 | 2,019 | 3 000 | 3 000",
+            "Data1 | 1. | 2 | 2020 | 3 250 | 3 100",
+            "Data1 | 2. | 1 | 2020 | 3 200 | 3 050",
+            "Data1 | 3. | 12 | 2019 | 3 000 | 3 000",
             "PageFooter1 | pagina 1 din 2 | (c) Northwind Apps          www.northwindapps.example",
             "-- page 2 --"}, lines.Skip(3).Take(5).ToArray())
         Assert.Equal("PageFooterBand1 | pagina 2 din 2 | (c) Northwind Apps          www.northwindapps.example", lines.Last())

@@ -9,8 +9,8 @@ Public Class Report027Tests
                                                    "var_perioada=31.03.2014", "wd1=30", "wd2=60", "wd12=360")
         Assert.Equal({
             "PageHeader1 | CNP | Nr.crt. | NUMELE SI PRENUMELE | SOLD | RESTANTE | 30 | 60 | 360 | TOTAL",
-            "Data1 | 1. | 1,750,505 | Albu Ion | 80.50 | 80.50 | 30.00 | 50.50 | 80.50",
-            "Data1 | 2. | 2,800,101 | Popa Maria | 350.00 | 100.00 | 100.00 | 250.00 | 350.00",
+            "Data1 | 1. | 1750505 | Albu Ion | 80.50 | 80.50 | 30.00 | 50.50 | 80.50",
+            "Data1 | 2. | 2800101 | Popa Maria | 350.00 | 100.00 | 100.00 | 250.00 | 350.00",
             "ReportSummary1 | TOTAL : | 430.50 | SOLD | RESTANTE | 180.50 | 100.00 | 30.00 | 0.00 | 0.00 | 250.00 | 0.00 | 0.00 | 0.00 | 0.00 | 0.00 | 0.00 | 50.50",
             "PageFooter1 | pagina 1 din 1 | (c) Contoso S.R.L.   www.contoso.example"},
             lines.SkipWhile(Function(l) Not l.StartsWith("PageHeader1")).ToArray())

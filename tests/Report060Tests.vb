@@ -7,9 +7,9 @@ Public Class Report060Tests
     Public Sub ListsTheMonthsNewestFirstUnderTheEmployeesIdentityAndServiceLength()
         Dim lines As String() = ReportRunner.Lines("060", "Report", "wtbl.xml", "var_densoc=Contoso", "wCAEN=6201", "wSemnat1=Director")
         Assert.Equal({
-            "Data1 | 1. | 1 | 2,014 | 3 000 | 15",
-            "Data1 | 2. | 10 | 2,013 | 2 900 | 15",
-            "Data1 | 3. | 9 | 2,013 | 2 800 | 14"}, lines.Where(Function(l) l.StartsWith("Data1")).ToArray())
+            "Data1 | 1. | 1 | 2014 | 3 000 | 15",
+            "Data1 | 2. | 10 | 2013 | 2 900 | 15",
+            "Data1 | 3. | 9 | 2013 | 2 800 | 14"}, lines.Where(Function(l) l.StartsWith("Data1")).ToArray())
         Dim title As String = lines.Single(Function(l) l.StartsWith("ReportTitle1"))
         For Each value As String In {"| 6201 |", "| Contoso |", "| Popescu Ion |", "| 1800101123456 |", "| 012345 |", "| 15/03/2010 |"}
             Assert.Contains(value, title)

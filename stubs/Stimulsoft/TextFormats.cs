@@ -59,14 +59,14 @@ namespace Stimulsoft.Report.Components.TextFormats
 
     public partial class StiNumberFormatService : StiFormatService
     {
-        public StiNumberFormatService(int negativePattern, string decimalSeparator, int decimalDigits, string groupSeparator, int groupSize, bool useLocalSetting, bool option, string nullDisplay)
+        public StiNumberFormatService(int negativePattern, string decimalSeparator, int decimalDigits, string groupSeparator, int groupSize, bool useGroupSeparator, bool option, string nullDisplay)
         {
             NegativePattern = negativePattern;
             DecimalSeparator = decimalSeparator;
             DecimalDigits = decimalDigits;
             GroupSeparator = groupSeparator;
             GroupSize = groupSize;
-            UseLocalSetting = useLocalSetting;
+            UseGroupSeparator = useGroupSeparator;
             Option = option;
             NullDisplay = nullDisplay;
         }
@@ -76,17 +76,17 @@ namespace Stimulsoft.Report.Components.TextFormats
         public int DecimalDigits { get; set; }
         public string GroupSeparator { get; set; }
         public int GroupSize { get; set; }
-        public bool UseLocalSetting { get; set; }
+        public bool UseGroupSeparator { get; set; }
         public bool Option { get; set; }
         public string NullDisplay { get; set; }
 
-        /// <summary>A number with the digits and separators; null prints NullDisplay; a non-number prints as it is.</summary>
+        /// <summary>A number with the digits and separators, grouped only when UseGroupSeparator; null prints NullDisplay; a non-number prints as it is.</summary>
         public override string Format(object value)
         {
             if (value == null || value == DBNull.Value) return NullDisplay;
             var number = ToDecimal(value);
             if (number == null) return base.Format(value);
-            return FormatNumber(number.Value, NegativePattern, DecimalSeparator, DecimalDigits, GroupSeparator, GroupSize);
+            return FormatNumber(number.Value, NegativePattern, DecimalSeparator, DecimalDigits, GroupSeparator, UseGroupSeparator ? GroupSize : 0);
         }
     }
 
