@@ -26,6 +26,6 @@ Public Class Report028Tests
     Public Sub NewPageGrpOneStartsEachDocumentOnANewPage()
         Dim lines As String() = ReportRunner.Lines("028", "Report", "nota.xml", "var_NewPageGrp=1")
         Assert.Equal({"-- page 1 --", "Cozonac", "Paine", "TVA ajustare", "-- page 2 --", "Manopera"},
-            lines.Where(Function(l) l.StartsWith("--") OrElse l.StartsWith("Data1")).Select(Function(l) If(l.StartsWith("--"), l, l.Split({" | "}, StringSplitOptions.None)(2))).Take(6).ToArray())
+            lines.Where(Function(l) l.StartsWith("--") OrElse l.StartsWith("Data1")).Select(Function(l) If(l.StartsWith("--"), l, l.Split({" | "}, StringSplitOptions.None)(2))).ToArray())
     End Sub
 End Class

@@ -38,5 +38,6 @@ Public Class Report031Tests
         Assert.Equal("-- page 2 --", days(2))
         Assert.Contains("| 585.00 |", days(3))
         Assert.Contains("| 03/05/2024 |", days(3))
+        Assert.Equal("PageFooter1 | pagina 2/2", all.Last())
     End Sub
 End Class

@@ -31,6 +31,6 @@ Public Class Report047Tests
     Public Sub NewPageGrpStartsEachDocumentOnItsOwnPage()
         Dim all As String() = Lines("var_NewPageGrp=1")
         Dim marks As String() = all.Where(Function(l) l.StartsWith("-- page") OrElse l.StartsWith("GroupHeader1")).Select(Function(l) l.Substring(0, 12)).ToArray()
-        Assert.Equal({"-- page 1 --", "GroupHeader1", "-- page 2 --", "GroupHeader1"}, marks.Take(4).ToArray())
+        Assert.Equal({"-- page 1 --", "GroupHeader1", "-- page 2 --", "GroupHeader1"}, marks)
     End Sub
 End Class

@@ -35,5 +35,6 @@ Public Class Report065Tests
         Assert.Equal("GroupFooter1 | Casier | Sold : | 01/03/2014 | 200.00 | Total rulaj : | 130.00 | 30.00", days(2))
         Assert.Contains("| 200.00 |", days(4))
         Assert.Contains("| 02/03/2014 |", days(4))
+        Assert.StartsWith("PageFooter1 | pagina 2/2 |", all.Last())
     End Sub
 End Class

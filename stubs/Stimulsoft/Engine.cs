@@ -14,6 +14,7 @@ namespace Stimulsoft.Report.Engine
     /// Prints the report's pages into RenderedPages: each printed component is a copy of the designed one,
     /// holding its own text. Pages break only where the report asks: Engine.NewPage at once,
     /// NewPageBefore when the page already holds bands, NewPageAfter before the next band printed.
+    /// A page a break opened is dropped when nothing but its frame (page header, footer, page texts) printed on it.
     /// Header bands repeat on each page their data band's rows continue on.
     /// </summary>
     public partial class StiEngine
@@ -21,7 +22,7 @@ namespace Stimulsoft.Report.Engine
         private readonly StiReport report;
         private StiPage designedPage;
         private StiPage currentPage;
-        private bool pageHasBody, breakPending, inPageFrame;
+        private bool pageHasBody, breakPending, inPageFrame, pageFromBreak;
         /// <summary>The page-level units whose rows are printing: their headers repeat on a new page.</summary>
         private readonly List<Unit> running = new List<Unit>();
         private List<StiComponent> pageHeaders, pageFooters, pageLevel;
@@ -121,6 +122,7 @@ namespace Stimulsoft.Report.Engine
             currentPage.RenderedPage = currentPage;
             report.RenderedPages.Add(currentPage);
             report.PageNumber = report.RenderedPages.Count;
+            pageFromBreak = titles == null;
             designedPage.InvokeBeforePrint(currentPage);
 
             inPageFrame = true;
@@ -139,6 +141,7 @@ namespace Stimulsoft.Report.Engine
             inPageFrame = true;
             foreach (var f in pageFooters) Print(f, null);
             inPageFrame = false;
+            if (pageFromBreak && !pageHasBody) report.RenderedPages.RemoveAt(report.RenderedPages.Count - 1);
         }
 
         /// <summary>Prints a list of components in order: bands grouped around their data bands, detail bands under their masters.</summary>
