@@ -32,14 +32,14 @@ Public Class Report054Tests
         Assert.DoesNotContain("CHITANTA", footers(0))
         Assert.Contains("| CHITANTA |", footers(1))
         Assert.Contains("| 5.0000 | 27.00 | 65.40 | RON) | )", footers(1))
-        Assert.Contains("pag.2/2", all.Last(Function(l) l.StartsWith("PageHeader1")))
+        Assert.Equal(2, all.Count(Function(l) l.StartsWith("PageHeader1") AndAlso l.EndsWith("| pag.1/1")))
     End Sub
 
     <Fact>
     Public Sub ANewPageAfterEachInvoiceLeavesNoEmptyLastPage()
         Dim all As String() = Lines("var_NewPageGrp=1")
         Assert.Equal(2, all.Count(Function(l) l.StartsWith("-- page")))
-        Assert.Contains("pag.2/2", all.Last(Function(l) l.StartsWith("PageHeader1")))
+        Assert.Equal(2, all.Count(Function(l) l.StartsWith("PageHeader1") AndAlso l.EndsWith("| pag.1/1")))
     End Sub
 
     <Fact>

@@ -96,6 +96,8 @@ namespace Stimulsoft.Report.Components
     /// <summary>A page of the report; the rendered pages are StiPage copies too.</summary>
     public partial class StiPage : StiContainer
     {
+        /// <summary>On a rendered page: a ResetPageNumber band started it, so its numbers count from 1.</summary>
+        internal bool ResetsPageNumber;
     }
 
     public partial class StiPagesCollection : CollectionBase
@@ -136,6 +138,8 @@ namespace Stimulsoft.Report.Components
         public StiGroupHeaderBand() { SortDirection = StiGroupSortDirection.Ascending; }
 
         public StiGroupSortDirection SortDirection { get; set; }
+        /// <summary>Where it starts a page, PageNumber starts again at 1 and TotalPageCount counts to the next reset.</summary>
+        public bool ResetPageNumber { get; set; }
         public event Stimulsoft.Report.Events.StiValueEventHandler GetValue;
 
         internal object InvokeGetValue()

@@ -16,6 +16,7 @@ namespace Stimulsoft.Report.Engine
     /// NewPageBefore when the page already holds bands, NewPageAfter before the next band printed.
     /// A page a break opened is dropped when nothing but its frame (page header, footer, page texts) printed on it.
     /// Header bands repeat on each page their data band's rows continue on.
+    /// A group header with ResetPageNumber that starts a page numbers the pages from 1 again.
     /// </summary>
     public partial class StiEngine
     {
@@ -23,6 +24,8 @@ namespace Stimulsoft.Report.Engine
         private StiPage designedPage;
         private StiPage currentPage;
         private bool pageHasBody, breakPending, inPageFrame, pageFromBreak;
+        /// <summary>The rendered pages before the last ResetPageNumber: PageNumber counts from there.</summary>
+        private int numberedFrom;
         /// <summary>The page-level units whose rows are printing: their headers repeat on a new page.</summary>
         private readonly List<Unit> running = new List<Unit>();
         private List<StiComponent> pageHeaders, pageFooters, pageLevel;
@@ -56,12 +59,13 @@ namespace Stimulsoft.Report.Engine
             report.LineThrough = 0;
             running.Clear();
             breakPending = false;
+            numberedFrom = 0;
             foreach (StiPage page in report.Pages) ResetTexts(page);
             foreach (StiDataSource source in report.Dictionary.DataSources) source.Rewind();
 
             report.InvokeBeginRender();
             foreach (StiPage page in report.Pages) RenderPage(page);
-            report.TotalPageCount = report.RenderedPages.Count;
+            report.TotalPageCount = report.RenderedPages.Count - numberedFrom;
             report.InvokeEndRender();
 
             foreach (StiPage page in report.Pages) FillPlaceholders(page);
@@ -121,7 +125,7 @@ namespace Stimulsoft.Report.Engine
             currentPage = (StiPage)designedPage.MakeCopy();
             currentPage.RenderedPage = currentPage;
             report.RenderedPages.Add(currentPage);
-            report.PageNumber = report.RenderedPages.Count;
+            report.PageNumber = report.RenderedPages.Count - numberedFrom;
             pageFromBreak = titles == null;
             designedPage.InvokeBeforePrint(currentPage);
 
@@ -346,6 +350,13 @@ namespace Stimulsoft.Report.Engine
             if (!copy.Enabled) return;
             (target ?? currentPage).Components.Add(copy);
             copy.Parent = target ?? currentPage;
+            var group = component as StiGroupHeaderBand;
+            if (group != null && group.ResetPageNumber && target == null && !inPageFrame && !pageHasBody)
+            {
+                currentPage.ResetsPageNumber = true;
+                numberedFrom = report.RenderedPages.Count - 1;
+                report.PageNumber = 1;
+            }
             if (target == null && !inPageFrame) pageHasBody = true;
 
             var text = copy as StiSimpleText;

@@ -56,13 +56,18 @@ namespace Stimulsoft.Report
             Engine.Run();
         }
 
-        /// <summary>PageNumber/TotalPageCount as seen by a printed copy (its own page).</summary>
+        /// <summary>PageNumber/TotalPageCount as seen by a printed copy (its own page), counted from the last ResetPageNumber to the next.</summary>
         internal void SetPageNumberOf(StiComponent copy)
         {
             if (copy.RenderedPage == null) return;
-            int index = RenderedPages.IndexOf(copy.RenderedPage);
-            if (index >= 0) PageNumber = index + 1;
-            TotalPageCount = RenderedPages.Count;
+            int index = RenderedPages.IndexOf(copy.RenderedPage), first = 0, next = RenderedPages.Count;
+            if (index >= 0)
+            {
+                for (first = index; first > 0 && !RenderedPages[first].ResetsPageNumber; first--) { }
+                for (next = index + 1; next < RenderedPages.Count && !RenderedPages[next].ResetsPageNumber; next++) { }
+                PageNumber = index - first + 1;
+            }
+            TotalPageCount = next - first;
         }
 
         /// <summary>Converts a value to the type (a Nullable type: to its underlying type): strings with the invariant culture; DBNull/Nothing to the type's default ("" for strings) when convertNulls.</summary>

@@ -6,7 +6,6 @@ namespace Stimulsoft.Report.Components
     {
         public bool KeepGroupTogether { get; set; }
         public bool KeepGroupHeaderTogether { get; set; }
-        public bool ResetPageNumber { get; set; }
     }
 
     public partial class StiDataBand
