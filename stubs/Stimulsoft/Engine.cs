@@ -14,14 +14,18 @@ namespace Stimulsoft.Report.Engine
     /// Prints the report's pages into RenderedPages: each printed component is a copy of the designed one,
     /// holding its own text. Pages break only where the report asks: Engine.NewPage at once,
     /// NewPageBefore when the page already holds bands, NewPageAfter before the next band printed.
+    /// A page a break opened is dropped when nothing but its frame (page header, footer, page texts) printed on it.
     /// Header bands repeat on each page their data band's rows continue on.
+    /// A group header with ResetPageNumber that starts a page numbers the pages from 1 again.
     /// </summary>
     public partial class StiEngine
     {
         private readonly StiReport report;
         private StiPage designedPage;
         private StiPage currentPage;
-        private bool pageHasBody, breakPending, inPageFrame;
+        private bool pageHasBody, breakPending, inPageFrame, pageFromBreak;
+        /// <summary>The rendered pages before the last ResetPageNumber: PageNumber counts from there.</summary>
+        private int numberedFrom;
         /// <summary>The page-level units whose rows are printing: their headers repeat on a new page.</summary>
         private readonly List<Unit> running = new List<Unit>();
         private List<StiComponent> pageHeaders, pageFooters, pageLevel;
@@ -55,12 +59,13 @@ namespace Stimulsoft.Report.Engine
             report.LineThrough = 0;
             running.Clear();
             breakPending = false;
+            numberedFrom = 0;
             foreach (StiPage page in report.Pages) ResetTexts(page);
             foreach (StiDataSource source in report.Dictionary.DataSources) source.Rewind();
 
             report.InvokeBeginRender();
             foreach (StiPage page in report.Pages) RenderPage(page);
-            report.TotalPageCount = report.RenderedPages.Count;
+            report.TotalPageCount = report.RenderedPages.Count - numberedFrom;
             report.InvokeEndRender();
 
             foreach (StiPage page in report.Pages) FillPlaceholders(page);
@@ -120,7 +125,8 @@ namespace Stimulsoft.Report.Engine
             currentPage = (StiPage)designedPage.MakeCopy();
             currentPage.RenderedPage = currentPage;
             report.RenderedPages.Add(currentPage);
-            report.PageNumber = report.RenderedPages.Count;
+            report.PageNumber = report.RenderedPages.Count - numberedFrom;
+            pageFromBreak = titles == null;
             designedPage.InvokeBeforePrint(currentPage);
 
             inPageFrame = true;
@@ -139,6 +145,7 @@ namespace Stimulsoft.Report.Engine
             inPageFrame = true;
             foreach (var f in pageFooters) Print(f, null);
             inPageFrame = false;
+            if (pageFromBreak && !pageHasBody) report.RenderedPages.RemoveAt(report.RenderedPages.Count - 1);
         }
 
         /// <summary>Prints a list of components in order: bands grouped around their data bands, detail bands under their masters.</summary>
@@ -343,6 +350,13 @@ namespace Stimulsoft.Report.Engine
             if (!copy.Enabled) return;
             (target ?? currentPage).Components.Add(copy);
             copy.Parent = target ?? currentPage;
+            var group = component as StiGroupHeaderBand;
+            if (group != null && group.ResetPageNumber && target == null && !inPageFrame && !pageHasBody)
+            {
+                currentPage.ResetsPageNumber = true;
+                numberedFrom = report.RenderedPages.Count - 1;
+                report.PageNumber = 1;
+            }
             if (target == null && !inPageFrame) pageHasBody = true;
 
             var text = copy as StiSimpleText;
