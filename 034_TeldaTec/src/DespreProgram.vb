@@ -1,6 +1,6 @@
 Public Class DespreProgram
     Private Sub InchideButton_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles InchideButton.Click
-        Me.Dispose()
+        Me.Close()
     End Sub
 
     Private Sub DespreProgram_FormClosed(ByVal sender As Object, ByVal e As System.Windows.Forms.FormClosedEventArgs) Handles Me.FormClosed
@@ -10,7 +10,7 @@ Public Class DespreProgram
     Private Sub DespreProgram_KeyDown(ByVal sender As System.Object, ByVal e As System.Windows.Forms.KeyEventArgs) Handles Me.KeyDown
         ' Escape reaches the form only because KeyPreview is set in the designer.
         If e.KeyCode = Keys.Escape Then
-            Me.Dispose()
+            Me.Close()
         End If
     End Sub
 

@@ -5,7 +5,7 @@ Public Class ListaEroriImport
     Private Sub ListaEroriImport_KeyDown(ByVal sender As Object, ByVal e As System.Windows.Forms.KeyEventArgs) Handles MyBase.KeyDown
         If e.KeyCode = Keys.Escape Then
             ' KeyPreview lets Escape reach here while the grid has focus.
-            Me.Dispose()
+            Me.Close()
         End If
     End Sub
 
