@@ -346,6 +346,31 @@ Public Class TeldaTec5Tests
                 End Sub)
     End Sub
 
+    ' About closed with its Ok button and with Escape, and the valid transfers closed with Escape,
+    ' give the main window back.
+    <Fact>
+    Public Sub DespreSiViramenteleInchiseLasaFereastraActiva()
+        Ruleaza(Sub(f, d)
+                    Dim cuEscape As Boolean
+                    d.Raspuns = Function(w)
+                                    If cuEscape Then
+                                        GetType(System.Windows.Forms.Control).GetMethod("OnKeyDown", Reflection.BindingFlags.NonPublic Or Reflection.BindingFlags.Instance).Invoke(w, {New System.Windows.Forms.KeyEventArgs(System.Windows.Forms.Keys.Escape)})
+                                    Else
+                                        CType(w, TeldaTec.DespreProgram).InchideButton.PerformClick()
+                                    End If
+                                    Return System.Windows.Forms.DialogResult.None
+                                End Function
+                    Clic(f.DespreProgramLinkLabel)
+                    Assert.True(f.Enabled)
+                    cuEscape = True
+                    Clic(f.DespreProgramLinkLabel)
+                    Assert.True(f.Enabled)
+                    PanaLaPasul3(f)
+                    f.AfiseazaViramenteToolStripMenuItem.PerformClick()
+                    Assert.True(f.Enabled)
+                End Sub)
+    End Sub
+
     ' With the settings remembered, an id not yet in the list joins the history once its F2 file is
     ' read; the history is loaded at the start and deleted from step 1.
     <Fact>

@@ -18,8 +18,8 @@ Friend Module TeldaTecAjutor
     End Class
 
     ''' <summary>
-    ''' Notes every modal window (its title and message) and closes it with the answer Raspuns
-    ''' gives; an answer of None leaves the closing to Raspuns itself.
+    ''' Notes every modal window (its title and message), each time it is shown, and closes it with
+    ''' the answer Raspuns gives; an answer of None leaves the closing to Raspuns itself.
     ''' </summary>
     Friend Class Dialoguri
         Public ReadOnly Vazute As New List(Of String)
@@ -30,6 +30,7 @@ Friend Module TeldaTecAjutor
         Private Sub Ceas_Tick(ByVal sender As Object, ByVal e As EventArgs) Handles Ceas.Tick
             For Each f As System.Windows.Forms.Form In System.Windows.Forms.Application.OpenForms.Cast(Of System.Windows.Forms.Form).ToList()
                 If f.InvokeRequired OrElse Not f.Modal OrElse Not f.Visible OrElse Not Tratate.Add(f) Then Continue For
+                AddHandler f.FormClosed, Sub(w, a) Tratate.Remove(CType(w, System.Windows.Forms.Form))
                 Dim mesaj = f.Controls.Find("MesajLabel", True)
                 Vazute.Add(f.Text & ": " & If(mesaj.Length > 0, mesaj(0).Text, ""))
                 Dim r = Raspuns(f)
