@@ -237,7 +237,7 @@ Partial Public Class Servicii_medicale
     Public Sub GroupHeaderBand3__GetValue(ByVal sender As System.Object, ByVal e As Stimulsoft.Report.Events.StiValueEventArgs)
         ' The group key is built from both IDSERV and PRET. A new group, with its own count and
         ' value subtotals, starts whenever this combined value changes between consecutive rows.
-        e.Value = wtbl.IDSERV + wtbl.PRET
+        e.Value = ToString(sender, wtbl.IDSERV, True) & "|" & ToString(sender, wtbl.PRET, True)
 
     End Sub
 
