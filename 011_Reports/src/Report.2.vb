@@ -54,10 +54,10 @@ Inherits Stimulsoft.Report.StiReport
     End Sub
 
     Sub GroupHeaderBand1__GetValue(ByVal sender As Object, ByVal e As Stimulsoft.Report.Events.StiValueEventArgs)
-        ' The group key is a numeric sum, not a joined string, so a new group starts whenever
-        ' NR_DOC + P_TVA_I changes between rows. For example, document 105 at rate 19 gives the
-        ' key 124.
-        e.Value = CDec(rec.NR_DOC) + rec.P_TVA_I
+        ' The group key is NR_DOC times 1000 plus P_TVA_I, so a new group starts whenever either
+        ' changes between rows, and groups run by document, then by rate. For example, document
+        ' 105 at rate 19 gives the key 105019.
+        e.Value = CDec(rec.NR_DOC) * 1000 + rec.P_TVA_I
     End Sub
 
     Private Sub GroupHeaderBand1_Conditions(ByVal sender As Object, ByVal e As System.EventArgs)
