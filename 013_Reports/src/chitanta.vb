@@ -55,8 +55,8 @@ Public Class Chitanta
     Public wDela1 As String
 
     ''' <summary>
-    ''' Receipts per page. Only Panel2_Conditions reads it, to decide when to stop drawing cut
-    ''' lines. It defaults to 3 both here and in the dictionary variable.
+    ''' Receipts per page. Only Panel2_Conditions reads it, to decide which receipts get no cut
+    ''' line. It defaults to 3 both here and in the dictionary variable.
     ''' </summary>
     Public varNrChitPG As Integer
 
@@ -417,11 +417,11 @@ Public Class Chitanta
 
     ''' <summary>
     ''' Runs before the dashed cut line under each receipt is printed. LineThrough is the report
-    ''' engine's running row counter, compared here with varNrChitPG - 1. With the default of 3, the
-    ''' line is disabled once LineThrough exceeds 2.
+    ''' engine's running row counter, taken here modulo varNrChitPG. With the default of 3, the
+    ''' line is disabled under every third receipt, the last one on each page.
     ''' </summary>
     Private Sub Panel2_Conditions(ByVal sender As Object, ByVal e As EventArgs)
-        If LineThrough > Me.varNrChitPG - 1 Then
+        If Me.varNrChitPG < 1 OrElse LineThrough Mod Me.varNrChitPG = 0 Then
             CType(sender, IStiBrush).Brush = New StiSolidBrush(System.Drawing.Color.Transparent)
             CType(sender, IStiBorder).Border.Side = StiBorderSides.None
             CType(sender, Stimulsoft.Report.Components.StiComponent).Enabled = False
