@@ -269,9 +269,9 @@ Partial Public Class Report
     End Sub
 
     Public Sub Text9__GetValue(ByVal sender As Object, ByVal e As Stimulsoft.Report.Events.StiGetValueEventArgs)
-        ' SIC and SID are added together, so the figure equals the one non-zero side when only one
-        ' is set. Example: SIC = 0 and SID = 150 prints 150.
-        e.Value = Text9.TextFormat.Format(CheckExcelValue(sender, wTblCont.SIC + wTblCont.SID))
+        ' The figure is the gap between SIC and SID without sign, so it equals the one non-zero side
+        ' when only one is set. Example: SIC = 0 and SID = 150 prints 150.
+        e.Value = Text9.TextFormat.Format(CheckExcelValue(sender, Math.Abs(wTblCont.SIC - wTblCont.SID)))
     End Sub
 
     Public Sub Text11__GetValue(ByVal sender As Object, ByVal e As Stimulsoft.Report.Events.StiGetValueEventArgs)
