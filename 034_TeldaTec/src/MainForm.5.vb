@@ -111,7 +111,7 @@ Partial Public Class MainForm
                 setStepControlsStatus(Pasul5TabPage, False)
                 InLucruTextBox.Text = "Procedura de generare in desfasurare ..."
                 constructieFisierPictureBox.Image = constructieFisierInCursPictureBox.Image
-                If verificareDirectorIesire() = False Then : Inapoi() : End If
+                If verificareDirectorIesire() = False Then : setStepControlsStatus(Pasul5TabPage, True) : Inapoi() : Exit Select : End If
                 xAgent = New RaldeNor.Agent.Agent(Conventie.IdConventie, FisierF2Curent.DirectorIesire, Me)
                 Inainte()
                 'constructie header
@@ -219,6 +219,7 @@ Partial Public Class MainForm
                             End If
                             My.Application.DoEvents()
                         Loop
+                        .Dispose()
                         ' Summing in hundredths and dividing once keeps the running total whole.
                         ' For example, 123450 becomes 1234.50.
                         SumaFisier /= 100
@@ -452,7 +453,7 @@ Partial Public Class MainForm
 
     Private Sub setProgramTexts()
         NumeProgram = My.Resources.NumeProgram
-        VersiuneProgram = My.Application.Info.Version.Major & "." & My.Application.Info.Version.MajorRevision & "." & My.Application.Info.Version.Build & "." & My.Application.Info.Version.MinorRevision
+        VersiuneProgram = My.Application.Info.Version.Major & "." & My.Application.Info.Version.Minor & "." & My.Application.Info.Version.Build & "." & My.Application.Info.Version.MinorRevision
         MainTitleLabel.Text = NumeProgram & " - Automatizare Generare Fisier Salarii"
         ' The descriptions name the program, so they are built once NumeProgram is set; PasCurent
         ' must be one of their keys.
