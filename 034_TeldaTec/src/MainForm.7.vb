@@ -132,6 +132,7 @@ Partial Public Class MainForm
 
         ' An interrupted decode leaves no usable data, so loading stops here.
         If Decodor.Intrerupt Then
+            RaldeNor.Sistem.Fisiere.StergeFisiere(FisTemp2, FisTemp1)
             Return False
         End If
 
@@ -166,6 +167,7 @@ Partial Public Class MainForm
             ViramenteDataGridView.ResumeLayout()
             DecodareProgressBar.Visible = False
         Else
+            RaldeNor.Sistem.Fisiere.StergeFisiere(FisTemp2, FisTemp1)
             Return False
         End If
 
@@ -185,6 +187,7 @@ Partial Public Class MainForm
         Dim ImportData As Object = New Object
 
         Dim ExportReusit As Boolean = True
+        Dim FisTempDecodat As String = Nothing
 
         'Incarcare fisier F2
         If Not ImportFisierF2() Then
@@ -216,6 +219,7 @@ Partial Public Class MainForm
                 ' KeyPress filter on the id box is meant to ensure.
                 Dim FisierF2DAT As String = FisierF2Curent.DirectorIesire.TrimEnd("\") & "\" & Format(CInt(Conventie.IdConventie), "0000000#") & ".dat"
                 Dim FisTemp2 As String = IO.Path.GetTempFileName
+                FisTempDecodat = FisTemp2
                 Decodor = New FisierF2.Criptor(FisierF2DAT, FisTemp2, Me)
                 Decodor.Start(FisierF2.Criptor.Tip.Decodor)
                 Do While Decodor.StareDecodor = Procesare.Stare.InProcesare
@@ -233,6 +237,7 @@ Partial Public Class MainForm
         Do While ImportData.Status = Procesare.Stare.InProcesare
             My.Application.DoEvents()
         Loop
+        If FisTempDecodat IsNot Nothing Then RaldeNor.Sistem.Fisiere.StergeFisiere(FisTempDecodat)
 
         dateImportate = ImportData.StructuraDate
         ' The import counts as failed when there is no data, when an error was recorded, or
@@ -314,7 +319,9 @@ Partial Public Class MainForm
                             lista.ViramenteDataGridView.Rows.Add(New String() {eroare.NumarLinieEroare, eroare.MesajEroare, eroare.TextData})
                         Next
                         lista.ShowDialog()
+                        lista.Dispose()
                     End If
+                    .Dispose()
                 End With
             End If
         End If
@@ -356,6 +363,7 @@ Partial Public Class MainForm
         If Not My.Settings.stergeIstoricFaraConfirmare Then
             With New salbrd.Confirmare("Sterge istoric id-uri conventie", "Toate id-urile utilizate si salvate in istoric vor fi sterse. Doriti sa continuati ?", 3)
                 stergeIstoric = .DialogResult = Windows.Forms.DialogResult.Yes
+                .Dispose()
             End With
         End If
 
@@ -445,7 +453,7 @@ Partial Public Class MainForm
     ''' the cursor at the end. At least one row must be selected.
     ''' </summary>
     Private Sub ViramenteDataGridView_KeyPress(ByVal sender As Object, ByVal e As System.Windows.Forms.KeyPressEventArgs) Handles ViramenteDataGridView.KeyPress
-        If IsNumeric(e.KeyChar) Then
+        If IsNumeric(e.KeyChar) AndAlso ViramenteDataGridView.SelectedRows.Count > 0 Then
             ViramenteDataGridView.SelectedRows.Item(0).Cells(3).Selected = True
             ViramenteDataGridView.BeginEdit(False)
             CType(ViramenteDataGridView.EditingControl, TextBox).Text = e.KeyChar.ToString
@@ -514,6 +522,7 @@ Partial Public Class MainForm
                     With New salbrd.Confirmare("Eroare", "Comisionul de retragere introdus este invalid! Acest comision trebuie sa fie un numar cuprins in intervalul 0..1.", 2)
                         .Dispose()
                     End With
+                    ViramenteDataGridView.Item(e.ColumnIndex, e.RowIndex).Value = ValoareInitialaCampSuma
                 Else
                     ViramenteDataGridView.Item(e.ColumnIndex, e.RowIndex).Value = val
                     ' Column 0 holds the IBAN, which is the key of the F2 record. Column 3
