@@ -225,6 +225,7 @@ Partial Public Class MainForm
                 My.Application.DoEvents()
             End While
         Catch ex As Exception
+            MsgBox("Exportul fisierului DBF a esuat : " & ex.Message, MsgBoxStyle.OkOnly Or MsgBoxStyle.Exclamation Or MsgBoxStyle.ApplicationModal, "Eroare")
         End Try
     End Sub
 
@@ -450,13 +451,14 @@ Partial Public Class MainForm
 #Region " Decodor - Start "
 
     Private Sub Decodor_DecodareFinalizata(ByVal sender As Object, ByVal e As RaldeNor.Conventie.FisierF2.Criptor.RezultateCriptareArgs) Handles Decodor.DecodareFinalizata
-        ' The finished image is set for every result, and only -16 swaps it for the failed image.
+        ' The finished image is set for every result, and -1, -100 and -16 swap it for the failed image.
         constructieFisierPictureBox.Image = constructieFisierFinalizataPictureBox.Image
         ' Result codes are -1 for a failure, which also steps the wizard back through Inapoi, -100
         ' for a missing source file, and -16 for a user interruption. Any other value counts as
         ' success.
         Select Case e.Rezultat
             Case -1
+                constructieFisierPictureBox.Image = constructieFisierEsuataPictureBox.Image
                 Select Case e.TipOperatie
                     Case RaldeNor.Conventie.FisierF2.Criptor.Tip.Criptare
                         Log.AddLog(vbNewLine & "Eroare : criptare esuata.", True, Color.Red)
@@ -465,6 +467,7 @@ Partial Public Class MainForm
                 End Select
                 Inapoi()
             Case -100
+                constructieFisierPictureBox.Image = constructieFisierEsuataPictureBox.Image
                 Log.AddLog("Fisierul sursa (" & e.FisierIntrare & ") nu exista !", True, Color.Red)
             Case -16
                 constructieFisierPictureBox.Image = constructieFisierEsuataPictureBox.Image
