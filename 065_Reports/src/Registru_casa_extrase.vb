@@ -315,11 +315,12 @@ Partial Public Class Registru_casa_extrase
     Public Sub Data1_Rendering(ByVal sender As System.Object, ByVal e As System.EventArgs)
 
         ' Running balance. Each rendered row adds its amount when TIP_SUMA is 0 and subtracts it
-        ' otherwise. The amount is SUMA_NIR when that is nonzero, else SUMA. Example: balance 100,
+        ' otherwise. For receipts the amount is SUMA_NIR when that is nonzero, else SUMA; other
+        ' rows use SUMA, as the payments column does. Example: balance 100,
         ' then a receipt with SUMA_NIR 0 and SUMA 50 gives 150; a later payment with TIP_SUMA 1,
         ' SUMA_NIR 0 and SUMA 30 gives 120. This only accumulates, so the caller must load
         ' wSoldTot with the previous balance first.
-        Me.wSoldTot = Me.wSoldTot + IIF(Me.wtbl.TIP_SUMA = 0, 1, -1) * IIF(Me.wtbl.SUMA_NIR <> 0, Me.wtbl.SUMA_NIR, Me.wtbl.SUMA)
+        Me.wSoldTot = Me.wSoldTot + IIF(Me.wtbl.TIP_SUMA = 0, 1, -1) * IIF(Me.wtbl.TIP_SUMA = 0 AndAlso Me.wtbl.SUMA_NIR <> 0, Me.wtbl.SUMA_NIR, Me.wtbl.SUMA)
         ' Daily totals, which GroupHeader1_BeginRender resets for each date. Receipts use the same
         ' amount choice as the balance; payments take SUMA alone.
         Me.var_totO = Me.var_totO + IIF(Me.wtbl.TIP_SUMA > 0, Me.wtbl.SUMA, 0)
