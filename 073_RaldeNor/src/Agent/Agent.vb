@@ -137,13 +137,13 @@ Namespace Agent
             MyBase.New()
 
             m_Form = parentForm
-            ' The lines are written to this temporary file, not to FisierFinal. Dispose deletes
-            ' it.
-            m_Fisier = My.Computer.FileSystem.GetTempFileName
             ' CInt throws unless idConventie is an integer. It is padded to 8 digits, so "123"
             ' gives "00000123.dat". The directory is concatenated as given, so it must end with a
             ' path separator.
             m_FisierFinal = caleDirectorIesire & Format(CInt(idConventie), "0000000#") & ".dat"
+            ' The lines are written to this temporary file, not to FisierFinal. Dispose deletes
+            ' it.
+            m_Fisier = My.Computer.FileSystem.GetTempFileName
 
             Me.IdConventie = idConventie
             m_DirectorIesire = caleDirectorIesire
