@@ -86,14 +86,14 @@ Public Class Validari
                 Iban = P & Right$(Iban, 29 - I * 5)
             End If
         Next I
-        ' Moves the first four characters to the end. The 20 here and the loop bound of 24 below
-        ' fit a 24-character account.
-        Iban = Right$(Iban, 20) & Left$(Iban, 4)
+        ' Moves the first four characters to the end. The loop below runs over every character
+        ' of the account.
+        Iban = Right$(Iban, Iban.Length - 4) & Left$(Iban, 4)
         ' Maps each character to its index in the string, so 0-9 map to themselves and A-Z to
         ' 10-35. The comparison is binary, so only upper-case letters map this way.
         Id = LTrim$(Str$(InStr(1, "0123456789ABCDEFGHIJKLMNOPQRSTUVWXYZ", Left$(Iban, 1), vbBinaryCompare) - 1))
 
-        For I = 2 To 24
+        For I = 2 To Iban.Length
             P = Id & LTrim$(Str$(InStr(1, "0123456789ABCDEFGHIJKLMNOPQRSTUVWXYZ", Mid$(Iban, I, 1), vbBinaryCompare) - 1))
             ' Reducing modulo 97 at every step keeps the number small. For example, remainder 12
             ' followed by "A" gives 1210 mod 97 = 46.
