@@ -360,13 +360,16 @@ Namespace Conventie
       Dim includeInregistrare As Boolean
       Dim dbf As New RaldeNor.Data.Dbf
       Dim contor As Integer = 0
+      Dim deschis As Boolean = False
 
       Try
         With dbf
+          m_StareExport = Procesare.Stare.Activ
           InvokeAction(AddressOf onStartExport, New Export.ExportArgs(param.Fisier))
 
           .Creaza(System.IO.Path.GetDirectoryName(param.Fisier), System.IO.Path.GetFileNameWithoutExtension(param.Fisier))
           .Deschide(System.IO.Path.GetDirectoryName(param.Fisier))
+          deschis = True
 
           For Each inr As Inregistrare In m_Items.Values
             If m_StareExport = Procesare.Stare.Intrerupt Then
@@ -386,12 +389,15 @@ Namespace Conventie
             End If
           Next
 
+          deschis = False
           .Inchide()
 
           InvokeAction(AddressOf onFinalExport, New Export.ExportArgs(param.Fisier))
         End With
       Catch ex As Exception
         InvokeAction(AddressOf onEroareExport, New Export.EroareExportArgs(ex))
+      Finally
+        If deschis Then dbf.Inchide()
       End Try
     End Sub
 
