@@ -23,11 +23,14 @@ Namespace Data
             Dim dBaseSQLcmd As String
 
             Deschide(Cale)
-            ' Suma is stored as text, so amounts keep whatever formatting the caller passes.
-            dBaseSQLcmd = "CREATE TABLE " & NumeTabelExport & " (ibank TEXT(24),cnp TEXT(15),nume TEXT(50),suma TEXT(20))"
-            dBasecmd = New OleDbCommand(dBaseSQLcmd, dBaseConnection)
-            dBasecmd.ExecuteNonQuery()
-            Inchide()
+            Try
+                ' Suma is stored as text, so amounts keep whatever formatting the caller passes.
+                dBaseSQLcmd = "CREATE TABLE " & NumeTabelExport & " (ibank TEXT(24),cnp TEXT(15),nume TEXT(50),suma TEXT(20))"
+                dBasecmd = New OleDbCommand(dBaseSQLcmd, dBaseConnection)
+                dBasecmd.ExecuteNonQuery()
+            Finally
+                Inchide()
+            End Try
 
         End Sub
 
