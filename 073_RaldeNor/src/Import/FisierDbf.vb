@@ -173,20 +173,27 @@ Namespace Import
                                                     "NULL=NO;" & _
                                                     "DELETED=NO;" & _
                                                     "BACKGROUNDFETCH=NO;"
-                Connexion.Open()
+                Try
+                    Connexion.Open()
 
-                Command = Connexion.CreateCommand
-                Command.CommandText = "SELECT * FROM [" & m_Fisier & "]"
-                Table.Load(Command.ExecuteReader)
+                    Command = Connexion.CreateCommand
+                    Command.CommandText = "SELECT * FROM [" & m_Fisier & "]"
+                    Table.Load(Command.ExecuteReader)
+                Finally
+                    Command.Dispose()
+                    Connexion.Dispose()
+                End Try
 
                 'toate liniile de date fisierul trebuie sa aiba si cibank si suma, altfel se elimina liniile respective
-                For i As Integer = Table.Rows.Count - 1 To 0 Step -1
-                    Dim user As DataRow = Table.Rows(i)
-                    If (Len(user.Item("cibank")) > 0 And Len(user.Item("suma")) > 0) Then
-                    Else
-                        Table.Rows.Remove(user)
-                    End If
-                Next
+                If Table.Columns.Contains("cibank") AndAlso Table.Columns.Contains("suma") Then
+                    For i As Integer = Table.Rows.Count - 1 To 0 Step -1
+                        Dim user As DataRow = Table.Rows(i)
+                        If (Len(user.Item("cibank")) > 0 And Len(user.Item("suma")) > 0) Then
+                        Else
+                            Table.Rows.Remove(user)
+                        End If
+                    Next
+                End If
 
                 m_Continut = Table
                 getData(m_Tip, m_Delimitator, m_IgnoraSetarileRegionale)
