@@ -142,8 +142,8 @@ Namespace Import
 				If IsNumeric(valoareImport) Then
 					If CDbl(valoareImport) >= 0 Then
 						Dim x As Double
-						Double.TryParse(valoareImport, x)
-						Return x
+						If Double.TryParse(valoareImport, x) Then Return x
+						Return Double.NaN
 					Else
 						Return Double.NaN
 					End If
