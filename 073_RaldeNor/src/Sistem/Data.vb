@@ -23,9 +23,9 @@ Namespace Sistem
 
         Public Shared Function PrimaZiSaptamanaViitoare() As Date
             Dim DatCurenta As Date = Now
-            ' Adds 8 minus today's DayOfWeek days. A Wednesday (3) adds 5 and reaches the next
-            ' Monday; a Monday adds 7.
-            Return DateAdd(DateInterval.Weekday, 1 - DatCurenta.DayOfWeek + 7, Now)
+            ' Adds ((7 - DayOfWeek) Mod 7) + 1 days. A Wednesday (3) adds 5 and reaches the next
+            ' Monday; a Monday adds 7; a Sunday adds 1.
+            Return DateAdd(DateInterval.Weekday, ((7 - DatCurenta.DayOfWeek) Mod 7) + 1, Now)
         End Function
 
         '
@@ -129,8 +129,8 @@ Namespace Sistem
                 ZiuaCombo.Items.Add(intI)
             Next
 
-            ' The day text is reset to today's day, whatever was chosen before.
-            ZiuaCombo.Text = Now.Day
+            ' The day text is reset to today's day, or the month's last day if shorter, whatever was chosen before.
+            ZiuaCombo.Text = If(intZileLuna > 0 AndAlso Now.Day > intZileLuna, intZileLuna, Now.Day)
         End Sub
     End Class
 End Namespace
