@@ -43,6 +43,7 @@ Namespace Sistem
         ''' </summary>
         Public Shared Function ScrieFisier(ByVal Fisier As String, ByVal DateText As String) As Exception
             Try
+                System.IO.File.Create(Fisier).Close()
                 Dim NumarFisier As Integer = FreeFile()
                 FileOpen(NumarFisier, Fisier, OpenMode.Binary, OpenAccess.Write, OpenShare.LockRead)
                 FilePut(NumarFisier, DateText)
