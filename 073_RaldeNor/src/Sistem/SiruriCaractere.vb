@@ -89,7 +89,7 @@ Namespace Sistem
                 ' when Val reads zero.
                 If Not IsNumeric(Suma) Then
                     Return -1
-                ElseIf Val(Suma) = 0 Then
+                ElseIf Val(Suma.Replace(",", ".")) = 0 Then
                     Return 0
                 End If
 
@@ -107,7 +107,7 @@ Namespace Sistem
                     Intreg = Mid(Suma, 1, Suma.Length - Zecimale.Length - 1)
                 End If
 
-                Return CDbl(Intreg) + CInt(Zecimale) / Math.Pow(10, Zecimale.Length)
+                Return CDbl(Intreg) + CDbl(Zecimale) / Math.Pow(10, Zecimale.Length)
             Catch ex As Exception
                 Return -1
             End Try
