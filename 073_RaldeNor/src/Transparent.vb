@@ -9,6 +9,7 @@ Partial Public Class Transparent
     Private Const WM_MOVING As Long = &H216
     Private Const WM_SIZE As Long = 5
     Private _WindowCurrentlyDragging As Boolean
+    Private _OpacityChangedByDrag As Boolean
 
     Protected Overrides Sub DefWndProc(ByRef m As Message)
 
@@ -27,16 +28,19 @@ Partial Public Class Transparent
                     If Opacity <> _OpacityMove Then
                         _OpacityOriginal = Opacity
                         Opacity = _OpacityMove
+                        _OpacityChangedByDrag = True
                     End If
                 Case WM_SIZE
                     If Opacity <> _OpacityResize Then
                         _OpacityOriginal = Opacity
                         Opacity = _OpacityResize
+                        _OpacityChangedByDrag = True
                     End If
             End Select
         ElseIf _WindowCurrentlyDragging = False Then
-            ' When not dragging, any message restores the saved opacity.
-            If Opacity <> _OpacityOriginal Then
+            ' When not dragging, the next message restores the opacity saved before the drag.
+            If _OpacityChangedByDrag Then
+                _OpacityChangedByDrag = False
                 Opacity = _OpacityOriginal
             End If
         End If
