@@ -35,4 +35,14 @@ Public Class Report011Tests
         Assert.DoesNotContain(all, Function(l) l.StartsWith("GroupHeaderBand1") OrElse l.StartsWith("DataBand1") OrElse l.StartsWith("GroupFooterBand1") OrElse l.StartsWith("FooterBand1"))
         Assert.Equal(2, all.Count(Function(l) l.StartsWith("GroupFooter1 |")))
     End Sub
+
+    <Fact>
+    Public Sub KeepsApartTheVatGroupsOfDocumentsWhoseNumberPlusRateIsTheSame()
+        ' cote.xml: document 105 at 24% and document 110 at 19%, both 129 when added up.
+        Dim all As String() = ReportRunner.Lines("011", "Report", "cote.xml", "vAfCote=True")
+        Assert.Equal({
+            "GroupFooterBand1 | 24% | 99.20 | 80.00 | 19.20 | 0.00",
+            "GroupFooterBand1 | 19% | 11.90 | 10.00 | 1.90 | 0.00"},
+            all.Where(Function(l) l.StartsWith("GroupFooterBand1")).ToArray())
+    End Sub
 End Class
