@@ -21,4 +21,11 @@ Public Class Report026Tests
             "GroupFooterBand1 | Sold final debitor : | 438.00 | Rulaj total: | 238.00 | Rulaj total: | 300.00"},
             lines.Where(Function(l) l.StartsWith("Group") OrElse l.StartsWith("DataBand")).ToArray())
     End Sub
+
+    <Fact>
+    Public Sub NetsAnOpeningBalanceThatHasBothSides()
+        ' solduri.xml: account 473 opens with 500 debit and 100 credit.
+        Dim lines As String() = ReportRunner.Lines("026", "Report", "solduri.xml")
+        Assert.Contains("DataBand1 | Sold initial debitor : | 400.00", lines)
+    End Sub
 End Class

@@ -37,4 +37,11 @@ Public Class Report065Tests
         Assert.Contains("| 02/03/2014 |", days(4))
         Assert.StartsWith("PageFooter1 | pagina 2/2 |", all.Last())
     End Sub
+
+    <Fact>
+    Public Sub APaymentTakesFromTheBalanceWhatItsColumnShowsWhateverItsNirAmount()
+        ' plata_nir.xml: one payment of 40 whose SUMA_NIR is 45.
+        Dim all As String() = ReportRunner.Lines("065", "Registru_casa_extrase", "plata_nir.xml", "varData1=2014-03-01", "varData2=2014-03-31", "wSoldTot=100")
+        Assert.Contains("GroupFooter1 | Sold : | 03/03/2014 | 60.00 | Total rulaj : | 0.00 | 40.00", all)
+    End Sub
 End Class
