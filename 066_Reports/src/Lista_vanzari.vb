@@ -203,7 +203,7 @@ Partial Public Class Lista_vanzari
     ''' separate blocks.
     ''' </summary>
     Public Sub GroupHeader3__GetValue(ByVal sender As Object, ByVal e As Stimulsoft.Report.Events.StiValueEventArgs)
-        e.Value = tbl1.ID_PROD_FIN + tbl1.PRET_PF
+        e.Value = ToString(sender, tbl1.ID_PROD_FIN, True) & "|" & ToString(sender, tbl1.PRET_PF, True)
     End Sub
 
     Public Sub Text21__GetValue(ByVal sender As Object, ByVal e As Stimulsoft.Report.Events.StiGetValueEventArgs)
