@@ -102,4 +102,20 @@ Public Class RaldeNorTests
             End Using
         End Using
     End Sub
+
+    ' With regional settings ignored, an amount below one written with a comma keeps its fraction.
+    <Fact>
+    Public Sub SumaSubUnuCuVirgulaIsiPastreazaZecimalele()
+        Assert.Equal(0.5, RaldeNor.Import.Verificari.ValideazaSuma("0,50", True))
+    End Sub
+
+    ' A shorter text written over an existing file leaves nothing of the old one behind.
+    <Fact>
+    Public Sub ScrieFisierInlocuiesteUnFisierMaiLung()
+        Dim fisier As String = System.IO.Path.GetTempFileName()
+        System.IO.File.WriteAllText(fisier, "RO75BRDE441SV123456789000000000123450")
+        Assert.Null(RaldeNor.Sistem.Fisiere.ScrieFisier(fisier, "RO28"))
+        Assert.Equal("RO28", System.IO.File.ReadAllText(fisier))
+        System.IO.File.Delete(fisier)
+    End Sub
 End Class
