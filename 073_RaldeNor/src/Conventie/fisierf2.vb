@@ -418,6 +418,7 @@ Namespace Conventie
       Dim ghilimele As String
 
       Try
+        m_StareExport = Procesare.Stare.Activ
         InvokeAction(AddressOf onStartExport, New Export.ExportArgs(param.Fisier))
 
         continut = ""
