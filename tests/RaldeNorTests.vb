@@ -118,4 +118,22 @@ Public Class RaldeNorTests
         Assert.Equal("RO28", System.IO.File.ReadAllText(fisier))
         System.IO.File.Delete(fisier)
     End Sub
+
+    ' A valid IBAN whose country length is not 24 passes the mod-97 test.
+    <Fact>
+    Public Sub IbanValidDeAltaLungimeEsteAcceptat()
+        Assert.True(RaldeNor.Conventie.Validari.validareContIBan("DE89370400440532013000", RaldeNor.Conventie.Validari.Iban.LungimiIban.Germania, False))
+    End Sub
+
+    ' An amount that IsNumeric accepts but Double.TryParse rejects is invalid (NaN), not 0.
+    <Fact>
+    Public Sub SumaCuMonedaEsteInvalidaNuZero()
+        Dim cultura = System.Threading.Thread.CurrentThread.CurrentCulture
+        System.Threading.Thread.CurrentThread.CurrentCulture = New System.Globalization.CultureInfo("ro-RO")
+        Try
+            Assert.True(Double.IsNaN(RaldeNor.Import.Verificari.ValideazaSuma("100 RON", False)))
+        Finally
+            System.Threading.Thread.CurrentThread.CurrentCulture = cultura
+        End Try
+    End Sub
 End Class
