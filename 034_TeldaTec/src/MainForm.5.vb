@@ -233,6 +233,7 @@ Partial Public Class MainForm
                         VerificareTotalSumeTextBox.Focus()
                     End With
                 End If
+                Sistem.Fisiere.StergeFisiere(FisierF2Curent.FisierLucru)
                 setStepControlsStatus(WizardTabControl, True)
         End Select
     End Sub
