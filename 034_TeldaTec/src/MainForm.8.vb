@@ -83,9 +83,11 @@ Partial Public Class MainForm
 
     Private Sub AfiseazaViramenteToolStripMenuItem_Click(ByVal sender As Object, ByVal e As System.EventArgs) Handles AfiseazaViramenteToolStripMenuItem.Click
         ' The amount cell of the selected row is restyled before the dialog opens.
-        ViramenteDataGridView.SelectedRows(0).Cells(0).Selected = True
-        ViramenteDataGridView.SelectedRows(0).Cells(3).Style.BackColor = Color.LightSteelBlue
-        ViramenteDataGridView.SelectedRows(0).Cells(3).Style.Alignment = DataGridViewContentAlignment.MiddleRight
+        If ViramenteDataGridView.SelectedRows.Count > 0 Then
+            ViramenteDataGridView.SelectedRows(0).Cells(0).Selected = True
+            ViramenteDataGridView.SelectedRows(0).Cells(3).Style.BackColor = Color.LightSteelBlue
+            ViramenteDataGridView.SelectedRows(0).Cells(3).Style.Alignment = DataGridViewContentAlignment.MiddleRight
+        End If
         Dim w As New Viramente()
         With w
             For Each rr As RaldeNor.Conventie.FisierF2.Inregistrare In FisierF2Curent.Elemente
@@ -136,6 +138,7 @@ Partial Public Class MainForm
             NumarViramenteTextBox.Text = FisierF2Curent.NumarViramente()
             ActualizeazaComisioane()
         End If
+        If ViramenteDataGridView.SelectedRows.Count = 0 Then Exit Sub
         ' Both cells are reselected afterwards so that the grid selection returns to the edited
         ' row.
         ViramenteDataGridView.SelectedRows(0).Cells(0).Selected = True
@@ -175,6 +178,7 @@ Partial Public Class MainForm
             NumarViramenteTextBox.Text = FisierF2Curent.NumarViramente()
             ActualizeazaComisioane()
         End If
+        If ViramenteDataGridView.SelectedRows.Count = 0 Then Exit Sub
         ViramenteDataGridView.SelectedRows(0).Cells(0).Selected = True
         ViramenteDataGridView.SelectedRows(0).Cells(3).Selected = True
     End Sub
