@@ -97,6 +97,18 @@ Public Class TeldaTec5Tests
                 End Sub)
     End Sub
 
+    ' The DAT file is decoded into a temporary file, which is deleted once its amounts are read.
+    <Fact>
+    Public Sub Pasul2FisierulDatDecodatNuRamaneInTemp()
+        Ruleaza(Sub(f, d)
+                    Dim clar = "antet" & vbLf & "RO27BRDE441SV111111111000000000150050" & vbLf & "subsol"
+                    System.IO.File.WriteAllBytes(System.IO.Path.Combine(Iesire, "00000042.dat"), Inversat(System.Text.Encoding.ASCII.GetBytes(clar)))
+                    Importa(f, f.Optiune6SelectionButton)
+                    Assert.Equal(3, f.PasCurent)
+                    Assert.False(System.IO.File.Exists(f.FisTxt.Fisier))
+                End Sub)
+    End Sub
+
     ' Option 7 (hidden in the form's designer): an EDUSAL CSV picked by the user, IBAN and amount in
     ' fields 4 and 5.
     <Fact>
@@ -206,6 +218,19 @@ Public Class TeldaTec5Tests
                     f.AfiseazaViramenteToolStripMenuItem.PerformClick()
                     Assert.Equal({"RO27BRDE441SV11111111100|100.00", "RO15BRDE441SV33333333300|7.00"}, randuri)
                     Assert.Equal("2 viramente valide: ", d.Vazute.Single())
+                End Sub)
+    End Sub
+
+    ' With no row selected, a digit typed in the list and the list's menu change nothing.
+    <Fact>
+    Public Sub CifraSiMeniulListeiFaraRandSelectat()
+        Ruleaza(Sub(f, d)
+                    PanaLaPasul3(f)
+                    f.ViramenteDataGridView.ClearSelection()
+                    GetType(System.Windows.Forms.Control).GetMethod("OnKeyPress", Reflection.BindingFlags.NonPublic Or Reflection.BindingFlags.Instance).Invoke(f.ViramenteDataGridView, {New System.Windows.Forms.KeyPressEventArgs("5"c)})
+                    f.AfiseazaViramenteToolStripMenuItem.PerformClick()
+                    Assert.Equal({"0.00", "0.00", "0.00"}, Grila(f))
+                    Assert.Equal("0 viramente valide: ", d.Vazute.Single())
                 End Sub)
     End Sub
 

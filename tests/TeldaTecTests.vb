@@ -192,6 +192,17 @@ Public Class TeldaTecTests
                 End Sub)
     End Sub
 
+    ' The DAT file is decoded back into a temporary file for the check, which is deleted once read.
+    <Fact>
+    Public Sub Pasul6FisierulDecodatPentruVerificareNuRamaneInTemp()
+        Ruleaza(Sub(f, d)
+                    PanaLaPasul5(f, d)
+                    f.InainteButton.PerformClick()
+                    Assert.Equal(6, f.PasCurent)
+                    Assert.False(System.IO.File.Exists(f.FisierF2Curent.FisierLucru))
+                End Sub)
+    End Sub
+
     <Fact>
     Public Sub InapoiIntrerupereSiInchidereCuConfirmare()
         Ruleaza(Sub(f, d)
