@@ -189,6 +189,7 @@ Partial Public Class MainForm
                         Inapoi()
                     End Try
                 End If
+                xAgent.Dispose()
                 InLucruTextBox.Text = TerminatTextBox.Text
                 setStepControlsStatus(Pasul5TabPage, True)
             Case 5
