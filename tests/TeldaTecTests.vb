@@ -192,11 +192,13 @@ Public Class TeldaTecTests
                 End Sub)
     End Sub
 
-    ' The DAT file is decoded back into a temporary file for the check, which is deleted once read.
+    ' The plain lines of step 5 and the DAT file decoded back for the check go to temporary files,
+    ' which are deleted once used.
     <Fact>
-    Public Sub Pasul6FisierulDecodatPentruVerificareNuRamaneInTemp()
+    Public Sub Pasul5Si6FisiereleTemporareNuRaman()
         Ruleaza(Sub(f, d)
                     PanaLaPasul5(f, d)
+                    Assert.False(System.IO.File.Exists(f.xAgent.Fisier))
                     f.InainteButton.PerformClick()
                     Assert.Equal(6, f.PasCurent)
                     Assert.False(System.IO.File.Exists(f.FisierF2Curent.FisierLucru))
