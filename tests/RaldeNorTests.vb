@@ -102,4 +102,38 @@ Public Class RaldeNorTests
             End Using
         End Using
     End Sub
+
+    ' With regional settings ignored, an amount below one written with a comma keeps its fraction.
+    <Fact>
+    Public Sub SumaSubUnuCuVirgulaIsiPastreazaZecimalele()
+        Assert.Equal(0.5, RaldeNor.Import.Verificari.ValideazaSuma("0,50", True))
+    End Sub
+
+    ' A shorter text written over an existing file leaves nothing of the old one behind.
+    <Fact>
+    Public Sub ScrieFisierInlocuiesteUnFisierMaiLung()
+        Dim fisier As String = System.IO.Path.GetTempFileName()
+        System.IO.File.WriteAllText(fisier, "RO75BRDE441SV123456789000000000123450")
+        Assert.Null(RaldeNor.Sistem.Fisiere.ScrieFisier(fisier, "RO28"))
+        Assert.Equal("RO28", System.IO.File.ReadAllText(fisier))
+        System.IO.File.Delete(fisier)
+    End Sub
+
+    ' A valid IBAN whose country length is not 24 passes the mod-97 test.
+    <Fact>
+    Public Sub IbanValidDeAltaLungimeEsteAcceptat()
+        Assert.True(RaldeNor.Conventie.Validari.validareContIBan("DE89370400440532013000", RaldeNor.Conventie.Validari.Iban.LungimiIban.Germania, False))
+    End Sub
+
+    ' An amount that IsNumeric accepts but Double.TryParse rejects is invalid (NaN), not 0.
+    <Fact>
+    Public Sub SumaCuMonedaEsteInvalidaNuZero()
+        Dim cultura = System.Threading.Thread.CurrentThread.CurrentCulture
+        System.Threading.Thread.CurrentThread.CurrentCulture = New System.Globalization.CultureInfo("ro-RO")
+        Try
+            Assert.True(Double.IsNaN(RaldeNor.Import.Verificari.ValideazaSuma("100 RON", False)))
+        Finally
+            System.Threading.Thread.CurrentThread.CurrentCulture = cultura
+        End Try
+    End Sub
 End Class

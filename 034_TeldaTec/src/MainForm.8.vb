@@ -83,9 +83,11 @@ Partial Public Class MainForm
 
     Private Sub AfiseazaViramenteToolStripMenuItem_Click(ByVal sender As Object, ByVal e As System.EventArgs) Handles AfiseazaViramenteToolStripMenuItem.Click
         ' The amount cell of the selected row is restyled before the dialog opens.
-        ViramenteDataGridView.SelectedRows(0).Cells(0).Selected = True
-        ViramenteDataGridView.SelectedRows(0).Cells(3).Style.BackColor = Color.LightSteelBlue
-        ViramenteDataGridView.SelectedRows(0).Cells(3).Style.Alignment = DataGridViewContentAlignment.MiddleRight
+        If ViramenteDataGridView.SelectedRows.Count > 0 Then
+            ViramenteDataGridView.SelectedRows(0).Cells(0).Selected = True
+            ViramenteDataGridView.SelectedRows(0).Cells(3).Style.BackColor = Color.LightSteelBlue
+            ViramenteDataGridView.SelectedRows(0).Cells(3).Style.Alignment = DataGridViewContentAlignment.MiddleRight
+        End If
         Dim w As New Viramente()
         With w
             For Each rr As RaldeNor.Conventie.FisierF2.Inregistrare In FisierF2Curent.Elemente
@@ -136,6 +138,7 @@ Partial Public Class MainForm
             NumarViramenteTextBox.Text = FisierF2Curent.NumarViramente()
             ActualizeazaComisioane()
         End If
+        If ViramenteDataGridView.SelectedRows.Count = 0 Then Exit Sub
         ' Both cells are reselected afterwards so that the grid selection returns to the edited
         ' row.
         ViramenteDataGridView.SelectedRows(0).Cells(0).Selected = True
@@ -175,6 +178,7 @@ Partial Public Class MainForm
             NumarViramenteTextBox.Text = FisierF2Curent.NumarViramente()
             ActualizeazaComisioane()
         End If
+        If ViramenteDataGridView.SelectedRows.Count = 0 Then Exit Sub
         ViramenteDataGridView.SelectedRows(0).Cells(0).Selected = True
         ViramenteDataGridView.SelectedRows(0).Cells(3).Selected = True
     End Sub
@@ -225,6 +229,7 @@ Partial Public Class MainForm
                 My.Application.DoEvents()
             End While
         Catch ex As Exception
+            MsgBox("Exportul fisierului DBF a esuat : " & ex.Message, MsgBoxStyle.OkOnly Or MsgBoxStyle.Exclamation Or MsgBoxStyle.ApplicationModal, "Eroare")
         End Try
     End Sub
 
@@ -450,13 +455,14 @@ Partial Public Class MainForm
 #Region " Decodor - Start "
 
     Private Sub Decodor_DecodareFinalizata(ByVal sender As Object, ByVal e As RaldeNor.Conventie.FisierF2.Criptor.RezultateCriptareArgs) Handles Decodor.DecodareFinalizata
-        ' The finished image is set for every result, and only -16 swaps it for the failed image.
+        ' The finished image is set for every result, and -1, -100 and -16 swap it for the failed image.
         constructieFisierPictureBox.Image = constructieFisierFinalizataPictureBox.Image
         ' Result codes are -1 for a failure, which also steps the wizard back through Inapoi, -100
         ' for a missing source file, and -16 for a user interruption. Any other value counts as
         ' success.
         Select Case e.Rezultat
             Case -1
+                constructieFisierPictureBox.Image = constructieFisierEsuataPictureBox.Image
                 Select Case e.TipOperatie
                     Case RaldeNor.Conventie.FisierF2.Criptor.Tip.Criptare
                         Log.AddLog(vbNewLine & "Eroare : criptare esuata.", True, Color.Red)
@@ -465,6 +471,7 @@ Partial Public Class MainForm
                 End Select
                 Inapoi()
             Case -100
+                constructieFisierPictureBox.Image = constructieFisierEsuataPictureBox.Image
                 Log.AddLog("Fisierul sursa (" & e.FisierIntrare & ") nu exista !", True, Color.Red)
             Case -16
                 constructieFisierPictureBox.Image = constructieFisierEsuataPictureBox.Image
