@@ -5,7 +5,7 @@ Partial Public Class Transparent
     Private _OpacityResize As Double = 0.7 ' Opacity to use during resize.
     Private _OpacityOriginal As Double = 1 ' Original opacity of the form.
     Private Const WM_NCLBUTTONDOWN As Long = &HA1
-    Private Const WM_NCLBUTTONUP As Long = &HA0
+    Private Const WM_NCMOUSEMOVE As Long = &HA0
     Private Const WM_MOVING As Long = &H216
     Private Const WM_SIZE As Long = 5
     Private _WindowCurrentlyDragging As Boolean
@@ -14,10 +14,10 @@ Partial Public Class Transparent
     Protected Overrides Sub DefWndProc(ByRef m As Message)
 
         Select Case m.Msg
-            ' A left press on the title bar or border starts the drag state, and the matching
-            ' release ends it.
+            ' A left press on the title bar or border starts the drag state, and the next mouse
+            ' move over them ends it: no release message follows a drag of the window.
             Case WM_NCLBUTTONDOWN : _WindowCurrentlyDragging = True
-            Case WM_NCLBUTTONUP : _WindowCurrentlyDragging = False
+            Case WM_NCMOUSEMOVE : _WindowCurrentlyDragging = False
         End Select
 
         If _WindowCurrentlyDragging = True Then
