@@ -3,7 +3,7 @@
 ''' the options, the log and the other windows (TeldaTecAjutor starts the window and answers its
 ''' modal windows; a file dialog is answered with the name set on the program's dialog).
 ''' </summary>
-Public Class TeldaTec5Tests
+Public Class TeldaTecModesMenuAndWindowsTests
     ' A valid PRISAVIK account that is not in the sample convention; its last character is not 0.
     Private Const Strain As String = "RO68BRDE441SV44444444405"
 

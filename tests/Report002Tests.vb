@@ -2,7 +2,7 @@
 ''' 002 Lista_stoc (unused materials) through RunReport's entry, on tests/data/002: warehouse 1
 ''' holds accounts 301 and 302, warehouse 2 account 371; the row Nisip has ALES = 0.
 ''' </summary>
-Public Class Report002
+Public Class Report002Tests
     Private Shared Function Lines(ByVal dataFile As String) As String()
         Return ReportRunner.Lines("002", "Lista_stoc", dataFile, "var_per=31.03.2014")
     End Function
