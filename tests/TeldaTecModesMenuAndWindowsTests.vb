@@ -85,6 +85,7 @@ Public Class TeldaTecModesMenuAndWindowsTests
 
     ' Option 6: the amounts of the DAT file last sent for the convention, Iesire\00000042.dat. An
     ' amount starts after the 24-character IBAN (the account ending in 5 was read as 500000000200).
+    ' The file is decoded into a temporary file, which is deleted once its amounts are read.
     <Fact>
     Public Sub Pasul2SumeleDinUltimulFisierDat()
         Ruleaza(Sub(f, d)
@@ -94,17 +95,6 @@ Public Class TeldaTecModesMenuAndWindowsTests
                     Assert.Equal(3, f.PasCurent)
                     Assert.Equal({"1,500.50", "0.00", "0.00"}, Grila(f))
                     Assert.Equal({Strain & "|200|Iban inexistent in conventie"}, Ignorate(f))
-                End Sub)
-    End Sub
-
-    ' The DAT file is decoded into a temporary file, which is deleted once its amounts are read.
-    <Fact>
-    Public Sub Pasul2FisierulDatDecodatNuRamaneInTemp()
-        Ruleaza(Sub(f, d)
-                    Dim clar = "antet" & vbLf & "RO27BRDE441SV111111111000000000150050" & vbLf & "subsol"
-                    System.IO.File.WriteAllBytes(System.IO.Path.Combine(Iesire, "00000042.dat"), Inversat(System.Text.Encoding.ASCII.GetBytes(clar)))
-                    Importa(f, f.Optiune6SelectionButton)
-                    Assert.Equal(3, f.PasCurent)
                     Assert.False(System.IO.File.Exists(f.FisTxt.Fisier))
                 End Sub)
     End Sub
