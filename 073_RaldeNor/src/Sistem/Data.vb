@@ -129,7 +129,8 @@ Namespace Sistem
                 ZiuaCombo.Items.Add(intI)
             Next
 
-            ' The day text is reset to today's day, or the month's last day if shorter, whatever was chosen before.
+            ' The day text is reset to today's day, or to the month's last day if the month is
+            ' shorter, whatever was chosen before.
             ZiuaCombo.Text = If(intZileLuna > 0 AndAlso Now.Day > intZileLuna, intZileLuna, Now.Day)
         End Sub
     End Class
