@@ -94,9 +94,9 @@ Partial Public Class Registru_casa_extrase
             End Get
         End Property
 
-        Public Overridable ReadOnly Property CURS() As Integer
+        Public Overridable ReadOnly Property CURS() As Decimal
             Get
-                Return CType(StiReport.ChangeType(Me("CURS"), GetType(Integer), True), Integer)
+                Return CType(StiReport.ChangeType(Me("CURS"), GetType(Decimal), True), Decimal)
             End Get
         End Property
 
