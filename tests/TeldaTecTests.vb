@@ -176,6 +176,8 @@ Public Class TeldaTecTests
                     Assert.False(f.FinalizareProceduraButton.Visible)
                     f.VerificareTotalSumeTextBox.Text = "2500.50"
                     Asteapta(Function() f.FinalizareProceduraButton.Visible)
+                    ' A name longer than the 40-character column is written whole, without padding.
+                    f.FisierF2Curent.Element("RO21BRDE441SV22222222200").Nume = "IONESCU ANA MARIA CONSTANTINESCU POPOVICIU"
 
                     d.Raspuns = Function(w)
                                     If w.Text = "Terminat" Then Throw New Oprit()
@@ -185,7 +187,7 @@ Public Class TeldaTecTests
                     Dim raport = System.IO.File.ReadAllLines(System.IO.Path.Combine(Iesire, "viramente 000042 din 2112" & An & ".txt"))
                     Assert.Contains("                     Societatea : Firma Test", raport)
                     Assert.Contains("RO27BRDE441SV11111111100" & vbTab & "1800101000011" & vbTab & "POPESCU ION" & Space(29) & "       1,500.50", raport)
-                    Assert.Contains("RO21BRDE441SV22222222200" & vbTab & "2850202000022" & vbTab & "IONESCU ANA" & Space(29) & "       1,000.00", raport)
+                    Assert.Contains("RO21BRDE441SV22222222200" & vbTab & "2850202000022" & vbTab & "IONESCU ANA MARIA CONSTANTINESCU POPOVICIU" & "       1,000.00", raport)
                     Assert.DoesNotContain(raport, Function(l) l.Contains("GEORGESCU"))
                     Assert.Contains("Total sume virate in carduri = 2,500.50 RON", raport)
                     Assert.StartsWith("Terminat: Procedura a fost finalizata cu succes.", d.Vazute.Last())

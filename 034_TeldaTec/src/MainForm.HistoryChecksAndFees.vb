@@ -447,9 +447,8 @@ Partial Public Class MainForm
             ' Records whose amount plus commission is not positive are left out of the report but
             ' still advance the progress bar.
             If inregistrare.Suma + inregistrare.ValoareComisionRetragere > 0 Then
-                ' This pads the name to a 40-character column. A name longer than 40 characters
-                ' makes the count negative, which Space rejects with an exception.
-                Spatiu = Space(40 - inregistrare.Nume.Length)
+                ' This pads the name to a 40-character column. A longer name gets no padding.
+                Spatiu = Space(Math.Max(0, 40 - inregistrare.Nume.Length))
                 If inregistrare.ValoareComisionRetragere > 0 Then
                     ListaText.Add(inregistrare.IBan & vbTab & inregistrare.CNP & vbTab & inregistrare.Nume & Spatiu & FormatTextAliniatDreapta(15, Format(inregistrare.Suma + inregistrare.ValoareComisionRetragere, "#,##0.00")) & " = (" & Format(inregistrare.Suma, "#,##0.00") & "+" & Format(inregistrare.ValoareComisionRetragere, "#,##0.00") & ")")
                 Else
