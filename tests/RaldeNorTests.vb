@@ -54,6 +54,20 @@ Public Class RaldeNorTests
         System.IO.File.Delete(fisClar) : System.IO.File.Delete(fisCodat) : System.IO.File.Delete(fisDecodat)
     End Sub
 
+    ' An empty file codes to an empty file.
+    <Fact>
+    Public Sub CriptorCodeazaUnFisierGol()
+        Dim fisClar As String = System.IO.Path.GetTempFileName()
+        Dim fisCodat As String = System.IO.Path.GetTempFileName()
+        Using f As New System.Windows.Forms.Form
+            Dim criptor As New RaldeNor.Conventie.FisierF2.Criptor(fisClar, fisCodat, 19, f)
+            criptor.Start(RaldeNor.Conventie.FisierF2.Criptor.Tip.Criptare)
+            Asteapta(Function() criptor.StareDecodor = Inactiv)
+            Assert.Empty(System.IO.File.ReadAllBytes(fisCodat))
+        End Using
+        System.IO.File.Delete(fisClar) : System.IO.File.Delete(fisCodat)
+    End Sub
+
     <Fact>
     Public Sub FisierTextCitesteSalariileSiIgnoraContulInvalid()
         Using f As New System.Windows.Forms.Form
@@ -67,6 +81,19 @@ Public Class RaldeNorTests
             Dim eroare As RaldeNor.Import.EroareImportDate = Assert.Single(continut.EroriImport)
             Assert.Equal(RaldeNor.Import.EroareImportDate.TipMesajEroare.ContInvalid, eroare.TipEroare)
             Assert.Equal(2, eroare.NumarLinieEroare)
+            ' The file is closed once read.
+            System.IO.File.Open(fisier.Fisier, System.IO.FileMode.Open, System.IO.FileAccess.Read, System.IO.FileShare.None).Dispose()
+        End Using
+    End Sub
+
+    ' A missing file is recorded as such among the import errors, not as a failure of the reader.
+    <Fact>
+    Public Sub FisierTextLipsaEsteEroareaFisierInexistent()
+        Using f As New System.Windows.Forms.Form
+            Dim fisier As New RaldeNor.Import.FisierText(System.IO.Path.Combine(Date073, "lipsa.txt"), f, RaldeNor.Import.Model.TipImport.FisierText, "|", True)
+            Asteapta(Function() fisier.Status = Inactiv)
+            Assert.Null(fisier.getLastError())
+            Assert.Equal(RaldeNor.Import.EroareImportDate.TipMesajEroare.FisierInexistent, Assert.Single(fisier.StructuraDate.EroriImport).TipEroare)
         End Using
     End Sub
 
@@ -99,6 +126,11 @@ Public Class RaldeNorTests
                              "RO28BRDE441SV987654321000000000010000" & vbLf &
                              "00000000000012300000001334501240315",
                              System.IO.File.ReadAllText(agent.Fisier))
+
+                ' A second run of the body on the same agent writes over the lines of the first.
+                agent.GenereazaBody(f2)
+                Asteapta(Function() agent.StatusGenerareBody = Inactiv)
+                Assert.Equal(4, agent.Final.Count)
             End Using
         End Using
     End Sub

@@ -215,8 +215,9 @@ Namespace Agent
         End Sub
 
         ''' <summary>
-        ''' Keys are the record's position among all records, so skipped records leave gaps. Add
-        ''' throws if a key is already in Final.
+        ''' Keys are the record's position among all records, so skipped records leave gaps. A second
+        ''' run on the same agent, as after a stop, writes its lines over the first run's under the
+        ''' same keys.
         ''' </summary>
         Private Sub BuildBody(ByVal obiectF2Utilizat As FisierF2)
             Dim nr As Integer = 0
@@ -243,7 +244,7 @@ Namespace Agent
                     ' LF.
                     Dim iban As String = inreg.IBan & lSuma
 
-                    m_Final.Add(nr, iban & ControlChars.Lf)
+                    m_Final(nr) = iban & ControlChars.Lf
                 End If
             Next
 

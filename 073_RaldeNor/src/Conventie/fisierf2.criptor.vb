@@ -208,7 +208,7 @@ Namespace Conventie
             sStr = InputString(1, iLen)
           End If
 
-          InvokeAction(AddressOf onProcesModificat, New CriptareArgs(CType(i / LOF(1) * 100, Integer)))
+          If LOF(1) > 0 Then InvokeAction(AddressOf onProcesModificat, New CriptareArgs(CType(i / LOF(1) * 100, Integer)))
 
           For iLoc = 1 To Len(sStr)
             sChr = Mid(sStr, iLoc, 1)

@@ -154,13 +154,16 @@ Public Class FisierText
         InvokeAction(Of StareArgs)(AddressOf onStareModificata, New StareArgs(Procesare.Stare.Activ))
 
         Try
-            Dim fisier As New System.IO.StreamReader(m_Fisier)
-            While Not fisier.EndOfStream
-                Dim linie As String = fisier.ReadLine
-                ' Empty lines are dropped here, so the line numbers stored in import errors count
-                ' non-empty lines, not physical file lines.
-                If linie.Length > 0 Then m_Continut.Add(linie)
-            End While
+            If System.IO.File.Exists(m_Fisier) Then
+                Using fisier As New System.IO.StreamReader(m_Fisier)
+                    While Not fisier.EndOfStream
+                        Dim linie As String = fisier.ReadLine
+                        ' Empty lines are dropped here, so the line numbers stored in import errors
+                        ' count non-empty lines, not physical file lines.
+                        If linie.Length > 0 Then m_Continut.Add(linie)
+                    End While
+                End Using
+            End If
 
             getData(m_Tip, m_Delimitator, m_IgnoraSetarileRegionale)
         Catch ex As Exception
